@@ -1,0 +1,52 @@
+Partial Class Index
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents BarButtonItem65 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup38 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem66 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup39 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem67 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup40 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem68 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem69 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents titleTxtEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label1 As Label
+    Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BarButtonItem70 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup41 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem71 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup42 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem72 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup43 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents iomuDownloadBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents iOrderSnTxt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BarButtonItem73 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage12 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup45 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem74 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem75 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup44 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem76 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem77 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup46 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem78 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem79 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem80 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage13 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup47 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem81 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem82 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem83 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage14 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup48 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem84 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem85 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem86 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup49 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents LoadImageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowMsgFromThisNumberToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents replyTxtMsgPnl As DevExpress.XtraBars.Docking.DockPanel
+End Class

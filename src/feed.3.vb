@@ -1,0 +1,139 @@
+Option Compare Text
+
+Imports DevExpress.XtraBars.Ribbon
+Imports DevExpress.XtraEditors
+Imports Newtonsoft.Json
+Imports Newtonsoft.Json.Linq
+
+Partial Public Class feed
+    Inherits System.Windows.Forms.Form
+
+    Private Sub variantNameProcess()
+        ' Rows left from a previously loaded product would otherwise be paired and checked again.
+        varentMatchDt.Rows.Clear()
+
+        If productInfo.item("variantItem") = True Then
+            itemPicturesGallery.Gallery.Groups.Clear()
+            Dim picturesArr As New JArray()
+
+            picturesArr = JsonConvert.DeserializeObject(productInfo.item("pictures").ToString())
+            For Each picItem As String In picturesArr
+                Dim img As Image = GetImageFromURL("http://203.0.113.10/" & picItem)
+                pictureGroup.Items.Add(New GalleryItem(img, "", "http://203.0.113.10/" & picItem))
+            Next
+
+            itemPicturesGallery.Gallery.Groups.Add(pictureGroup)
+            VariationPnl.PageText = "Variants"
+            itemTypeSwitch.IsOn = True
+            VariationPnl.PageVisible = True
+
+            variantProduct(True)
+
+            ' The loop below adds one row per entry, so every name here has a row in varentMatchDt
+            ' before any check runs.
+            variantNameList = JsonConvert.DeserializeObject(Of List(Of variantNameList))(productInfo.item("variantNameValueList").ToString())
+            For Each curvariant As variantNameList In variantNameList
+                Dim newListRow As DataRow = varentMatchDt.NewRow
+                newListRow.Item("ebayName") = curvariant.name
+                varentMatchDt.Rows.Add(newListRow)
+            Next
+
+
+            For Each varentMatchDr As DataRow In varentMatchDt.Rows
+                ' Doubling single quotes keeps a name containing an apostrophe from breaking the
+                ' filter expression. A name may match either the name or the title column, and the
+                ' first match's name is stored.
+                Dim matchVariantDr As DataRow() = variationDt.Select("name='" & varentMatchDr.Item("ebayName").ToString().Replace("'", "''") & "' or title ='" & varentMatchDr.Item("ebayName").ToString().Replace("'", "''") & "'")
+                If matchVariantDr.Count > 0 Then
+                    varentMatchDr.Item("walmartName") = matchVariantDr(0).Item("name")
+                Else
+                    ' An empty string, not DBNull, marks the row as unpaired, because
+                    ' checkVariantMatches looks for walmartName=''.
+                    varentMatchDr.Item("walmartName") = ""
+                End If
+            Next
+
+            If checkVariantMatches() Then
+                variantNameMatchPnl.Hide()
+            Else
+                ' The list shows the title but yields the name, and only the name is stored as the
+                ' pairing.
+                walmartVariantNameList.DataSource = variationDt
+                walmartVariantNameList.DisplayMember = "title"
+                walmartVariantNameList.ValueMember = "name"
+                variantNameMatchPnl.Show()
+            End If
+        Else
+            viewGc.Gallery.Groups.Clear()
+            Dim picturesArr As New JArray()
+
+            picturesArr = JsonConvert.DeserializeObject(productInfo.item("pictures").ToString())
+            For Each picItem As String In picturesArr
+                Dim img As Image = GetImageFromURL("http://203.0.113.10/" & picItem)
+                pictureGroup.Items.Add(New GalleryItem(img, "", "http://203.0.113.10/" & picItem))
+            Next
+
+            viewGc.Gallery.Groups.Add(pictureGroup)
+            skuTxt.Text = productInfo.item("sku").ToString()
+            priceTxt.Text = productInfo.item("price").ToString()
+            ShippingWeightTxt.Text = productInfo.item("weight").ToString()
+
+            VariationPnl.PageText = "SingleItem"
+            VariationPnl.PageVisible = False
+            itemTypeSwitch.IsOn = False
+            variantProduct(False)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Returns False and lists the unpaired names while any row is unpaired. Otherwise it adds
+    ''' every value under its paired name and returns True, so addVariantValue runs only once all
+    ''' names are paired.
+    ''' </summary>
+    Private Function checkVariantMatches() As Boolean
+        ' Clearing first keeps repeated checks from listing the same names twice.
+        ebayVariantNameList.Items.Clear()
+        Dim unMatchVariantDr As DataRow() = varentMatchDt.Select("walmartName=''")
+        If unMatchVariantDr.Count > 0 Then
+            For Each varentMatchDr As DataRow In unMatchVariantDr
+                ebayVariantNameList.Items.Add(varentMatchDr.Item("ebayName"))
+            Next
+            MsgBox("ebay variant  name  does match walmart variant name!", vbCritical)
+            Return False
+        Else
+            For Each variantItem As variantNameList In variantNameList
+                ' Every name has a row, so index 0 exists. With duplicate names, the first row's
+                ' pairing is used.
+                Dim walmartVariantName As String = varentMatchDt.Select("ebayName='" & Replace(variantItem.name, "'", "''") & "'")(0).Item("walmartName")
+                Dim walmartVariantValue() As String = variantItem.value
+                For Each variantValueItem As String In walmartVariantValue
+                    addVariantValue(walmartVariantName, variantValueItem)
+                Next
+            Next
+            Return True
+        End If
+    End Function
+
+    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs)
+        Dim walmartDrv As DataRowView = TryCast(walmartVariantNameList.SelectedItem, DataRowView)
+        Dim walmartVariantName As String = If(walmartDrv Is Nothing, "", walmartDrv.Item("name").ToString)
+        If walmartVariantName = "" Then
+            MsgBox("Please select a Walmart Variant Name to match ebay existing variant Name!", vbCritical)
+            Exit Sub
+        End If
+
+        Dim matchVarientDr As DataRow() = varentMatchDt.Select("ebayName='" & Replace(ebayVariantNameList.Text, "'", "''") & "'")
+        ' If no row or more than one row has this name, nothing is paired and no message is shown.
+        If matchVarientDr.Count = 1 Then
+            Label4.Text = ebayVariantNameList.Text & "=》" & walmartVariantName & " MATCHED！"
+            matchVarientDr(0).Item("walmartName") = walmartVariantName
+        End If
+    End Sub
+
+    Private Sub variationMatchSaveBtn_Click(sender As Object, e As EventArgs)
+        ' Saving re-runs the full check, so the panel stays open until no name is left unpaired.
+        If checkVariantMatches() Then
+            variantNameMatchPnl.Hide()
+        End If
+    End Sub
+End Class

@@ -1,0 +1,3 @@
+Public Class listProduct
+
+End Class

@@ -1,0 +1,59 @@
+Partial Class order
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents GridView10 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn28 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn29 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemMemoEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+    Friend WithEvents GridColumn30 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn31 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn32 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents msgBody As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents GroupControl11 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents sellerNoteDetailBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents orderNoteAddBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SellerOrderNoteTxt As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents orderDetaiGroupbox As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Label32 As Label
+    Friend WithEvents Label29 As Label
+    Friend WithEvents Label28 As Label
+    Friend WithEvents emailTxt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents refreshBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents splitOrderBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents phoneTxt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label17 As Label
+    Friend WithEvents nameCopyBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents RnameTxt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label1 As Label
+    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents biCopyBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents moCopyBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents RcreationDate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label3 As Label
+    Friend WithEvents rorderId As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents Rusername As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label8 As Label
+    Friend WithEvents innerOidTxtEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents RpaymentDate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label7 As Label
+    Friend WithEvents GroupControl10 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents MsgInfoLabel As Label
+    Friend WithEvents lastMessageTxt As RichTextBox
+
+    Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents NextOrderBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents Label15 As Label
+    Friend WithEvents Label14 As Label
+    Friend WithEvents heightTxt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LenthTxt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents RgenericStatusName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Statustes As Label
+    Friend WithEvents widthTxt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label12 As Label
+    Friend WithEvents lbTxt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label10 As Label
+End Class

@@ -1,0 +1,63 @@
+Partial Class order
+    Inherits DevExpress.XtraEditors.XtraForm
+    Implements System.ComponentModel.INotifyPropertyChanged
+
+    Friend WithEvents SimpleButton9 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents serviceDetailTxt As System.Windows.Forms.Label
+    Friend WithEvents GridColumn68 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents shipipngCostTxt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents saveServiceBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents feedbackBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents feedbackPnl As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents ControlContainer13 As DevExpress.XtraBars.Docking.ControlContainer
+    Friend WithEvents SkuInfo2 As CallaLia.skuInfo
+    Private WithEvents SimpleButton10 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cancelPnl As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents ControlContainer14 As DevExpress.XtraBars.Docking.ControlContainer
+    Friend WithEvents OrderCancellationRequest1 As CallaLia.orderCancellationRequest
+    Friend WithEvents refundPnl As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents ControlContainer15 As DevExpress.XtraBars.Docking.ControlContainer
+    Friend WithEvents IssueRefund1 As CallaLia.issueRefund
+    Private WithEvents SimpleButton11 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OrderFile1 As CallaLia.orderFile
+    Friend WithEvents Cases1 As CallaLia.cases
+    Friend WithEvents holdOrderPnl As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents ControlContainer16 As DevExpress.XtraBars.Docking.ControlContainer
+    Friend WithEvents HoldOrder1 As CallaLia.holdOrder
+    Friend WithEvents holdTxt As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ScanPrintThisSkuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GridColumn43 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn44 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn45 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents orderStatusCb As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents ppPanel As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents ControlContainer17 As DevExpress.XtraBars.Docking.ControlContainer
+    Friend WithEvents PrePrintLabel1 As CallaLia.prePrintLabel
+    Friend WithEvents prePrintBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents signCK As System.Windows.Forms.CheckBox
+    Friend WithEvents mvCb As System.Windows.Forms.CheckBox
+    Friend WithEvents requoreWarningLabel As System.Windows.Forms.Label
+    Friend WithEvents orderViewer As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents ControlContainer18 As DevExpress.XtraBars.Docking.ControlContainer
+    Friend WithEvents OrderViewer1 As CallaLia.orderViewer
+    Friend WithEvents orderDetailBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents WalListingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents savePhoneBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GridColumn46 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cashReceivedBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents paymentLink As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents customInfoGc As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView12 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
+    Friend WithEvents customOrignalImgPe As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents customPreImg As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents customitemNameTxt As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CustomTextInfoTxt1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents savePSBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents customYcopyNumTxt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cutomBottomSepratorCk As CheckBox
+End Class

@@ -27,7 +27,7 @@ Public Class dtfFbaOrders
         Dim request As New Request
         Dim paraStr As Dictionary(Of String, String) = request.RequestData(para)
         Dim web As New Web
-        Dim api As String = "http://203.0.113.10/CallaLia/api.php"
+        Dim api As String = My.Settings.ServerUrl & "CallaLia/api.php"
         Dim result As String = web.sendPost(api, paraStr)
         Dim json As New Object
         json = CType(JsonConvert.DeserializeObject(result), JObject)
@@ -67,7 +67,7 @@ Public Class dtfFbaOrders
         Dim request As New Request
         Dim paraStr As Dictionary(Of String, String) = request.RequestData(para)
         Dim web As New Web
-        Dim api As String = "http://203.0.113.10/CallaLia/api.php"
+        Dim api As String = My.Settings.ServerUrl & "CallaLia/api.php"
         Dim result As String = web.sendPost(api, paraStr)
         Dim json As New Object
         json = CType(JsonConvert.DeserializeObject(result), JObject)
@@ -96,7 +96,7 @@ Public Class dtfFbaOrders
             Dim request As New Request
             Dim paraStr As Dictionary(Of String, String) = request.RequestData(para)
             Dim web As New Web
-            Dim api As String = "http://203.0.113.10/CallaLia/api.php"
+            Dim api As String = My.Settings.ServerUrl & "CallaLia/api.php"
             Dim result As String = web.sendPost(api, paraStr)
             Dim json As New Object
             json = CType(JsonConvert.DeserializeObject(result), JObject)
@@ -123,7 +123,7 @@ Public Class dtfFbaOrders
             Dim request As New Request
             Dim paraStr As Dictionary(Of String, String) = request.RequestData(para)
             Dim web As New Web
-            Dim api As String = "http://203.0.113.10/CallaLia/api.php"
+            Dim api As String = My.Settings.ServerUrl & "CallaLia/api.php"
             Dim result As String = web.sendPost(api, paraStr)
             Dim json As New Object
             json = CType(JsonConvert.DeserializeObject(result), JObject)

@@ -14,8 +14,8 @@ Imports System.Net.Http
 Imports PoyntPOSBridge
 Public Class Get_OrderInfo_fromIXREZO
 
-    Const orderApiUrl As String = "http://shop.example/ixrezo_api.php"
-    Const api_url As String = ("http://shop.example/api/goods.php")
+    ReadOnly orderApiUrl As String = My.Settings.ShopServerUrl & "ixrezo_api.php"
+    ReadOnly api_url As String = (My.Settings.ShopServerUrl & "api/goods.php")
     Const Ixrezo_Key As String = "YOUR_API_KEY"
     Public customer_consignee As String
     Public customer_phone As String

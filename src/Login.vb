@@ -102,7 +102,7 @@ Public Class Login
         UserNameText.Text = My.Settings.UserName
 
         UserPasswordText.Text = My.Settings.UserPswd
-        ServerUrlTxt.Text = "http://203.0.113.10/CallaLia/api.php"
+        ServerUrlTxt.Text = My.Settings.ServerUrl & "CallaLia/api.php"
         ServerUrlTxt.Enabled = False
 
         If My.Settings.isOSUser Then
@@ -137,7 +137,7 @@ Public Class Login
 
     Private Sub Login_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Dim web = New Web()
-        Dim json As String = web.sendPost("http://203.0.113.10/CallaLia/version.php?name=callalia", Nothing)
+        Dim json As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/version.php?name=callalia", Nothing)
         If json = "" Then Return
         Dim re = web.getResStatus()
         If re = False Then
@@ -148,7 +148,7 @@ Public Class Login
 
 
         Dim web2 = New Web()
-        Dim upgrade As String = web2.sendPost("http://203.0.113.10/CallaLia/version.php?name=upgrade", Nothing)
+        Dim upgrade As String = web2.sendPost(My.Settings.ServerUrl & "CallaLia/version.php?name=upgrade", Nothing)
         If upgrade = "" Then Return
         Dim re2 = web2.getResStatus()
         If re2 = False Then
@@ -170,7 +170,7 @@ Public Class Login
                 Dim web_ As WebClient = New WebClient()
 
 
-                web_.DownloadFile("https://203.0.113.10/upgrade.exe", updatePath)
+                web_.DownloadFile(My.Settings.ServerUrl & "upgrade.exe", updatePath)
                 MsgBox("download Upgrade software success! 下载更新文件成功！ Version:" & upgrade, vbInformation)
 
             Catch ex As Exception
@@ -188,7 +188,7 @@ Public Class Login
                     Dim web_ As WebClient = New WebClient()
 
 
-                    web_.DownloadFile("https://203.0.113.10/upgrade.exe", updatePath)
+                    web_.DownloadFile(My.Settings.ServerUrl & "upgrade.exe", updatePath)
                     MsgBox("download Upgrade software success! 下载更新文件成功！ Version:" & upgrade, vbInformation)
 
                 Catch ex As Exception
@@ -209,7 +209,7 @@ Public Class Login
         If JSON_Version <> "10.0.2.20802" Then
             MsgBox("Download the NEWTONSOFT.JSON.DLL  into software folder. Download link copied to the Clipboard. Use control + V paste into explorer!")
 
-            My.Computer.Clipboard.SetText("http://203.0.113.10/CallaLia/Newtonsoft.Json.dll")
+            My.Computer.Clipboard.SetText(My.Settings.ServerUrl & "CallaLia/Newtonsoft.Json.dll")
         End If
 
         If cversion > intVersion Then

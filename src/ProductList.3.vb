@@ -250,7 +250,7 @@ Partial Public Class ProductList
         'Send Request
 
         Dim web As New Web()
-        Dim response As String = web.sendPost("http://203.0.113.10/CallaLia/api.php", parameters)
+        Dim response As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", parameters)
         Dim responsedata = New Object()
         responsedata = CType(JsonConvert.DeserializeObject(response), JObject)
         ' Both the outer status and the nested get_warehouse status must be true. Otherwise

@@ -65,7 +65,7 @@ Public Class callaliaRequest
         Dim web As New Web()
         Dim res As String
 
-        res = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        res = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
         ' On a failed post, the returned string is shown as the error text and is not parsed.
         If web.getResStatus = False Then
             MsgBox(res, MsgBoxStyle.Critical)
@@ -131,7 +131,7 @@ Public Class callaliaRequest
         Dim web As New Web()
         Dim res As String
 
-        res = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        res = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
         If web.getResStatus = False Then
             MsgBox(res, MsgBoxStyle.Critical)
             Return False
@@ -167,7 +167,7 @@ Public Class callaliaRequest
         Dim web As New Web()
         Dim res As String
 
-        res = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        res = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
         If web.getResStatus = False Then
             MsgBox(res, MsgBoxStyle.Critical)
             Return False
@@ -203,7 +203,7 @@ Public Class callaliaRequest
         Dim web As New Web()
         Dim res As String
 
-        res = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        res = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
         If web.getResStatus = False Then
             MsgBox(res, MsgBoxStyle.Critical)
             Return False
@@ -272,7 +272,7 @@ Public Class callaliaRequest
         Dim web As New Web()
         Dim res As String
 
-        res = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        res = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
 
         Dim list As New Object
         list = CType(JsonConvert.DeserializeObject(res), JObject)
@@ -325,7 +325,7 @@ Public Class callaliaRequest
         Dim web As New Web()
         Dim res As String
 
-        res = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        res = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
 
         Dim list As New Object
         list = CType(JsonConvert.DeserializeObject(res), JObject)
@@ -364,7 +364,7 @@ Public Class callaliaRequest
         Dim web As New Web()
         Dim res As String
 
-        res = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        res = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
 
         Dim list As New Object
         list = CType(JsonConvert.DeserializeObject(res), JObject)
@@ -402,7 +402,7 @@ Public Class callaliaRequest
         Dim web As New Web()
         Dim res As String
 
-        res = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        res = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
 
         Dim batch As New Object
         batch = CType(JsonConvert.DeserializeObject(res), JObject)
@@ -435,7 +435,7 @@ Public Class callaliaRequest
         Dim web As New Web()
         Dim res As String
 
-        res = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        res = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
 
         Dim carrierinfo As New Object
         carrierinfo = CType(JsonConvert.DeserializeObject(res), JObject)
@@ -466,7 +466,7 @@ Public Class callaliaRequest
         Dim web As New Web()
         Dim res As String
 
-        res = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        res = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
 
         Dim list As New Object
         list = CType(JsonConvert.DeserializeObject(res), JObject)
@@ -503,7 +503,7 @@ Public Class callaliaRequest
         Dim web As New Web()
         Dim res As String
 
-        res = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        res = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
 
         Dim list As New Object
         list = CType(JsonConvert.DeserializeObject(res), JObject)
@@ -606,7 +606,7 @@ Public Class callaliaRequest
         Dim web As New Web()
         Dim res As String
 
-        res = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        res = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
 
         jsonres.sucess = True
         jsonres.msg = "sucess!"
@@ -631,7 +631,7 @@ Public Class callaliaRequest
         Dim web As New Web()
         Dim res As String
 
-        res = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        res = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
 
         Dim list As New Object
         list = CType(JsonConvert.DeserializeObject(res), JObject)
@@ -715,7 +715,7 @@ Public Class callaliaRequest
                 Dim web As New Web()
                 Dim res As String
 
-                res = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+                res = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
 
 
                 ' sucess only means the post was made. The server's own status is inside json.
@@ -758,7 +758,7 @@ Public Class callaliaRequest
                 Dim web As New Web()
                 Dim res As String
 
-                res = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+                res = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
 
 
                 jsonres.sucess = True
@@ -787,7 +787,7 @@ Public Class callaliaRequest
         Dim web As New Web()
         Dim res As String
 
-        res = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        res = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
 
         Dim list As New Object
         list = CType(JsonConvert.DeserializeObject(res), JObject)
@@ -843,7 +843,7 @@ Public Class callaliaRequest
 
         Dim web As New Web()
         Dim response As String
-        response = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        response = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
 
         If web.getResStatus = False Then
             MsgBox(response, MsgBoxStyle.Critical)
@@ -889,7 +889,7 @@ Public Class callaliaRequest
         Dim web As New Web()
         Dim res As String
 
-        res = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        res = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
 
         Dim list As New Object
         list = CType(JsonConvert.DeserializeObject(res), JObject)
@@ -916,7 +916,7 @@ Public Class callaliaRequest
         Dim req As New Dictionary(Of String, String)
         req = request.RequestData(keywords)
 
-        res = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        res = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
 
         Dim list As New Object
         list = CType(JsonConvert.DeserializeObject(res), JObject)
@@ -997,7 +997,7 @@ Public Class callaliaRequest
         Dim req As New Dictionary(Of String, String)
         req = request.RequestData(keywords)
 
-        res = web.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        res = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
 
         Try
             Dim list As New Object

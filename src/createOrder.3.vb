@@ -149,7 +149,7 @@ Partial Public Class createOrder
         Dim req As New Request
         Dim para As Dictionary(Of String, String) = req.RequestData(fromPara)
         Dim web As New Web
-        Dim retString As String = web.sendPost("http://203.0.113.10/CallaLia/api.php", para)
+        Dim retString As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", para)
         Dim result As Object = New Object
         result = CType(JsonConvert.DeserializeObject(retString), JObject)
         ' There are two status levels: the outer one for the request and an inner one for the

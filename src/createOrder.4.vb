@@ -20,7 +20,7 @@ Partial Public Class createOrder
         Dim request As New Request
         Dim dict2 As Dictionary(Of String, String) = request.RequestData(dict)
         Dim web As New Web
-        Dim response As String = web.sendPost("http://203.0.113.10/CallaLia/api.php", dict2)
+        Dim response As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", dict2)
         Dim obj As New Object
         obj = DirectCast(Newtonsoft.Json.JsonConvert.DeserializeObject(response), JObject)
         ' When the top-level status is false, nothing is shown and the result stays False.

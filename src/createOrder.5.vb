@@ -169,7 +169,7 @@ Partial Public Class createOrder
         dic.Add("salesTax", CStr(taxF))
         Dim aa As New Request()
         Dim myDicData As Dictionary(Of String, String) = aa.RequestData(dic)
-        Dim urlPost = "http://203.0.113.10/shop/api.php"
+        Dim urlPost = My.Settings.ServerUrl & "shop/api.php"
         Dim client As New Web
         Dim content = client.sendPost(urlPost, myDicData)
         Dim res = New Object()
@@ -234,7 +234,7 @@ Partial Public Class createOrder
             dic.Add("orderId", orderId)
             Dim aa As New Request()
             Dim myDicData As Dictionary(Of String, String) = aa.RequestData(dic)
-            Dim urlPost = "http://203.0.113.10/shop/api.php"
+            Dim urlPost = My.Settings.ServerUrl & "shop/api.php"
             Dim client As New Web
             Dim content = client.sendPost(urlPost, myDicData)
             Dim res = New Object()

@@ -36,7 +36,7 @@ Public Class customRecordProducts
         Dim request As New Request
         Dim re As Dictionary(Of String, String) = request.RequestData(data)
         Dim web As New Web
-        Dim response As String = web.sendPost("http://203.0.113.10/CallaLia/api.php", re)
+        Dim response As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", re)
 
         Dim res As New Object
         res = CType(JsonConvert.DeserializeObject(response), Newtonsoft.Json.Linq.JObject)
@@ -93,7 +93,7 @@ Public Class customRecordProducts
         Dim request As New Request
         Dim re As Dictionary(Of String, String) = request.RequestData(data)
         Dim web As New Web
-        Dim response As String = web.sendPost("http://203.0.113.10/CallaLia/api.php", re)
+        Dim response As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", re)
 
         Dim res As New Object
         res = CType(JsonConvert.DeserializeObject(response), Newtonsoft.Json.Linq.JObject)

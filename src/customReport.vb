@@ -25,7 +25,7 @@ Public Class customReport
         Dim reqe As Request = New Request
         Dim pars As Dictionary(Of String, String) = reqe.RequestData(par)
         Dim w As Web = New Web
-        Dim res As String = w.sendPost("http://203.0.113.10/CallaLia/api.php", pars)
+        Dim res As String = w.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", pars)
         Dim listObj As New Object
         listObj = DirectCast(JsonConvert.DeserializeObject(res), Newtonsoft.Json.Linq.JObject)
         If listObj.Item("status") = True Then
@@ -69,7 +69,7 @@ Public Class customReport
         Dim reqe As Request = New Request
         Dim pars As Dictionary(Of String, String) = reqe.RequestData(par)
         Dim w As Web = New Web
-        Dim res As String = w.sendPost("http://203.0.113.10/CallaLia/api.php", pars)
+        Dim res As String = w.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", pars)
         Dim listObj As New Object
         listObj = DirectCast(JsonConvert.DeserializeObject(res), Newtonsoft.Json.Linq.JObject)
         Dim noIdcards As String
@@ -99,14 +99,14 @@ Public Class customReport
                     ' With Option Compare Text this InStr ignores case, so ".JPG" counts as
                     ' already present.
                     If InStr(front, ".jpg") = 0 Then
-                        front = "http://203.0.113.10/CallaLia/image/id/" & front & ".jpg"
+                        front = My.Settings.ServerUrl & "CallaLia/image/id/" & front & ".jpg"
                     Else
-                        front = "http://203.0.113.10/CallaLia/image/id/" & front
+                        front = My.Settings.ServerUrl & "CallaLia/image/id/" & front
                     End If
                     If InStr(back, ".jpg") = 0 Then
-                        back = "http://203.0.113.10/CallaLia/image/id/" & back + ".jpg"
+                        back = My.Settings.ServerUrl & "CallaLia/image/id/" & back + ".jpg"
                     Else
-                        back = "http://203.0.113.10/CallaLia/image/id/" & back
+                        back = My.Settings.ServerUrl & "CallaLia/image/id/" & back
                     End If
 
                     Dim idCard As String = dr("idNumber").ToString().Trim

@@ -205,7 +205,7 @@ Public Class dispute
 
 
         Dim msgg As New Web
-        Dim rsp = msgg.sendPost("http://203.0.113.10/CallaLia/api.php", safe)
+        Dim rsp = msgg.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", safe)
 
         Dim rspJobj As New Object
         rspJobj = CType(JsonConvert.DeserializeObject(rsp), JObject)

@@ -64,7 +64,7 @@ Partial Public Class exportOrderList
         Dim req As Dictionary(Of String, String) = santas.RequestData(dicParameters)
 
         Dim santasWeb As New Web()
-        Dim responseStr As String = santasWeb.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        Dim responseStr As String = santasWeb.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
 
         Dim responseSanta = New Object
         responseSanta = CType(JsonConvert.DeserializeObject(responseStr), JObject)

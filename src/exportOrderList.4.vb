@@ -29,7 +29,7 @@ Partial Public Class exportOrderList
 
         Dim objWeb As New Web
         Dim rtdata As String
-        rtdata = objWeb.sendPost("http://203.0.113.10/CallaLia/api.php", requestData)
+        rtdata = objWeb.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", requestData)
 
         Dim responseJson As New Object
         responseJson = CType(JsonConvert.DeserializeObject(rtdata), JObject)
@@ -134,7 +134,7 @@ Partial Public Class exportOrderList
 
             Dim objWeb As New Web
             Dim rtdata As String
-            rtdata = objWeb.sendPost("http://203.0.113.10/CallaLia/api.php", requestData)
+            rtdata = objWeb.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", requestData)
 
             Dim responseJson As New Object
             responseJson = CType(JsonConvert.DeserializeObject(rtdata), JObject)
@@ -257,7 +257,7 @@ Partial Public Class exportOrderList
 
         Dim objWeb As New Web
         Dim rtdata As String
-        rtdata = objWeb.sendPost("http://203.0.113.10/CallaLia/api.php", requestData)
+        rtdata = objWeb.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", requestData)
 
         Dim responseJson As New Object
         responseJson = CType(JsonConvert.DeserializeObject(rtdata), JObject)

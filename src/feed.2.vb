@@ -48,7 +48,7 @@ Partial Public Class feed
 
         Dim webApi As New Web
 
-        Dim res As String = webApi.sendPost("http://203.0.113.10/CallaLia/api.php", postStr)
+        Dim res As String = webApi.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", postStr)
 
         Dim resData = New Object
 
@@ -255,7 +255,7 @@ Partial Public Class feed
         Dim webApi As New Web
 
 
-        Dim res As String = webApi.sendPost("http://203.0.113.10/CallaLia/api.php", postStr)
+        Dim res As String = webApi.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", postStr)
 
         Dim resData = New Object
 
@@ -299,7 +299,7 @@ Partial Public Class feed
 
         Dim web1 As New Web
 
-        Dim res1 As String = web1.sendPost("http://203.0.113.10/CallaLia/api.php", postStr1)
+        Dim res1 As String = web1.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", postStr1)
 
         Dim resData1 = New Object
 

@@ -18,8 +18,8 @@ Partial Public Class feed
 
             picturesArr = JsonConvert.DeserializeObject(productInfo.item("pictures").ToString())
             For Each picItem As String In picturesArr
-                Dim img As Image = GetImageFromURL("http://203.0.113.10/" & picItem)
-                pictureGroup.Items.Add(New GalleryItem(img, "", "http://203.0.113.10/" & picItem))
+                Dim img As Image = GetImageFromURL(My.Settings.ServerUrl & picItem)
+                pictureGroup.Items.Add(New GalleryItem(img, "", My.Settings.ServerUrl & picItem))
             Next
 
             itemPicturesGallery.Gallery.Groups.Add(pictureGroup)
@@ -69,8 +69,8 @@ Partial Public Class feed
 
             picturesArr = JsonConvert.DeserializeObject(productInfo.item("pictures").ToString())
             For Each picItem As String In picturesArr
-                Dim img As Image = GetImageFromURL("http://203.0.113.10/" & picItem)
-                pictureGroup.Items.Add(New GalleryItem(img, "", "http://203.0.113.10/" & picItem))
+                Dim img As Image = GetImageFromURL(My.Settings.ServerUrl & picItem)
+                pictureGroup.Items.Add(New GalleryItem(img, "", My.Settings.ServerUrl & picItem))
             Next
 
             viewGc.Gallery.Groups.Add(pictureGroup)

@@ -327,7 +327,7 @@ Partial Public Class feed
         Dim requestStr = rq.RequestData(valueDic)
 
         Dim web As New Web
-        Dim resStr = web.sendPost("http://203.0.113.10/CallaLia/api.php", requestStr)
+        Dim resStr = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", requestStr)
         Dim jres = New Object
 
         ' The response has to be a JSON object; the status checks below index into it by key.
@@ -397,7 +397,7 @@ Partial Public Class feed
         Dim requestStr = rq.RequestData(postDic)
 
         Dim web As New Web
-        Dim resStr = web.sendPost("http://203.0.113.10/CallaLia/api.php", requestStr)
+        Dim resStr = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", requestStr)
         Dim jres = New Object
 
         jres = CType(JsonConvert.DeserializeObject(resStr), JObject)

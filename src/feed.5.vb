@@ -32,7 +32,7 @@ Partial Public Class feed
 
         responeData = apiRequest.RequestData(data)
         Dim responeTxt As String
-        responeTxt = NetHelper.UploadFileByHttpWebRequest("http://203.0.113.10/CallaLia/api.php", path, "file", "walmart", data)
+        responeTxt = NetHelper.UploadFileByHttpWebRequest(My.Settings.ServerUrl & "CallaLia/api.php", path, "file", "walmart", data)
         Dim dresult As Object = New Object
         dresult = CType(JsonConvert.DeserializeObject(responeTxt), JObject)
         ' The outer status covers the API call as a whole and the inner one covers the
@@ -44,7 +44,7 @@ Partial Public Class feed
             If dresult.Item("data").item("uploadWalmartPicture").Item("status") = True Then
                 ' The server returns a path relative to its root, so the host is prefixed to make
                 ' a full URL.
-                attPath = "http://203.0.113.10/" & dresult.Item("data").item("uploadWalmartPicture").Item("data").ToString
+                attPath = My.Settings.ServerUrl & dresult.Item("data").item("uploadWalmartPicture").Item("data").ToString
                 NewfilePath = attPath
                 Return True
             Else
@@ -393,7 +393,7 @@ Partial Public Class feed
                 Dim apiRequest As New Request()
                 responeData = apiRequest.RequestData(postData)
                 Dim apiWeb = New Web()
-                Dim JsonTxt As String = apiWeb.sendPost("http://203.0.113.10/CallaLia/api.php", responeData)
+                Dim JsonTxt As String = apiWeb.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", responeData)
 
                 Dim dresult As Object = New Object
                 dresult = CType(JsonConvert.DeserializeObject(JsonTxt), JObject)
@@ -438,7 +438,7 @@ Partial Public Class feed
         requestHeader = apiRequest.RequestData(postData)
 
         Dim apiWeb = New Web()
-        Dim JsonTxt As String = apiWeb.sendPost("http://203.0.113.10/CallaLia/api.php", requestHeader)
+        Dim JsonTxt As String = apiWeb.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", requestHeader)
 
         Dim dresult As Object = New Object
         dresult = CType(JsonConvert.DeserializeObject(JsonTxt), JObject)

@@ -50,7 +50,7 @@ Partial Public Class feed
         Dim request As New Request
         Dim param = request.RequestData(params)
         Dim web As New Web
-        Dim res As String = web.sendPost("http://203.0.113.10/CallaLia/api.php", param)
+        Dim res As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", param)
         Dim jsonV As New Object
         jsonV = CType(JsonConvert.DeserializeObject(res), JObject)
         If jsonV("status") = True Then
@@ -73,7 +73,7 @@ Partial Public Class feed
         Dim request As New Request
         Dim param = request.RequestData(params)
         Dim web As New Web
-        Dim res As String = web.sendPost("http://203.0.113.10/CallaLia/api.php", param)
+        Dim res As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", param)
         Dim jsonV As New Object
         jsonV = CType(JsonConvert.DeserializeObject(res), JObject)
         If jsonV("status") = True Then

@@ -19,7 +19,7 @@ Public Class itemLog
         Dim request As New Request
         Dim xpost As Dictionary(Of String, String) = request.RequestData(post)
         Dim web As New Web
-        Dim response As String = web.sendPost("http://203.0.113.10/CallaLia/api.php", xpost)
+        Dim response As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", xpost)
         Dim json As New Object
         json = CType(JsonConvert.DeserializeObject(response), Newtonsoft.Json.Linq.JObject)
         If json("status") = True Then
@@ -55,7 +55,7 @@ Public Class itemLog
             Dim request As New Request
             Dim xpost As Dictionary(Of String, String) = request.RequestData(post)
             Dim web As New Web
-            Dim response As String = web.sendPost("http://203.0.113.10/CallaLia/api.php", xpost)
+            Dim response As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", xpost)
             Dim json As New Object
             json = CType(JsonConvert.DeserializeObject(response), Newtonsoft.Json.Linq.JObject)
             If json("status") = True Then
@@ -89,7 +89,7 @@ Public Class itemLog
         Dim request As New Request
         Dim xpost As Dictionary(Of String, String) = request.RequestData(post)
         Dim web As New Web
-        Dim response As String = web.sendPost("http://203.0.113.10/CallaLia/api.php", xpost)
+        Dim response As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", xpost)
         Dim json As New Object
         json = CType(JsonConvert.DeserializeObject(response), Newtonsoft.Json.Linq.JObject)
         If json("status") = True Then

@@ -39,7 +39,7 @@ Public Class msgTemplateManage
         Dim req As New Request
         Dim param As Dictionary(Of String, String) = req.RequestData(obj)
         Dim web As New Web
-        Dim result As String = web.sendPost("http://203.0.113.10/CallaLia/api.php", param)
+        Dim result As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", param)
         Dim myJson As New Object
         myJson = DirectCast(JsonConvert.DeserializeObject(result), JObject)
         ' The reply is read as data.addMsgTemplate.status and msg; the service's msg is shown on

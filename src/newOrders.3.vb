@@ -27,7 +27,7 @@ Partial Public Class newOrders
 
 
         Dim newW As New Web
-        Dim result As String = newW.sendPost("http://203.0.113.10/CallaLia/api.php", reqData)
+        Dim result As String = newW.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", reqData)
         Dim deseri As New Object
         deseri = CType(JsonConvert.DeserializeObject(result), JObject)
         ' If the top-level status is false, nothing is shown and the batch fields keep their
@@ -50,7 +50,7 @@ Partial Public Class newOrders
                     Dim reqData1 As Dictionary(Of String, String) = req.RequestData(reqDic1)
 
                     Dim newW1 As New Web
-                    Dim result1 As String = newW1.sendPost("http://203.0.113.10/CallaLia/api.php", reqData1)
+                    Dim result1 As String = newW1.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", reqData1)
                     Dim deseri1 As New Object
                     deseri1 = CType(JsonConvert.DeserializeObject(result1), JObject)
                     ' Unlike the lookup, this response is read without checking the top-level
@@ -288,7 +288,7 @@ Partial Public Class newOrders
         Dim reqData As Dictionary(Of String, String) = req.RequestData(reqDic)
 
         Dim newW As New Web
-        Dim result As String = newW.sendPost("http://203.0.113.10/CallaLia/api.php", reqData)
+        Dim result As String = newW.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", reqData)
 
         Dim deseri As New Object
         deseri = CType(JsonConvert.DeserializeObject(result), JObject)

@@ -169,7 +169,7 @@ Partial Public Class newOrders
 
         ' 生成web对象
         Dim web = New Web()
-        Dim result As String = web.sendPost("http://203.0.113.10/CallaLia/api.php", data)
+        Dim result As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", data)
 
         Dim uc = New Object()
         uc = CType(JsonConvert.DeserializeObject(result), JObject)
@@ -312,7 +312,7 @@ Partial Public Class newOrders
 
                     ' 生成web对象
                     Dim web = New Web()
-                    Dim result As String = web.sendPost("http://203.0.113.10/CallaLia/api.php", data)
+                    Dim result As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", data)
 
                     Dim uc = New Object()
                     uc = CType(JsonConvert.DeserializeObject(result), JObject)

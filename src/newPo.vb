@@ -49,7 +49,7 @@ Public Class newPo
         Dim req As New Request()
         Dim data = req.RequestData(dic)
         Dim poster As New Web()
-        Dim result = poster.sendPost("http://203.0.113.10/CallaLia/api.php", data)
+        Dim result = poster.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", data)
         Dim item As Object = New Object
 
         item = CType(JsonConvert.DeserializeObject(result), JObject)
@@ -81,7 +81,7 @@ Public Class newPo
                     newRowD("productName") = item2.item("enName").ToString
                     newRowD("skuInfos") = item2.item("colorEn").ToString & "," & item2.item("size").ToString & "," & item2.item("model").ToString
                     newRowD("quantity") = qty
-                    newRowD("productImgUrl") = "http://203.0.113.10/CallaLia/image/group/" & item2.item("imgPath").ToString
+                    newRowD("productImgUrl") = My.Settings.ServerUrl & "CallaLia/image/group/" & item2.item("imgPath").ToString
 
 
                     newRowD("picture") = ConstStr.GetImgFromFileName(item2.item("imgPath").ToString)
@@ -168,7 +168,7 @@ Public Class newPo
         Dim req As New Request()
         Dim data = req.RequestData(dic)
         Dim poster As New Web()
-        Dim result = poster.sendPost("http://203.0.113.10/CallaLia/api.php", data)
+        Dim result = poster.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", data)
         Dim item As Object = New Object
         item = CType(JsonConvert.DeserializeObject(result), JObject)
 

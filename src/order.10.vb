@@ -406,7 +406,7 @@ Partial Public Class order
         End If
         ' The stored relative path is appended to the server base, and LoadAsync fetches it
         ' without blocking the form.
-        Dim url As String = "http://203.0.113.10/CallaLia/" + bgRemovalPath
+        Dim url As String = My.Settings.ServerUrl & "CallaLia/" + bgRemovalPath
         customOrignalImgPe.LoadAsync(url)
     End Sub
 
@@ -415,7 +415,7 @@ Partial Public Class order
             ResolutionBtn.Visible = False
             Exit Sub
         End If
-        Dim url As String = "http://203.0.113.10/CallaLia/" + increaseResolutionPath
+        Dim url As String = My.Settings.ServerUrl & "CallaLia/" + increaseResolutionPath
         customOrignalImgPe.LoadAsync(url)
     End Sub
 

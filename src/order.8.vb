@@ -49,7 +49,7 @@ Partial Public Class order
 
             temp2Cb.Checked = False
             'Downloaded templates
-            Dim psdFile As String = "http://203.0.113.10/CallaLia/" + templatepsd
+            Dim psdFile As String = My.Settings.ServerUrl & "CallaLia/" + templatepsd
             Dim psdfilename As String = IO.Path.GetFileName(psdFile)
             Dim downloadedFile = "D:\dtf\template\" & psdfilename
             ' The template is cached by file name. Once a file exists locally, a server copy with
@@ -472,7 +472,7 @@ Partial Public Class order
         ' design.
         If customImgRow.Count = 1 Then
             Dim imageName = customImgRow(0).Item("imageName").ToString
-            customOrignalImgPe.LoadAsync("http://203.0.113.10/CallaLia/image/customizeImgs/" & imageName)
+            customOrignalImgPe.LoadAsync(My.Settings.ServerUrl & "CallaLia/image/customizeImgs/" & imageName)
         End If
         finalImage = Nothing
 

@@ -430,7 +430,7 @@ Partial Public Class order
         Dim currentRows As DataRow() = customInfoDt.Select("orderItemId='" & orderItemId & "' and type = 'ImageCustomization'")
         If currentRows.Count = 1 Then
             Dim imgName As String = currentRows(0)("imageName").ToString
-            My.Computer.Clipboard.SetText("http://203.0.113.10/CallaLia/image/customizeImgs/" & imgName)
+            My.Computer.Clipboard.SetText(My.Settings.ServerUrl & "CallaLia/image/customizeImgs/" & imgName)
             MsgBox("Url copied !  网址复制成功 ！", MsgBoxStyle.Information)
         End If
 

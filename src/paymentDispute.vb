@@ -319,7 +319,7 @@ Public Class paymentDispute
                             Dim pptype As String = jj.Item("fileType").ToString
                             Select Case pptype
                                 Case "image/png"
-                                    Dim pimg As Image = ConstStr.GetImgFromUrl("http://203.0.113.10/CallaLia/" & jj.Item("path").ToString)
+                                    Dim pimg As Image = ConstStr.GetImgFromUrl(My.Settings.ServerUrl & "CallaLia/" & jj.Item("path").ToString)
                                     imageGroup.Items.Add(New DevExpress.XtraBars.Ribbon.GalleryItem(pimg, jj.Item("name").ToString, jj.Item("uploadedDate").ToString))
                                 Case Else
                                     MsgBox("can not idenfy the file type " & pptype & "    Please contatct administrator to fix this issue", vbOKOnly)

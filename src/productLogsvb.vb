@@ -29,7 +29,7 @@ Public Class productLogsvb
         Dim reqe As New Request
         Dim dic1 As Dictionary(Of String, String) = reqe.RequestData(dic)
         Dim web As New Web
-        Dim resp As String = web.sendPost("http://203.0.113.10/CallaLia/api.php", dic1)
+        Dim resp As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", dic1)
         Dim jsonObj As New Object
         jsonObj = CType(JsonConvert.DeserializeObject(resp), JObject)
         If jsonObj.Item("status") = True Then

@@ -130,7 +130,7 @@ Public Class productMove
         Dim dq As New Dictionary(Of String, String)
         dq = ar.RequestData(dict)
         Dim webPoster As New Web
-        Dim dres As String = webPoster.sendPost("http://203.0.113.10/CallaLia/api.php", dq)
+        Dim dres As String = webPoster.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", dq)
         Return dres
     End Function
 

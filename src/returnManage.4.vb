@@ -229,7 +229,7 @@ Partial Public Class returnManage
                     GalleryControl1.Gallery.ImageSize = New Size(85, 85)
                     For Each dr As DataRow In attachments.Rows
                         ' Attachment urls are relative paths joined to a fixed server base.
-                        Dim img As Image = ConstStr.GetImgFromUrl("http://203.0.113.10/CallaLia/" & dr("url"))
+                        Dim img As Image = ConstStr.GetImgFromUrl(My.Settings.ServerUrl & "CallaLia/" & dr("url"))
                         ' Invoke waits for each add, so images appear in attachment order.
                         Me.Invoke(New loadImg(AddressOf loadImgUi), New Object() {group1, img})
                     Next

@@ -108,7 +108,7 @@ Partial Class returnManage
         If path <> "" Then
             ' Embedded double quotes become %22 so they cannot close the quoted argument early.
             ' The quotes around the URL keep a path with spaces as one Chrome argument.
-            Process.Start("chrome.exe", "--new-window """ & "http://203.0.113.10/" & path.Replace("""", "%22") & """")
+            Process.Start("chrome.exe", "--new-window """ & My.Settings.ServerUrl & path.Replace("""", "%22") & """")
         Else
             MsgBox("can not find the file,Please sync the return ", MsgBoxStyle.Critical)
         End If

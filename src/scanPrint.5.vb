@@ -196,7 +196,7 @@ Partial Public Class scanPrint
         Dim apiRequest As Request = New Request()
         Dim q As Dictionary(Of String, String) = apiRequest.RequestData(param)
         Dim webObj As Web = New Web()
-        Dim html As String = webObj.sendPost("http://203.0.113.10/CallaLia/api.php", q)
+        Dim html As String = webObj.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", q)
         Dim result As Object = New Object
         result = CType(JsonConvert.DeserializeObject(html), JObject)
         ' A failed outer status shows the server message marked as serious. A failed carrier-list

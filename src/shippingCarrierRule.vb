@@ -20,7 +20,7 @@ Public Class shippingCarrierRule
         Dim req As New Request
         Dim rP = req.RequestData(p)
         Dim web As New Web
-        Dim retJson As String = web.sendPost("http://203.0.113.10/CallaLia/api.php", rP)
+        Dim retJson As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", rP)
 
         Dim rObj As New Object
         rObj = CType(Newtonsoft.Json.JsonConvert.DeserializeObject(retJson), Newtonsoft.Json.Linq.JObject)
@@ -86,7 +86,7 @@ Public Class shippingCarrierRule
             End If
             newDr("productName") = productInfo.Item("enName").ToString()
             newDr("skuInfos") = productInfo.Item("colorEN").ToString() + "," + productInfo.Item("size").ToString() + "," + productInfo.Item("model").ToString()
-            newDr("productImgUrl") = "http://203.0.113.10/CallaLia/image/group/" + productInfo.Item("imgPath").ToString()
+            newDr("productImgUrl") = My.Settings.ServerUrl & "CallaLia/image/group/" + productInfo.Item("imgPath").ToString()
             newDr("picture") = ConstStr.GetImgFromFileName(productInfo.Item("imgPath").ToString())
             newBundleDt.Rows.Add(newDr)
         Next
@@ -126,7 +126,7 @@ Public Class shippingCarrierRule
                     ndr("productName") = productInfo.Item("enName").ToString()
                     ndr("skuInfos") = productInfo.Item("colorEn").ToString() + "," + productInfo.Item("size").ToString() + "," + productInfo.Item("model").ToString()
                     ndr("quantity") = qty
-                    ndr("productImgUrl") = "http://203.0.113.10/CallaLia/image/group/" + productInfo.Item("imgPath").ToString()
+                    ndr("productImgUrl") = My.Settings.ServerUrl & "CallaLia/image/group/" + productInfo.Item("imgPath").ToString()
                     ndr("picture") = ConstStr.GetImgFromFileName(productInfo.Item("imgPath").ToString())
 
                     newBundleDt.Rows.Add(ndr)
@@ -194,7 +194,7 @@ Public Class shippingCarrierRule
                 Dim req As New Request
                 Dim rP = req.RequestData(p)
                 Dim web As New Web
-                Dim retJson As String = web.sendPost("http://203.0.113.10/CallaLia/api.php", rP)
+                Dim retJson As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", rP)
                 Dim rObj As New Object
                 rObj = CType(Newtonsoft.Json.JsonConvert.DeserializeObject(retJson), Newtonsoft.Json.Linq.JObject)
 
@@ -214,7 +214,7 @@ Public Class shippingCarrierRule
         Dim req As New Request
         Dim rP = req.RequestData(map)
         Dim web As New Web
-        Dim retJson As String = web.sendPost("http://203.0.113.10/CallaLia/api.php", rP)
+        Dim retJson As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", rP)
 
         Dim rObj As New Object
         rObj = CType(Newtonsoft.Json.JsonConvert.DeserializeObject(retJson), Newtonsoft.Json.Linq.JObject)

@@ -45,7 +45,7 @@ Public Class skuInfo
         Dim ency As Request = New Request()
         Dim req As Dictionary(Of String, String) = ency.RequestData(par)
         Dim webObj As Web = New Web()
-        Dim m As String = webObj.sendPost("http://203.0.113.10/CallaLia/api.php", req)
+        Dim m As String = webObj.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", req)
         Dim res As Object = New Object
         res = CType(JsonConvert.DeserializeObject(m), JObject)
         ' res is late-bound, so this compares a JToken to True at run time.

@@ -251,7 +251,7 @@ Public Class skuRelation
                 Dim imgPath = jsr.item("data").item("imgPath").ToString
                 If imgPath <> "" Then
                     ' imgPath is relative to this image folder on the shop server.
-                    Dim imgUrl = "http://203.0.113.10/shop/image/group/" & imgPath
+                    Dim imgUrl = My.Settings.ServerUrl & "shop/image/group/" & imgPath
                     iPic.Image = GetImgFromUrl(imgUrl)
                 End If
 

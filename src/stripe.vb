@@ -7,7 +7,7 @@ Module stripe
         Dim rq As New Request
         Dim requestValues As Dictionary(Of String, String) = rq.RequestData(hashTable)
         Dim rs As New Web
-        Dim result As String = rs.sendPost("http://203.0.113.10/CallaLia/api.php", requestValues)
+        Dim result As String = rs.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", requestValues)
         Dim resValue As Object = New Object
         resValue = CType(Newtonsoft.Json.JsonConvert.DeserializeObject(result), Newtonsoft.Json.Linq.JObject)
         If resValue("status") = True Then

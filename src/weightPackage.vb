@@ -222,7 +222,7 @@ Public Class weightPackage
             Dim wb As New Web
             Dim resp As String
 
-            resp = wb.sendPost("http://203.0.113.10/CallaLia/api.php", param)
+            resp = wb.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", param)
 
             Dim s = New Object
             s = CType(JsonConvert.DeserializeObject(resp), Newtonsoft.Json.Linq.JObject)

@@ -9,7 +9,6 @@ Imports System.Text
 Imports Newtonsoft.Json
 Imports System.Net.Security
 Imports System.Security.Cryptography.X509Certificates
-Imports System.Net.WebClient
 Imports System.Net.Http
 Imports PoyntPOSBridge
 Public Class Get_OrderInfo_fromIXREZO

@@ -4,6 +4,7 @@ Option Explicit On
 ' The program's settings (My.Settings): every setting the forms read and save, user-scoped, saved by My.Settings.Save.
 ' ServerUrl is the shop's web server (api.php, version.php, images); ShopServerUrl is the shop site's own api.
 ' SoapApiServerUrl is where the eBay SDK's calls go. All three point at this machine, where the stand-in server listens.
+' The printer settings name the CUPS queue PDF that the README's start command sets up.
 <Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>
 Partial Public NotInheritable Class Settings
     Inherits Global.System.Configuration.ApplicationSettingsBase
@@ -83,7 +84,7 @@ Partial Public NotInheritable Class Settings
     End Property
 
     <Global.System.Configuration.UserScopedSettingAttribute(),
-     Global.System.Configuration.DefaultSettingValueAttribute("")>
+     Global.System.Configuration.DefaultSettingValueAttribute("PDF")>
     Public Property bulkLabelPrinterName() As String
         Get
             Return CType(Me("bulkLabelPrinterName"), String)
@@ -94,7 +95,7 @@ Partial Public NotInheritable Class Settings
     End Property
 
     <Global.System.Configuration.UserScopedSettingAttribute(),
-     Global.System.Configuration.DefaultSettingValueAttribute("")>
+     Global.System.Configuration.DefaultSettingValueAttribute("PDF")>
     Public Property cardPrinter() As String
         Get
             Return CType(Me("cardPrinter"), String)
@@ -292,7 +293,7 @@ Partial Public NotInheritable Class Settings
     End Property
 
     <Global.System.Configuration.UserScopedSettingAttribute(),
-     Global.System.Configuration.DefaultSettingValueAttribute("")>
+     Global.System.Configuration.DefaultSettingValueAttribute("PDF")>
     Public Property LabelPrinterName() As String
         Get
             Return CType(Me("LabelPrinterName"), String)
@@ -303,7 +304,7 @@ Partial Public NotInheritable Class Settings
     End Property
 
     <Global.System.Configuration.UserScopedSettingAttribute(),
-     Global.System.Configuration.DefaultSettingValueAttribute("")>
+     Global.System.Configuration.DefaultSettingValueAttribute("PDF")>
     Public Property letterPrinter() As String
         Get
             Return CType(Me("letterPrinter"), String)
@@ -490,7 +491,7 @@ Partial Public NotInheritable Class Settings
     End Property
 
     <Global.System.Configuration.UserScopedSettingAttribute(),
-     Global.System.Configuration.DefaultSettingValueAttribute("")>
+     Global.System.Configuration.DefaultSettingValueAttribute("PDF")>
     Public Property receiptPrinter() As String
         Get
             Return CType(Me("receiptPrinter"), String)
@@ -633,7 +634,7 @@ Partial Public NotInheritable Class Settings
     End Property
 
     <Global.System.Configuration.UserScopedSettingAttribute(),
-     Global.System.Configuration.DefaultSettingValueAttribute("")>
+     Global.System.Configuration.DefaultSettingValueAttribute("PDF")>
     Public Property shippingLablePrinter() As String
         Get
             Return CType(Me("shippingLablePrinter"), String)

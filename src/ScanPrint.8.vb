@@ -492,7 +492,7 @@ Partial Public Class scanPrint
         ' path hides it again.
         OrderLoading.Show()
         My.Application.DoEvents()
-        Dim ctrl As New label
+        Dim ctrl As New labelJob
 
         Dim params As New Dictionary(Of String, Double)
         params("length") = LenthTxt.Text

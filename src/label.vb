@@ -20,7 +20,7 @@ Imports DevExpress.XtraReports
 ''' Wraps one label job. Set the order, package and carrier first, then call createLabel and
 ''' printLabel. A False result leaves the reason in errMsg.
 ''' </summary>
-Public Class label
+Public Class labelJob
 
     ''' <summary>
     ''' Holds the data for one label image. printLabel fills one of these for each URL in a

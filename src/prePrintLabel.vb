@@ -203,7 +203,7 @@ Public Class prePrintLabel
     End Sub
 
     Private Sub printBtn_Click(sender As Object, e As EventArgs) Handles printBtn.Click
-        Dim lb As New label
+        Dim lb As New labelJob
         lb.setOrderId(mainOrderId)
         ' The reason index maps to the server's prePrintType: 0 (Out of Stock) sends 6, 1 (Missing
         ' Information) sends 7, and 2 (Normal) sends 5. mppBtn_Click repeats this mapping, so keep

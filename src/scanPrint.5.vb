@@ -427,7 +427,7 @@ Partial Public Class scanPrint
         End If
 
 
-        Dim label As New label
+        Dim label As New labelJob
         Dim packlist As Boolean = packListCheck.Checked
         label.setPackListStyle(packlist)
         Dim packageInfo As New Dictionary(Of String, Double)

@@ -98,13 +98,13 @@ Partial Public Class scanPrint
 
                 Dim bulk_labelUrl As String = printResult.item("data").item("label").item("labelUrl").ToString
 
-                Dim seedLabel As New label
-                Dim poInfo As New label.orderPrintInfo
+                Dim seedLabel As New labelJob
+                Dim poInfo As New labelJob.orderPrintInfo
                 poInfo.carrierId = printResult.item("data").item("carrier").item("id").ToString
                 poInfo.carrierProvider = printResult.item("data").item("carrier").item("provider").ToString
                 poInfo.orderId = printResult.item("data").item("orderId").ToString
                 poInfo.printNote = printResult.item("data").item("labelNote").ToString
-                Dim printInfo As New label.labelPrintInfo
+                Dim printInfo As New labelJob.labelPrintInfo
                 printInfo.labelUrl = printResult.item("data").item("label").item("labelUrl").ToString
                 printInfo.rate = printResult.item("data").item("label").item("rate").ToString
                 printInfo.carrierRoute = printResult.item("data").item("address").item("carrierRoute").ToString

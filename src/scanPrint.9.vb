@@ -182,7 +182,7 @@ Partial Public Class scanPrint
     End Sub
 
     Private Sub saveServiceBtn_Click(sender As Object, e As EventArgs) Handles saveServiceBtn.Click
-        Dim oneLabel As New label
+        Dim oneLabel As New labelJob
         Dim rtn As Boolean
 
         rtn = oneLabel.setPriorityShippingCode(MainOrderId, CStr(shipSeviceList.EditValue))

@@ -314,8 +314,7 @@ Namespace DevExpress.XtraCharts
             Dim xy = TryCast(Diagram, XYDiagram)
             Dim showY = xy Is Nothing OrElse xy.AxisY.Visibility <> DevExpress.Utils.DefaultBoolean.False
             Dim showX = xy Is Nothing OrElse xy.AxisX.Visibility <> DevExpress.Utils.DefaultBoolean.False
-            Dim showLegend = _legend.Visibility = DevExpress.Utils.DefaultBoolean.True OrElse
-                             (_legend.Visibility = DevExpress.Utils.DefaultBoolean.Default AndAlso visible.Count > 1)
+            Dim showLegend = _legend.Visibility <> DevExpress.Utils.DefaultBoolean.False
 
             ' Value range, with zero inside it, rounded out to a tidy step.
             Dim all = data.SelectMany(Function(l) l).Select(Function(p) If(p.Values.Length > 0, p.Values(0), 0.0)).ToList()

@@ -215,13 +215,15 @@ Namespace DevExpress.XtraSpellChecker
         Protected Overrides Function ContainsCore(word As String) As Boolean
             If String.IsNullOrEmpty(word) Then Return True
             If ContainsForm(word) Then Return True
+            ' A capitalised word ("Hello") or one in capitals ("HELLO", "PARIS") is right when its lower-case
+            ' (or, in capitals, its title-case) form is; mixed case ("hElLo") is not.
             Dim lower = word.ToLower(Culture)
-            If lower <> word AndAlso ContainsForm(lower) Then Return True
-            ' A capitalised word ("Hello", "HELLO") is right when its lower-case or title-case form is.
-            If word.Length > 1 Then
-                Dim title = Char.ToUpper(lower(0), Culture) & lower.Substring(1)
-                If title <> word AndAlso ContainsForm(title) Then Return True
+            Dim title = Char.ToUpper(lower(0), Culture) & lower.Substring(1)
+            Dim allCaps = word = word.ToUpper(Culture)
+            If word = title OrElse allCaps Then
+                If lower <> word AndAlso ContainsForm(lower) Then Return True
             End If
+            If allCaps AndAlso title <> word AndAlso ContainsForm(title) Then Return True
             Return False
         End Function
 
@@ -366,24 +368,32 @@ Namespace DevExpress.XtraSpellChecker
             Dim dicts = DictionariesFor(Culture)
             If dicts.Count = 0 OrElse String.IsNullOrEmpty(word) Then Return result
             Dim letters = dicts(0).TryCharacters
+            ' Swapped letters first, then one letter changed, dropped or added.
             Dim candidates As New List(Of String)
+            For i = 0 To word.Length - 2
+                candidates.Add(word.Substring(0, i) & word(i + 1) & word(i) & word.Substring(i + 2))
+            Next
             For i = 0 To word.Length - 1
-                If i < word.Length - 1 Then candidates.Add(word.Substring(0, i) & word(i + 1) & word(i) & word.Substring(i + 2))
-                candidates.Add(word.Remove(i, 1))
                 For Each c In letters
                     candidates.Add(word.Substring(0, i) & c & word.Substring(i + 1))
                 Next
+            Next
+            For i = 0 To word.Length - 1
+                candidates.Add(word.Remove(i, 1))
             Next
             For i = 0 To word.Length
                 For Each c In letters
                     candidates.Add(word.Insert(i, c.ToString()))
                 Next
             Next
-            For Each c In candidates
-                If c = "" OrElse result.Contains(c) Then Continue For
-                If dicts.Any(Function(d) d.Contains(c)) Then result.Add(c)
-                If result.Count >= 8 Then Exit For
+            ' Words written like the checked one (no capital where it has none) come before the others.
+            Dim lowerWord = word = word.ToLowerInvariant()
+            Dim found As New List(Of String)
+            For Each c In candidates.Distinct()
+                If c = "" OrElse c = word Then Continue For
+                If dicts.Any(Function(d) d.Contains(c)) Then found.Add(c)
             Next
+            result.AddRange(found.OrderBy(Function(c) If(lowerWord AndAlso c <> c.ToLowerInvariant(), 1, 0)).Take(8))
             Return result
         End Function
 

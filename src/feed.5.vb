@@ -32,7 +32,7 @@ Partial Public Class feed
 
         responeData = apiRequest.RequestData(data)
         Dim responeTxt As String
-        responeTxt = NetHelper.UploadFileByHttpWebRequest(My.Settings.ServerUrl & "CallaLia/api.php", path, "file", "walmart", data)
+        responeTxt = NetHelper.UploadFileByHttpWebRequest(My.Settings.ServerUrl & "CallaLia/api.php", path, "file", "walmart", responeData)
         Dim dresult As Object = New Object
         dresult = CType(JsonConvert.DeserializeObject(responeTxt), JObject)
         ' The outer status covers the API call as a whole and the inner one covers the

@@ -6,7 +6,8 @@ Imports System.IO
 ''' variable text from. A new text replaces the file's old one.
 ''' </summary>
 Public Class laserMarking
-    Public Const EzCadFolder As String = "D:\dtf\ezcad\"
+    ''' <summary>D:\dtf\ezcad, joined with the system's own separator, so that under Mono too it is one folder.</summary>
+    Public Shared ReadOnly EzCadFolder As String = Path.Combine("D:" & Path.DirectorySeparatorChar, "dtf", "ezcad")
     Private errMsg As String = ""
 
     Public Function outputEzCad(sku As String, text As String) As Boolean
@@ -21,7 +22,7 @@ Public Class laserMarking
         End If
         Try
             Directory.CreateDirectory(EzCadFolder)
-            File.WriteAllText(EzCadFolder & sku.Trim() & ".txt", text)
+            File.WriteAllText(Path.Combine(EzCadFolder, sku.Trim() & ".txt"), text)
             Return True
         Catch ex As Exception
             errMsg = "EzCad file for " & sku & " can not be written: " & ex.Message

@@ -11,8 +11,11 @@ Public Class addMemberMessageAAQToPartner
     Public orderId As String = ""
     Public sku As String = ""
 
-    ''' <summary>Posts the message; answers {status, msg} (and the queued messages' ids as data).</summary>
-    Public Function sendMessageTobuyer() As JObject
+    ''' <summary>
+    ''' Posts the message; answers a JObject {status, msg} (and the queued messages' ids as data), typed Object as
+    ''' the callers read it late-bound (result.item("status") = True).
+    ''' </summary>
+    Public Function sendMessageTobuyer() As Object
         Dim par As New Dictionary(Of String, String)
         par.Add("action", "addMemberMessageAAQToPartner")
         par.Add("api", "AddMemberMessageAAQToPartner")

@@ -1,0 +1,3 @@
+Public Class AccessPermission
+
+End Class

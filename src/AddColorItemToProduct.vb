@@ -1,0 +1,3 @@
+Public Class AddColorItemToProduct
+
+End Class

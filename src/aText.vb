@@ -1,0 +1,3 @@
+Public Class aText
+
+End Class

@@ -1,0 +1,3 @@
+Public Class batchInfo
+
+End Class

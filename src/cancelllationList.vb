@@ -1,0 +1,3 @@
+Public Class cancelllationList
+
+End Class

@@ -1,0 +1,3 @@
+Public Class d
+
+End Class

@@ -1,0 +1,3 @@
+Public Class design
+
+End Class

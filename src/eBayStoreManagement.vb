@@ -1,0 +1,3 @@
+Public Class eBayStoreManagement
+
+End Class

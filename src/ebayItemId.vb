@@ -1,0 +1,3 @@
+Public Class ebayItemId
+
+End Class

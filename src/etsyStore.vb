@@ -1,0 +1,3 @@
+Public Class etsyStore
+
+End Class

@@ -1,0 +1,3 @@
+Public Class finance
+
+End Class

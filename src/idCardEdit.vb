@@ -1,0 +1,3 @@
+Public Class idCardEdit
+
+End Class

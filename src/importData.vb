@@ -1,0 +1,3 @@
+Public Class importData
+
+End Class

@@ -1,0 +1,3 @@
+Public Class outBoundScan
+
+End Class

@@ -1,0 +1,3 @@
+Public Class outScanList
+
+End Class

@@ -1,0 +1,3 @@
+Public Class packageDimension
+
+End Class

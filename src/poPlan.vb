@@ -1,0 +1,3 @@
+Public Class poPlan
+
+End Class

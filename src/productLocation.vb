@@ -1,0 +1,3 @@
+Public Class productLocation
+
+End Class

@@ -1,0 +1,3 @@
+Public Class scale
+
+End Class

@@ -1,0 +1,3 @@
+Public Class scannerSetting
+
+End Class

@@ -1,0 +1,3 @@
+Public Class shelves
+
+End Class

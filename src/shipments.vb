@@ -1,0 +1,3 @@
+Public Class shipments
+
+End Class

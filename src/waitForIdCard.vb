@@ -1,0 +1,3 @@
+Public Class waitForIdCard
+
+End Class

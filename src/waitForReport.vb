@@ -1,0 +1,3 @@
+Public Class waitForReport
+
+End Class

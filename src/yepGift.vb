@@ -1,0 +1,3 @@
+Public Class yepGift
+
+End Class

@@ -53,6 +53,8 @@ Partial Class ProductInfomation
         Me.wsPriceCol = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.onsalePriceCol = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.retailPriceCol = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.addSkuBtn = New DevExpress.XtraEditors.SimpleButton()
+        Me.deleteSkuBtn = New DevExpress.XtraEditors.SimpleButton()
         Me.ResetFormBtn = New DevExpress.XtraEditors.SimpleButton()
         Me.BtnSave = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -203,7 +205,6 @@ Partial Class ProductInfomation
         Me.skuGv.GridControl = Me.skuGc
         Me.skuGv.OptionsBehavior.Editable = True
         Me.skuGv.OptionsView.ShowGroupPanel = False
-        Me.skuGv.OptionsView.NewItemRowPosition = DevExpress.XtraGrid.Views.Grid.NewItemRowPosition.Bottom
         Me.skuGv.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.skuCol, Me.upcCol, Me.colorEnCol, Me.colorCnCol, Me.sizeCol, Me.modelCol, Me.weightCol, Me.lengthCol, Me.widthCol, Me.heightCol, Me.wsPriceCol, Me.onsalePriceCol, Me.retailPriceCol})
         Me.skuGv.Name = "skuGv"
         '
@@ -324,6 +325,20 @@ Partial Class ProductInfomation
         Me.retailPriceCol.VisibleIndex = 12
         Me.retailPriceCol.Width = 65
         '
+        'addSkuBtn
+        '
+        Me.addSkuBtn.Location = New System.Drawing.Point(12, 520)
+        Me.addSkuBtn.Size = New System.Drawing.Size(90, 32)
+        Me.addSkuBtn.Text = "add sku"
+        Me.addSkuBtn.Name = "addSkuBtn"
+        '
+        'deleteSkuBtn
+        '
+        Me.deleteSkuBtn.Location = New System.Drawing.Point(110, 520)
+        Me.deleteSkuBtn.Size = New System.Drawing.Size(90, 32)
+        Me.deleteSkuBtn.Text = "delete sku"
+        Me.deleteSkuBtn.Name = "deleteSkuBtn"
+        '
         'ResetFormBtn
         '
         Me.ResetFormBtn.Location = New System.Drawing.Point(780, 520)
@@ -346,6 +361,8 @@ Partial Class ProductInfomation
         Me.Text = "New Product"
         Me.Controls.Add(Me.BtnSave)
         Me.Controls.Add(Me.ResetFormBtn)
+        Me.Controls.Add(Me.deleteSkuBtn)
+        Me.Controls.Add(Me.addSkuBtn)
         Me.Controls.Add(Me.skuGc)
         Me.Controls.Add(Me.GroupControl1)
         Me.Name = "ProductInfomation"
@@ -399,6 +416,8 @@ Partial Class ProductInfomation
     Friend WithEvents wsPriceCol As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents onsalePriceCol As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents retailPriceCol As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents addSkuBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents deleteSkuBtn As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ResetFormBtn As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents BtnSave As DevExpress.XtraEditors.SimpleButton
 End Class

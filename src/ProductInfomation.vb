@@ -77,6 +77,16 @@ Public Class ProductInfomation
         Return If(lookUp.EditValue Is Nothing, "", lookUp.EditValue.ToString)
     End Function
 
+    Private Sub addSkuBtn_Click(sender As Object, e As EventArgs) Handles addSkuBtn.Click
+        skuDt.Rows.Add(skuDt.NewRow())
+        skuGv.FocusedRowHandle = skuDt.Rows.Count - 1
+    End Sub
+
+    Private Sub deleteSkuBtn_Click(sender As Object, e As EventArgs) Handles deleteSkuBtn.Click
+        If skuGv.FocusedRowHandle < 0 Then Return
+        skuGv.GetDataRow(skuGv.FocusedRowHandle).Delete()
+    End Sub
+
     Private Sub ResetFormBtn_Click(sender As Object, e As EventArgs) Handles ResetFormBtn.Click
         productIdTxt.Text = ""
         ProductEnNameTxt.Text = ""

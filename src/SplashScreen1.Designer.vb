@@ -24,8 +24,6 @@ Partial Class SplashScreen1
     Private Sub InitializeComponent()
         Me.titleLb = New DevExpress.XtraEditors.LabelControl()
         Me.statusLb = New DevExpress.XtraEditors.LabelControl()
-        Me.progressBar = New DevExpress.XtraEditors.MarqueeProgressBarControl()
-        CType(Me.progressBar.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'titleLb
@@ -41,27 +39,18 @@ Partial Class SplashScreen1
         Me.statusLb.Text = "Starting..."
         Me.statusLb.Name = "statusLb"
         '
-        'progressBar
-        '
-        Me.progressBar.Location = New System.Drawing.Point(24, 130)
-        Me.progressBar.Size = New System.Drawing.Size(402, 12)
-        Me.progressBar.Name = "progressBar"
-        '
         'SplashScreen1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(450, 170)
-        Me.Controls.Add(Me.progressBar)
         Me.Controls.Add(Me.statusLb)
         Me.Controls.Add(Me.titleLb)
         Me.Name = "SplashScreen1"
-        CType(Me.progressBar.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
     Friend WithEvents titleLb As DevExpress.XtraEditors.LabelControl
     Friend WithEvents statusLb As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents progressBar As DevExpress.XtraEditors.MarqueeProgressBarControl
 End Class

@@ -22,7 +22,8 @@ Partial Class holdOrder
         Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
         Me.orderIdTxt = New DevExpress.XtraEditors.TextEdit()
         Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
-        Me.reasonLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.reasonLookUp = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.reasonLookUpView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
         Me.noteTxt = New DevExpress.XtraEditors.MemoEdit()
         Me.holdByLb = New DevExpress.XtraEditors.LabelControl()
@@ -30,6 +31,7 @@ Partial Class holdOrder
         Me.releaseBtn = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.orderIdTxt.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.reasonLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.reasonLookUpView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.noteTxt.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -56,8 +58,16 @@ Partial Class holdOrder
         '
         Me.reasonLookUp.Location = New System.Drawing.Point(80, 48)
         Me.reasonLookUp.Properties.NullText = ""
+        Me.reasonLookUp.Properties.View = Me.reasonLookUpView
         Me.reasonLookUp.Size = New System.Drawing.Size(240, 20)
         Me.reasonLookUp.Name = "reasonLookUp"
+        '
+        'reasonLookUpView
+        '
+        Me.reasonLookUpView.OptionsSelection.EnableAppearanceFocusedCell = False
+        Me.reasonLookUpView.OptionsView.ShowGroupPanel = False
+        Me.reasonLookUpView.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {})
+        Me.reasonLookUpView.Name = "reasonLookUpView"
         '
         'LabelControl3
         '
@@ -108,6 +118,7 @@ Partial Class holdOrder
         Me.Name = "holdOrder"
         CType(Me.orderIdTxt.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.reasonLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.reasonLookUpView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.noteTxt.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
@@ -116,7 +127,8 @@ Partial Class holdOrder
     Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents orderIdTxt As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents reasonLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents reasonLookUp As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents reasonLookUpView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents noteTxt As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents holdByLb As DevExpress.XtraEditors.LabelControl

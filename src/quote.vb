@@ -2,8 +2,8 @@ Imports Newtonsoft.Json
 Imports Newtonsoft.Json.Linq
 
 ''' <summary>
-''' Quotes the shipping rates of an order's package: loadOrder fills the order's package size and weight,
-''' and quote asks each carrier's rate for the size and weight in the boxes (lb and oz add up).
+''' Quotes the shipping rates of an order's package: loadOrder fills the order's package size and weight
+''' into the empty boxes, and quote asks each carrier's rate for the size and weight in the boxes (lb and oz add up).
 ''' </summary>
 Public Class quote
     Private parentForm As Form
@@ -34,14 +34,14 @@ Public Class quote
         If addr IsNot Nothing Then
             addressLb.Text = addr("city").ToString & ", " & addr("stateOrProvince").ToString & " " & addr("postalCode").ToString & " " & addr("countryCode").ToString
         End If
+        ' The order's saved package fills only the boxes the opener left empty (the order screen hands in its
+        ' own size first); the order keeps its weight in ounces.
         Dim shipping = info("shipping")
         If shipping IsNot Nothing Then
-            ' The order keeps its weight in ounces, as the order screen shows it.
-            lenTxt.Text = shipping("length").ToString
-            wTxt.Text = shipping("width").ToString
-            hTxt.Text = shipping("height").ToString
-            lbTxt.Text = "0"
-            ozTxt.Text = shipping("weight").ToString
+            If lenTxt.Text.Trim = "" Then lenTxt.Text = shipping("length").ToString
+            If wTxt.Text.Trim = "" Then wTxt.Text = shipping("width").ToString
+            If hTxt.Text.Trim = "" Then hTxt.Text = shipping("height").ToString
+            If lbTxt.Text.Trim = "" AndAlso ozTxt.Text.Trim = "" Then ozTxt.Text = shipping("weight").ToString
         End If
         Return getQuote()
     End Function

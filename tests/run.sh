@@ -4,7 +4,7 @@
 set -eu
 cd "$(dirname "$0")/.."
 missing=""
-for p in mono-complete libgdiplus xvfb xauth poppler-utils; do dpkg -s "$p" >/dev/null 2>&1 || missing="$missing $p"; done
+for p in mono-complete libgdiplus xvfb xauth poppler-utils espeak-ng; do dpkg -s "$p" >/dev/null 2>&1 || missing="$missing $p"; done
 if [ -n "$missing" ]; then
   SUDO=""; [ "$(id -u)" = 0 ] || SUDO=sudo
   $SUDO apt-get update -q && DEBIAN_FRONTEND=noninteractive $SUDO apt-get install -y -q $missing

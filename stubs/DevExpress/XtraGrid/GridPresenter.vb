@@ -93,6 +93,8 @@ Namespace DevExpress.XtraGrid
         Private ReadOnly _rowStyleCache As New Dictionary(Of Integer, Tuple(Of AppearanceObject, Boolean))
         Private ReadOnly _imageCache As New System.Runtime.CompilerServices.ConditionalWeakTable(Of Byte(), Image)
         Private _pendingValue As Object
+        Private _editDirty As Boolean
+        Private _editStartText As String
         Private _hasPendingValue As Boolean
         Private _lastMouse As MouseEventArgs = New MouseEventArgs(MouseButtons.None, 0, 0, 0, 0)
         Private _detached As Boolean
@@ -299,8 +301,9 @@ Namespace DevExpress.XtraGrid
             Dim editable = View.IsEditableView()
             For i = 0 To Grid.Columns.Count - 1
                 Dim c = _colMap(i)
-                If c Is Nothing Then
-                    Grid.Columns(i).ReadOnly = False
+                If c Is Nothing OrElse _kinds(i) = CellKind.Check Then
+                    ' Check boxes (and the selector) are toggled by ToggleCheck, not by the DataGridView.
+                    Grid.Columns(i).ReadOnly = True
                 Else
                     Grid.Columns(i).ReadOnly = Not (editable AndAlso c.OptionsColumn.AllowEdit AndAlso Not c.OptionsColumn.ReadOnly)
                 End If
@@ -839,7 +842,7 @@ Namespace DevExpress.XtraGrid
         Private Sub OnCellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
             Dim c = ColumnAt(e.ColumnIndex)
             If c Is Nothing Then Return
-            If Not CanEdit(c) OrElse Not View.RaiseShowingEditor() Then
+            If Not CanEdit(c) OrElse Control.MouseButtons = MouseButtons.Right OrElse Not View.RaiseShowingEditor() Then
                 e.Cancel = True
                 Return
             End If
@@ -854,6 +857,8 @@ Namespace DevExpress.XtraGrid
             End Try
             View.ActiveEditorCore = ed
             _hasPendingValue = False
+            _editDirty = False
+            _editStartText = Nothing
         End Sub
 
         Private Sub OnEditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
@@ -865,6 +870,7 @@ Namespace DevExpress.XtraGrid
                     e.Control.Text = Convert.ToString(raw)
                 End If
             End If
+            _editStartText = e.Control.Text
             View.RaiseShownEditor()
         End Sub
 
@@ -874,9 +880,7 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Private Sub OnCurrentCellDirtyStateChanged(sender As Object, e As EventArgs)
-            Dim cc = Grid.CurrentCell
-            If cc Is Nothing OrElse Not Grid.IsCurrentCellDirty Then Return
-            If TypeOf cc Is DataGridViewCheckBoxCell Then Grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
+            If Grid.IsCurrentCellDirty Then _editDirty = True
         End Sub
 
         Private Sub OnCellParsing(sender As Object, e As DataGridViewCellParsingEventArgs)
@@ -886,8 +890,16 @@ Namespace DevExpress.XtraGrid
             End If
         End Sub
 
+        ''' <summary>True when the cell being edited holds a value other than the one it started with.</summary>
+        Private Function EditChanged(formattedValue As Object) As Boolean
+            If Grid.IsCurrentCellDirty OrElse _editDirty Then Return True
+            If _editStartText Is Nothing Then Return False
+            Return Not String.Equals(Convert.ToString(formattedValue), _editStartText, StringComparison.Ordinal)
+        End Function
+
         Private Sub OnCellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs)
-            If Syncing OrElse Not Grid.IsCurrentCellDirty Then Return
+            If Syncing OrElse Not Grid.IsCurrentCellInEditMode OrElse Not EditChanged(e.FormattedValue) Then Return
+            _editDirty = True
             Dim c = ColumnAt(e.ColumnIndex)
             If c Is Nothing Then Return
             Dim value As Object = e.FormattedValue
@@ -905,7 +917,9 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Private Sub OnCellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs)
-            If Syncing Then Return
+            If Syncing OrElse Not (_editDirty OrElse EditChanged(e.Value)) Then Return
+            _editDirty = False
+            _editStartText = Nothing
             Dim c = ColumnAt(e.ColumnIndex)
             If c Is Nothing Then
                 If ToBool(e.Value) Then View.SelectRow(e.RowIndex) Else View.UnselectRow(e.RowIndex)
@@ -994,15 +1008,6 @@ Namespace DevExpress.XtraGrid
             _lastMouse = e
             Dim oe = ToOwnerArgs(e)
             View.RaiseMouseDown(oe)
-            If e.Button = MouseButtons.Right Then
-                Dim ht = Grid.HitTest(e.X, e.Y)
-                If ht.RowIndex >= 0 AndAlso ht.ColumnIndex >= 0 AndAlso Not View.IsRowSelected(ht.RowIndex) Then
-                    Try
-                        Grid.CurrentCell = Grid.Rows(ht.RowIndex).Cells(ht.ColumnIndex)
-                    Catch ex As Exception
-                    End Try
-                End If
-            End If
             Owner.RaiseMouseDownFromView(oe)
         End Sub
 
@@ -1012,6 +1017,15 @@ Namespace DevExpress.XtraGrid
             View.RaiseMouseUp(oe)
             Owner.RaiseMouseUpFromView(oe)
             If e.Button = MouseButtons.Right Then
+                ' A right click focuses the row under the pointer, then asks for the menu.
+                Dim ht = Grid.HitTest(e.X, e.Y)
+                If ht.RowIndex >= 0 AndAlso ht.ColumnIndex >= 0 AndAlso Not View.IsRowSelected(ht.RowIndex) Then
+                    Try
+                        If Grid.IsCurrentCellInEditMode Then Grid.EndEdit()
+                        Grid.CurrentCell = Grid.Rows(ht.RowIndex).Cells(ht.ColumnIndex)
+                    Catch ex As Exception
+                    End Try
+                End If
                 Dim hit = CalcHitInfo(oe.Location)
                 Dim menuType = If(hit.InRow, GridMenuType.Row, If(hit.InColumn, GridMenuType.Column, If(hit.HitTest = GridHitTest.Footer, GridMenuType.Summary, GridMenuType.User)))
                 Dim args As New PopupMenuShowingEventArgs(menuType, hit, oe.Location)
@@ -1040,8 +1054,43 @@ Namespace DevExpress.XtraGrid
             View.RaiseMouseLeave(e)
         End Sub
 
+        ''' <summary>A click (or Space) on a check box cell: the selector selects the row; a CheckEdit cell flips its value.</summary>
+        Private Sub ToggleCheck(rowIndex As Integer, columnIndex As Integer)
+            Dim c = ColumnAt(columnIndex)
+            If c Is Nothing Then
+                View.InvertRowSelection(rowIndex)
+                Grid.InvalidateRow(rowIndex)
+                Return
+            End If
+            If Not CanEdit(c) OrElse Not View.RaiseShowingEditor() Then Return
+            Dim li = ListIndexAt(rowIndex)
+            Dim raw = View.GetListValue(li, c)
+            Dim value As Object = Not ToBool(raw)
+            Dim t = View.GetColumnType(c)
+            If t IsNot GetType(Boolean) AndAlso t IsNot GetType(Object) Then value = ColumnView.ConvertForColumn(value, t)
+            Dim args As New DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs(value)
+            If Not View.RaiseValidatingEditor(args) Then Return
+            Dim ed = CreateEditor(c.ColumnEdit)
+            ed.SetGridOldEditValue(raw)
+            View.ActiveEditorCore = ed
+            Try
+                Dim err As String = Nothing
+                If Not View.PostValueFromEditor(rowIndex, c, args.Value, err) AndAlso err IsNot Nothing Then
+                    MessageBox.Show(err, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End If
+            Finally
+                View.ActiveEditorCore = Nothing
+            End Try
+            Grid.InvalidateRow(rowIndex)
+        End Sub
+
         Private Sub OnCellClick(sender As Object, e As DataGridViewCellEventArgs)
             If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            If _lastMouse.Button <> MouseButtons.Left Then Return
+            If _kinds(e.ColumnIndex) = CellKind.Check Then
+                ToggleCheck(e.RowIndex, e.ColumnIndex)
+                Return
+            End If
             Dim c = ColumnAt(e.ColumnIndex)
             If c IsNot Nothing AndAlso _kinds(e.ColumnIndex) = CellKind.Text AndAlso CanEdit(c) AndAlso Not Grid.IsCurrentCellInEditMode AndAlso
                Control.ModifierKeys = Keys.None Then
@@ -1163,6 +1212,11 @@ Namespace DevExpress.XtraGrid
         Private Sub OnKeyDown(sender As Object, e As KeyEventArgs)
             View.RaiseKeyDown(e)
             If Not e.Handled Then Owner.RaiseKeyDownFromView(e)
+            If Not e.Handled AndAlso e.KeyCode = Keys.Space AndAlso e.Modifiers = Keys.None AndAlso Grid.CurrentCell IsNot Nothing AndAlso
+               Not Grid.IsCurrentCellInEditMode AndAlso _kinds(Grid.CurrentCell.ColumnIndex) = CellKind.Check Then
+                ToggleCheck(Grid.CurrentCell.RowIndex, Grid.CurrentCell.ColumnIndex)
+                e.Handled = True
+            End If
         End Sub
 
         Private Sub OnKeyUp(sender As Object, e As KeyEventArgs)

@@ -195,7 +195,10 @@ Namespace DevExpress.XtraGrid
             If IsInitializing Then Return
             Dim cv = TryCast(_mainView, ColumnView)
             If _mainPresenter Is Nothing OrElse _mainPresenter.View IsNot cv Then
-                _mainPresenter?.Detach()
+                If _mainPresenter IsNot Nothing Then
+                    RemoveHandler _mainPresenter.View.FocusedRowChanged, AddressOf OnMasterFocusedRowChanged
+                    _mainPresenter.Detach()
+                End If
                 _mainPresenter = Nothing
                 If cv IsNot Nothing Then
                     _mainPresenter = New GridPresenter(Me, cv)
@@ -322,12 +325,9 @@ Namespace DevExpress.XtraGrid
             If p IsNot Nothing AndAlso p.Grid.CanFocus Then p.Grid.Focus()
         End Sub
 
-        Protected Overrides Sub OnEnabledChanged(e As EventArgs)
-            MyBase.OnEnabledChanged(e)
-        End Sub
-
-        Protected Overrides Sub OnFontChanged(e As EventArgs)
-            MyBase.OnFontChanged(e)
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            PerformLayout()
         End Sub
 
 #Region "Export"
@@ -364,6 +364,7 @@ Namespace DevExpress.XtraGrid
 
         Protected Overrides Sub Dispose(disposing As Boolean)
             If disposing Then
+                If _mainPresenter IsNot Nothing Then RemoveHandler _mainPresenter.View.FocusedRowChanged, AddressOf OnMasterFocusedRowChanged
                 _mainPresenter?.Detach()
                 _detailPresenter?.Detach()
                 _mainPresenter = Nothing
@@ -507,6 +508,16 @@ Namespace DevExpress.XtraGrid
         End Property
 
         Public Sub ShowSplitView()
+        End Sub
+
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            PerformLayout()
+        End Sub
+
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            PerformLayout()
         End Sub
 
         Public Sub HideSplitView()

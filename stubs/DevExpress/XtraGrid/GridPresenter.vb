@@ -212,7 +212,10 @@ Namespace DevExpress.XtraGrid
                 _colMap.Clear()
                 _kinds.Clear()
                 If View.CheckBoxSelectorCore() Then
-                    Dim sel As New DataGridViewCheckBoxColumn With {.HeaderText = "", .Width = 30, .Name = "__selector", .SortMode = DataGridViewColumnSortMode.NotSortable, .Resizable = DataGridViewTriState.False}
+                    Dim selWidth = TryCast(View, DevExpress.XtraGrid.Views.Grid.GridView)?.OptionsSelection.CheckBoxSelectorColumnWidth
+                    Dim sel As New DataGridViewCheckBoxColumn With {.HeaderText = "", .Name = "__selector", .SortMode = DataGridViewColumnSortMode.NotSortable,
+                        .Resizable = DataGridViewTriState.False, .AutoSizeMode = DataGridViewAutoSizeColumnMode.None, .Frozen = True}
+                    sel.Width = If(selWidth.GetValueOrDefault() > 0, selWidth.Value, 30)
                     Grid.Columns.Add(sel)
                     _colMap.Add(Nothing)
                     _kinds.Add(CellKind.Check)
@@ -736,8 +739,10 @@ Namespace DevExpress.XtraGrid
             End If
             If Not custom AndAlso Not mergedAbove AndAlso Not mergedBelow Then Return
             ' Draw the cell here: background and border, the context image, then the text.
-            If selected Then e.CellStyle.SelectionBackColor = a.BackColor Else e.CellStyle.BackColor = a.BackColor
-            e.Paint(e.ClipBounds, DataGridViewPaintParts.Background Or DataGridViewPaintParts.Border)
+            Using b As New SolidBrush(a.BackColor)
+                e.Graphics.FillRectangle(b, e.CellBounds)
+            End Using
+            e.Paint(e.ClipBounds, DataGridViewPaintParts.Border)
             If mergedBelow Then
                 Using b As New SolidBrush(a.BackColor)
                     e.Graphics.FillRectangle(b, e.CellBounds.Left, e.CellBounds.Bottom - 1, e.CellBounds.Width - 1, 1)

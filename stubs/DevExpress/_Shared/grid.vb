@@ -57,6 +57,11 @@ Namespace DevExpress.XtraEditors
             Controls.Add(_split)
         End Sub
 
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            _split.Bounds = ClientRectangle
+        End Sub
+
         Public ReadOnly Property Panel1 As SplitGroupPanel
             Get
                 Return _panel1

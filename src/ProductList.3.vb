@@ -159,7 +159,7 @@ Partial Public Class ProductList
 
         ' Any zero among width, length and height makes the product 0 and shows "-". For example
         ' 10, 20, 30 gives "10*20*30", but 10, 0, 30 gives "-".
-        For Each id In productDt.Rows
+        For Each id As DataRow In productDt.Rows
             If (id("width") * id("length") * id("height") <> 0) Then
                 id("dimension") = id("width") & "*" & id("length") & "*" & id("height")
             Else

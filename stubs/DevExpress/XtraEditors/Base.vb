@@ -147,6 +147,14 @@ Namespace DevExpress.XtraEditors
         ''' handlers as events of this control.
         ''' </summary>
         Protected Sub ForwardInput(part As Control)
+            ' Mono may give a part's new window the size it had before the layout: lay out again once it exists
+            AddHandler part.SizeChanged,
+                Sub(s, e)
+                    If part.Dock <> DockStyle.Fill OrElse part.Height >= DisplayRectangle.Height Then Return
+                    Dim box = TryCast(part, TextBoxBase)
+                    If box IsNot Nothing AndAlso Not box.Multiline Then Return
+                    If IsHandleCreated AndAlso Not IsDisposed Then BeginInvoke(New MethodInvoker(AddressOf PerformLayout))
+                End Sub
             AddHandler part.KeyDown, Sub(s, e) OnKeyDown(e)
             AddHandler part.KeyUp, Sub(s, e) OnKeyUp(e)
             AddHandler part.KeyPress, Sub(s, e) OnKeyPress(e)
@@ -166,6 +174,12 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
             MyBase.OnMouseDown(DXMouseEventArgs.GetMouseArgs(e))
+        End Sub
+
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            ' the parts inside (text box, buttons) take the control's final size
+            If Controls.Count > 0 Then PerformLayout()
         End Sub
 
         Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
@@ -283,6 +297,16 @@ Namespace DevExpress.XtraEditors
         Protected Friend Overridable Sub OnPropertiesChanged()
             Invalidate()
         End Sub
+
+        ''' <summary>The editor's Properties.ReadOnly.</summary>
+        Public Property [ReadOnly] As Boolean
+            Get
+                Return _properties.ReadOnly
+            End Get
+            Set(value As Boolean)
+                _properties.ReadOnly = value
+            End Set
+        End Property
 
         Public Property MenuManager As Utils.Menu.IDXMenuManager
         Public Property EnterMoveNextControl As Boolean

@@ -405,6 +405,9 @@ Namespace DevExpress.XtraEditors.Repository
         Private _filteredView As DataView
 
         Public Property PopupFilterMode As PopupFilterMode = PopupFilterMode.Default
+
+        ''' <summary>The repository items that the drop-down grid's columns use.</summary>
+        Public ReadOnly Property RepositoryItems As New RepositoryItemCollection
         Public Property AutoComplete As Boolean = True
         Public Property ImmediatePopup2 As Boolean
 

@@ -155,9 +155,14 @@ Namespace DevExpress.XtraEditors
         Private _explicitBack As Color = Color.Empty
         Private _explicitFore As Color = Color.Empty
         Private _fromBox As Boolean
+        Private _contextPic As PictureBox
 
         Public Sub New()
             _box = New TextBoxMaskBox(Me)
+            If IsMultiline Then
+                _box.Multiline = True
+                _box.AcceptsReturn = True
+            End If
             _box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
             _box.Dock = DockStyle.Fill
             Controls.Add(_box)
@@ -194,6 +199,13 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property MaskBox As TextBoxMaskBox
             Get
                 Return _box
+            End Get
+        End Property
+
+        ''' <summary>True for a multi-line editor (MemoEdit): its box is made multi-line.</summary>
+        Protected Overridable ReadOnly Property IsMultiline As Boolean
+            Get
+                Return False
             End Get
         End Property
 
@@ -366,6 +378,19 @@ Namespace DevExpress.XtraEditors
             If p.Appearance.IsSet Then f = p.Appearance.GetFont(f)
             If ap IsNot p.Appearance AndAlso (ap.HasFont OrElse ap.FontStyleDelta <> FontStyle.Regular OrElse ap.FontSizeDelta <> 0) Then f = ap.GetFont(f)
             If Not _box.Font.Equals(f) Then _box.Font = f
+            If p.ContextImage IsNot Nothing Then
+                If _contextPic Is Nothing Then
+                    _contextPic = New PictureBox() With {.Dock = DockStyle.Left, .SizeMode = PictureBoxSizeMode.CenterImage}
+                    Controls.Add(_contextPic)
+                    _box.BringToFront()
+                End If
+                _contextPic.Image = p.ContextImage
+                _contextPic.Width = p.ContextImage.Width + 4
+                _contextPic.BackColor = back
+                _contextPic.Visible = True
+            ElseIf _contextPic IsNot Nothing Then
+                _contextPic.Visible = False
+            End If
             AdjustHeight()
         End Sub
 
@@ -498,12 +523,15 @@ Namespace DevExpress.XtraEditors
         Inherits TextEdit
 
         Public Sub New()
-            MaskBox.Multiline = True
-            MaskBox.AcceptsReturn = True
-            MaskBox.AcceptsTab = False
             Size = New Size(100, 96)
             ApplyProperties()
         End Sub
+
+        Protected Overrides ReadOnly Property IsMultiline As Boolean
+            Get
+                Return True
+            End Get
+        End Property
 
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemMemoEdit()
@@ -757,6 +785,21 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
         End Property
 
+        Private _contextImage As Image
+
+        ''' <summary>A small image drawn at the left of the text.</summary>
+        Public Property ContextImage As Image
+            Get
+                Return _contextImage
+            End Get
+            Set(value As Image)
+                _contextImage = value
+                OnPropertiesChanged()
+            End Set
+        End Property
+
+        Public ReadOnly Property ContextImageOptions As New ContextImageOptions(Me)
+
         Public Property NullValuePrompt As String = ""
         Public Property NullValuePromptShowForEmptyValue As Boolean
         Public Property ShowNullValuePromptWhenFocused As Boolean
@@ -851,6 +894,25 @@ Namespace DevExpress.XtraEditors.Repository
         Protected Overrides Function CreateEditorInstance() As BaseEdit
             Return New TextEdit()
         End Function
+    End Class
+
+    Public Class ContextImageOptions
+        Private ReadOnly _owner As RepositoryItemTextEdit
+
+        Friend Sub New(owner As RepositoryItemTextEdit)
+            _owner = owner
+        End Sub
+
+        Public Property Image As Image
+            Get
+                Return _owner.ContextImage
+            End Get
+            Set(value As Image)
+                _owner.ContextImage = value
+            End Set
+        End Property
+
+        Public Property Alignment As Integer
     End Class
 
     Public Enum EditValueChangedFiringMode

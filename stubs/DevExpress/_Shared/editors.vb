@@ -133,3 +133,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
     End Class
 End Namespace
+
+Namespace DevExpress.XtraRichEdit.Export
+
+    ''' <summary>Export settings of a rich text (RepositoryItemRichTextEdit.OptionsExport); kept, not used.</summary>
+    Partial Public Class RichEditDocumentExportOptions
+        Public ReadOnly Property Rtf As New RtfDocumentExporterOptions
+    End Class
+
+    Partial Public Class RtfDocumentExporterOptions
+        Public Property ExportTheme As Boolean
+    End Class
+End Namespace

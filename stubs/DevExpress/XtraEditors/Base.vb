@@ -336,6 +336,12 @@ Namespace DevExpress.XtraEditors
         ''' (OnEditValueSet) and raises EditValueChanged. Returns False when the change was cancelled.
         ''' </summary>
         Protected Function SetEditValue(value As Object, updateDisplay As Boolean) As Boolean
+            If _properties.IsLoading Then
+                ' while the designer initializes the editor (between BeginInit and EndInit) no event is raised
+                _editValue = value
+                OnEditValueSet()
+                Return True
+            End If
             If ValuesEqual(_editValue, value) Then
                 If updateDisplay Then OnEditValueSet()
                 Return True

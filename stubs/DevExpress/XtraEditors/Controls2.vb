@@ -686,6 +686,15 @@ Namespace DevExpress.XtraEditors
     ''' <summary>A panel with a border (BorderStyle) and an Appearance.</summary>
     Public Class PanelControl
         Inherits Panel
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            SuspendLayout()
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            ResumeLayout()
+        End Sub
 
         Private _borderStyle As BorderStyles = BorderStyles.Default
         Private ReadOnly _appearance As New AppearanceObject

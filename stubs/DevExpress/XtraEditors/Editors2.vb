@@ -332,7 +332,7 @@ Namespace DevExpress.XtraEditors
         Protected Friend Overrides Sub OnPropertiesChanged()
             RebuildButtons()
             MyBase.OnPropertiesChanged()
-            CheckIndexChange()
+            _lastIndex = SelectedIndex
         End Sub
 
         Private Sub RebuildButtons()
@@ -1084,6 +1084,13 @@ Namespace DevExpress.XtraEditors
     ''' <summary>Base of the list boxes: hosts a WinForms ListBox (items, or a DataSource with Display/ValueMember).</summary>
     Public Class BaseListBoxControl
         Inherits BaseStyleControl
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Private ReadOnly _list As ListBox
         Private ReadOnly _items As ListBoxItemCollection

@@ -163,11 +163,18 @@ Namespace DevExpress.XtraEditors
                 _box.Multiline = True
                 _box.AcceptsReturn = True
             End If
-            _box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-            _box.Dock = DockStyle.Fill
+            _box.BorderStyle = System.Windows.Forms.BorderStyle.None
+            SetStyle(ControlStyles.ResizeRedraw, True)
             Controls.Add(_box)
             ForwardInput(_box)
             AddHandler _box.TextChanged, AddressOf OnBoxTextChanged
+            AddHandler _box.SizeChanged,
+                Sub(sender, e)
+                    ' Mono may give the box's new window an older size: lay it out again
+                    If _box.Multiline AndAlso IsHandleCreated AndAlso Not IsDisposed AndAlso _box.Height < ClientSize.Height - 2 * BorderWidth - 1 Then
+                        BeginInvoke(New MethodInvoker(AddressOf PerformLayout))
+                    End If
+                End Sub
             AddHandler _box.GotFocus, Sub(s, e) RaiseFocusEvent(True, e)
             AddHandler _box.LostFocus, Sub(s, e) RaiseFocusEvent(False, e)
             AddHandler _box.KeyPress, AddressOf OnBoxKeyPress
@@ -293,6 +300,7 @@ Namespace DevExpress.XtraEditors
         Private Sub RaiseFocusEvent(gotFocus As Boolean, e As EventArgs)
             _fromBox = True
             Try
+                Invalidate()
                 If gotFocus Then
                     OnGotFocus(e)
                     If Not Properties.AppearanceFocused.IsSet Then Return
@@ -353,7 +361,6 @@ Namespace DevExpress.XtraEditors
                 _box.UseSystemPasswordChar = False
                 _box.PasswordChar = p.PasswordChar
             End If
-            _box.BorderStyle = If(p.BorderStyle = BorderStyles.NoBorder, System.Windows.Forms.BorderStyle.None, System.Windows.Forms.BorderStyle.FixedSingle)
             Select Case p.Appearance.TextOptions.HAlignment
                 Case HorzAlignment.Center : _box.TextAlign = HorizontalAlignment.Center
                 Case HorzAlignment.Far : _box.TextAlign = HorizontalAlignment.Right
@@ -380,26 +387,84 @@ Namespace DevExpress.XtraEditors
             If Not _box.Font.Equals(f) Then _box.Font = f
             If p.ContextImage IsNot Nothing Then
                 If _contextPic Is Nothing Then
-                    _contextPic = New PictureBox() With {.Dock = DockStyle.Left, .SizeMode = PictureBoxSizeMode.CenterImage}
-                    Controls.Add(_contextPic)
-                    _box.BringToFront()
+                    _contextPic = New PictureBox() With {.SizeMode = PictureBoxSizeMode.CenterImage}
+                    AddSidePart(_contextPic, False)
                 End If
                 _contextPic.Image = p.ContextImage
                 _contextPic.Width = p.ContextImage.Width + 4
                 _contextPic.BackColor = back
                 _contextPic.Visible = True
-            ElseIf _contextPic IsNot Nothing Then
+                PerformLayout()
+            ElseIf _contextPic IsNot Nothing AndAlso _contextPic.Visible Then
                 _contextPic.Visible = False
+                PerformLayout()
             End If
             AdjustHeight()
         End Sub
 
-        ''' <summary>A one-line editor takes the height of its text box, as DevExpress's AutoHeight does.</summary>
+        ''' <summary>The width of the border the editor draws around its box (0 for BorderStyles.NoBorder).</summary>
+        Protected ReadOnly Property BorderWidth As Integer
+            Get
+                Dim p = TryCast(MyBase.Properties, RepositoryItemTextEdit)
+                Return If(p IsNot Nothing AndAlso p.BorderStyle = BorderStyles.NoBorder, 0, 1)
+            End Get
+        End Property
+
+        Private ReadOnly _leftParts As New List(Of Control)
+        Private ReadOnly _rightParts As New List(Of Control)
+
+        ''' <summary>Adds a part (buttons, an image) that sits at the left or the right of the text box.</summary>
+        Protected Sub AddSidePart(part As Control, atRight As Boolean)
+            If atRight Then _rightParts.Add(part) Else _leftParts.Add(part)
+            Controls.Add(part)
+            PerformLayout()
+        End Sub
+
+        ''' <summary>A one-line editor is at least as tall as its text (DevExpress's AutoHeight).</summary>
         Protected Overridable Sub AdjustHeight()
-            If Properties.AutoHeight AndAlso Not _box.Multiline AndAlso Dock <> DockStyle.Fill AndAlso Dock <> DockStyle.Left AndAlso Dock <> DockStyle.Right Then
+            If _box Is Nothing OrElse _box.Multiline Then Return
+            Dim need = _box.PreferredHeight + 2 * BorderWidth + 2
+            If Properties.AutoHeight AndAlso Dock <> DockStyle.Fill AndAlso Dock <> DockStyle.Left AndAlso Dock <> DockStyle.Right AndAlso Height < need Then Height = need
+        End Sub
+
+        ''' <summary>Places the parts inside the border: side parts at the edges, the box between them, in the middle.</summary>
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            MyBase.OnLayout(e)
+            If _box Is Nothing Then Return
+            Dim b = BorderWidth
+            Dim area = New Rectangle(b, b, Math.Max(0, ClientSize.Width - 2 * b), Math.Max(0, ClientSize.Height - 2 * b))
+            For Each part In _leftParts
+                If Not part.Visible Then Continue For
+                part.SetBounds(area.Left, area.Top, part.Width, area.Height)
+                area = New Rectangle(area.Left + part.Width, area.Top, Math.Max(0, area.Width - part.Width), area.Height)
+            Next
+            For Each part In _rightParts
+                If Not part.Visible Then Continue For
+                Dim w = If(_box.Visible, part.Width, area.Width)
+                part.SetBounds(area.Right - w, area.Top, w, area.Height)
+                area = New Rectangle(area.Left, area.Top, Math.Max(0, area.Width - w), area.Height)
+            Next
+            If _box.Multiline Then
+                _box.SetBounds(area.Left + 1, area.Top + 1, Math.Max(0, area.Width - 1), Math.Max(0, area.Height - 1))
+            Else
                 Dim h = _box.PreferredHeight
-                If h > 0 AndAlso Height <> h Then Height = h
+                _box.SetBounds(area.Left + 2, area.Top + Math.Max(0, (area.Height - h) \ 2), Math.Max(0, area.Width - 2), h)
             End If
+        End Sub
+
+        Protected Overrides Sub OnResize(e As EventArgs)
+            MyBase.OnResize(e)
+            PerformLayout()
+        End Sub
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If BorderWidth = 0 Then Return
+            Dim p = Properties
+            Dim c = If(Not p.Appearance.BorderColor.IsEmpty, p.Appearance.BorderColor, If(ContainsFocus, SystemColors.Highlight, SystemColors.ControlDark))
+            Using pen As New Pen(c)
+                e.Graphics.DrawRectangle(pen, 0, 0, Width - 1, Height - 1)
+            End Using
         End Sub
 
         Public Overrides Property BackColor As Color
@@ -569,8 +634,6 @@ Namespace DevExpress.XtraEditors
             MaskBox.AcceptsReturn = p.AcceptsReturn
         End Sub
 
-        Protected Overrides Sub AdjustHeight()
-        End Sub
     End Class
 
     ''' <summary>A text editor with buttons (EditorButton) at its side; a click on one raises ButtonClick.</summary>
@@ -578,16 +641,20 @@ Namespace DevExpress.XtraEditors
         Inherits TextEdit
 
         Private ReadOnly _buttonPanel As New Panel()
-        Private ReadOnly _buttonControls As New List(Of Button)
+        Private ReadOnly _buttonControls As New List(Of Control)
 
         Public Event ButtonClick As ButtonPressedEventHandler
         Public Event ButtonPressed As ButtonPressedEventHandler
 
         Public Sub New()
-            _buttonPanel.Dock = DockStyle.Right
             _buttonPanel.Width = 0
-            Controls.Add(_buttonPanel)
-            MaskBox.BringToFront()
+            AddSidePart(_buttonPanel, True)
+            AddHandler _buttonPanel.Resize,
+                Sub(sender, e)
+                    For Each b In _buttonControls
+                        b.Height = _buttonPanel.ClientSize.Height
+                    Next
+                End Sub
             RebuildButtons()
         End Sub
 
@@ -623,29 +690,13 @@ Namespace DevExpress.XtraEditors
             Next
             _buttonControls.Clear()
             Dim x = 0
-            Dim h = Math.Max(ClientSize.Height, 16)
-            If p.TextEditStyle = TextEditStyles.HideTextEditor Then
-                _buttonPanel.Dock = DockStyle.Fill
-            Else
-                _buttonPanel.Dock = DockStyle.Right
-            End If
+            Dim h = Math.Max(_buttonPanel.Height, 10)
             For Each eb In p.Buttons
                 If Not eb.Visible Then Continue For
-                Dim btn As New Button()
-                btn.TabStop = False
-                btn.FlatStyle = FlatStyle.System
-                btn.Margin = Padding.Empty
-                btn.Enabled = eb.Enabled
-                btn.Tag = eb
-                btn.Image = If(eb.Image, eb.Appearance.Image)
-                btn.Text = If(btn.Image Is Nothing, eb.GetDisplayCaption(), eb.Caption)
-                If btn.Image IsNot Nothing Then btn.FlatStyle = FlatStyle.Standard
-                Dim w = If(eb.Width > 0, eb.Width, If(btn.Text.Length > 2, TextRenderer.MeasureText(btn.Text, Font).Width + 8, 18))
-                If btn.Image IsNot Nothing Then w = Math.Max(w, btn.Image.Width + 6)
-                btn.Font = New Font(Font.FontFamily, Math.Min(Font.Size, 7.0F))
-                If btn.Text.Length > 2 OrElse btn.Text = "OK" Then btn.Font = Font
+                Dim btn As New Controls.EditorButtonControl(eb)
+                btn.Font = Font
+                Dim w = btn.GetPreferredWidth()
                 btn.SetBounds(x, 0, w, h)
-                btn.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left
                 x += w
                 Dim captured = eb
                 AddHandler btn.MouseDown, Sub(s, e) If e.Button = MouseButtons.Left Then OnEditorButtonPressed(captured)
@@ -653,16 +704,10 @@ Namespace DevExpress.XtraEditors
                 _buttonControls.Add(btn)
                 _buttonPanel.Controls.Add(btn)
             Next
-            If p.TextEditStyle <> TextEditStyles.HideTextEditor Then _buttonPanel.Width = x
+            _buttonPanel.Width = x
+            PerformLayout()
         End Sub
 
-        Protected Overrides Sub OnSizeChanged(e As EventArgs)
-            MyBase.OnSizeChanged(e)
-            If _buttonPanel Is Nothing Then Return
-            For Each b In _buttonControls
-                b.Height = ClientSize.Height
-            Next
-        End Sub
 
         Protected Overridable Sub OnEditorButtonPressed(button As EditorButton)
             Dim e As New ButtonPressedEventArgs(button)
@@ -741,6 +786,88 @@ Namespace DevExpress.XtraEditors
 End Namespace
 
 Namespace DevExpress.XtraEditors.Controls
+
+    ''' <summary>Draws one EditorButton of a ButtonEdit (its kind's glyph, its caption or its image).</summary>
+    Friend Class EditorButtonControl
+        Inherits Control
+
+        Private ReadOnly _button As EditorButton
+        Private _pressed As Boolean
+        Private _hot As Boolean
+
+        Public Sub New(button As EditorButton)
+            _button = button
+            SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
+            SetStyle(ControlStyles.Selectable Or ControlStyles.StandardDoubleClick, False)
+            TabStop = False
+            Enabled = button.Enabled
+        End Sub
+
+        Private Function ButtonImage() As Image
+            Return If(_button.Image, If(_button.Appearance.Options.UseImage OrElse _button.Appearance.Image IsNot Nothing, _button.Appearance.Image, Nothing))
+        End Function
+
+        Public Function GetPreferredWidth() As Integer
+            If _button.Width > 0 Then Return _button.Width
+            Dim img = ButtonImage()
+            Dim caption = _button.GetDisplayCaption()
+            Dim w = 17
+            If img IsNot Nothing Then w = Math.Max(w, img.Width + 6)
+            If caption.Length > 1 AndAlso caption <> "..." Then w = Math.Max(w, TextRenderer.MeasureText(caption, Font).Width + 8)
+            Return w
+        End Function
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            Dim g = e.Graphics
+            Dim r = ClientRectangle
+            g.FillRectangle(If(_pressed, SystemBrushes.ControlDark, If(_hot, SystemBrushes.ControlLight, SystemBrushes.Control)), r)
+            Using p As New Pen(SystemColors.ControlDark)
+                g.DrawLine(p, 0, 0, 0, Height)
+            End Using
+            Dim img = ButtonImage()
+            If img IsNot Nothing Then
+                Dim iw = Math.Min(img.Width, Width - 2), ih = Math.Min(img.Height, Height - 2)
+                If Enabled Then
+                    g.DrawImage(img, (Width - iw) \ 2, (Height - ih) \ 2, iw, ih)
+                Else
+                    ControlPaint.DrawImageDisabled(g, img, (Width - iw) \ 2, (Height - ih) \ 2, SystemColors.Control)
+                End If
+                If _button.Caption = "" Then Return
+            End If
+            Dim caption = If(img Is Nothing, _button.GetDisplayCaption(), _button.Caption)
+            Dim f = Font
+            Dim small = caption.Length = 1 AndAlso AscW(caption(0)) > 127
+            If small Then f = New Font(Font.FontFamily, Math.Max(5.0F, Math.Min(Font.Size, 7.0F)))
+            TextRenderer.DrawText(g, caption, f, r, If(Enabled, SystemColors.ControlText, SystemColors.GrayText),
+                                  TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.NoPadding)
+            If small Then f.Dispose()
+        End Sub
+
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            _pressed = e.Button = MouseButtons.Left
+            Invalidate()
+            MyBase.OnMouseDown(e)
+        End Sub
+
+        Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
+            _pressed = False
+            Invalidate()
+            MyBase.OnMouseUp(e)
+        End Sub
+
+        Protected Overrides Sub OnMouseEnter(e As EventArgs)
+            _hot = True
+            Invalidate()
+            MyBase.OnMouseEnter(e)
+        End Sub
+
+        Protected Overrides Sub OnMouseLeave(e As EventArgs)
+            _hot = False
+            _pressed = False
+            Invalidate()
+            MyBase.OnMouseLeave(e)
+        End Sub
+    End Class
 
     Public Class OpenLinkEventArgs
         Inherits EventArgs

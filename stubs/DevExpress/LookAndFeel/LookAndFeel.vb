@@ -14,6 +14,9 @@ Namespace DevExpress.LookAndFeel
     Public Class UserLookAndFeel
         Private Shared _default As UserLookAndFeel
 
+        Public Sub New()
+        End Sub
+
         Public Sub New(ownerControl As Object)
             Me.OwnerControl = ownerControl
         End Sub

@@ -323,6 +323,14 @@ Namespace DevExpress.Utils
         End Sub
     End Class
 
+    ''' <summary>The appearances of an element in its normal, hovered, pressed and disabled states.</summary>
+    Public Class StateAppearances
+        Public ReadOnly Property Normal As New AppearanceObject
+        Public ReadOnly Property Hovered As New AppearanceObject
+        Public ReadOnly Property Pressed As New AppearanceObject
+        Public ReadOnly Property Disabled As New AppearanceObject
+    End Class
+
     ''' <summary>An appearance that the designer writes out (used for editor buttons and grid cells).</summary>
     Public Class SerializableAppearanceObject
         Inherits AppearanceObject

@@ -329,7 +329,19 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Property OldEditValue As Object
+        Private _gridOldEditValue As Object
+
+        ''' <summary>The value the editor had when editing began (when it got the focus, or when a grid opened it).</summary>
+        Public ReadOnly Property OldEditValue As Object
+            Get
+                Return _gridOldEditValue
+            End Get
+        End Property
+
+        ''' <summary>Sets OldEditValue (the grid sets it when it opens a cell editor).</summary>
+        Friend Sub SetGridOldEditValue(value As Object)
+            _gridOldEditValue = value
+        End Sub
 
         ''' <summary>
         ''' Sets the value: asks EditValueChanging (which may cancel), stores it, lets the editor show it
@@ -352,7 +364,6 @@ Namespace DevExpress.XtraEditors
                 If Not updateDisplay Then OnEditValueSet()
                 Return False
             End If
-            OldEditValue = _editValue
             _editValue = changing.NewValue
             If updateDisplay OrElse Not ValuesEqual(changing.NewValue, value) Then OnEditValueSet()
             IsModified = True
@@ -485,6 +496,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Sub OnEnter(e As EventArgs)
+            _gridOldEditValue = _editValue
             MyBase.OnEnter(e)
             _properties.RaiseEnter(Me, e)
         End Sub
@@ -523,7 +535,7 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits System.ComponentModel.Component
         Implements System.ComponentModel.ISupportInitialize
 
-        Private ReadOnly _editors As New List(Of BaseEdit)
+        Private ReadOnly _editors As New List(Of WeakReference(Of BaseEdit))
         Private _readOnly As Boolean
         Private _initCount As Integer
         Private ReadOnly _appearance As New DevExpress.Utils.AppearanceObject
@@ -628,7 +640,8 @@ Namespace DevExpress.XtraEditors.Repository
         ''' <summary>The standalone editor these settings belong to (Nothing for a repository's item).</summary>
         Public ReadOnly Property OwnerEdit As BaseEdit
             Get
-                Return If(_editors.Count > 0, _editors(0), Nothing)
+                Dim eds = Editors
+                Return If(eds.Count > 0, eds(0), Nothing)
             End Get
         End Property
 
@@ -651,24 +664,35 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
 
         Friend Sub AttachEditor(editor As BaseEdit)
-            If Not _editors.Contains(editor) Then _editors.Add(editor)
+            If Editors.Contains(editor) Then Return
+            _editors.Add(New WeakReference(Of BaseEdit)(editor))
         End Sub
 
         Friend Sub DetachEditor(editor As BaseEdit)
-            _editors.Remove(editor)
+            _editors.RemoveAll(Function(w)
+                                   Dim ed As BaseEdit = Nothing
+                                   Return Not w.TryGetTarget(ed) OrElse ed Is editor
+                               End Function)
         End Sub
 
-        ''' <summary>The editors that use these settings now.</summary>
+        ''' <summary>The editors that use these settings now (held weakly: cell editors that a grid drops may go).</summary>
         Friend ReadOnly Property Editors As List(Of BaseEdit)
             Get
-                Return _editors
+                Dim alive As New List(Of BaseEdit)
+                _editors.RemoveAll(Function(w)
+                                       Dim ed As BaseEdit = Nothing
+                                       If Not w.TryGetTarget(ed) OrElse ed.IsDisposed Then Return True
+                                       alive.Add(ed)
+                                       Return False
+                                   End Function)
+                Return alive
             End Get
         End Property
 
         ''' <summary>Tells the editors using these settings that a setting changed.</summary>
         Protected Sub OnPropertiesChanged()
             If _initCount > 0 Then Return
-            For Each ed In _editors.ToArray()
+            For Each ed In Editors
                 ed.OnPropertiesChanged()
             Next
             RaiseEvent PropertiesChanged(Me, EventArgs.Empty)

@@ -651,8 +651,18 @@ Namespace DevExpress.XtraEditors
             AddSidePart(_buttonPanel, True)
             AddHandler _buttonPanel.Resize,
                 Sub(sender, e)
-                    For Each b In _buttonControls
-                        b.Height = _buttonPanel.ClientSize.Height
+                    Dim hidden = Not MaskBox.Visible AndAlso _buttonControls.Count > 0
+                    Dim x = 0
+                    For i = 0 To _buttonControls.Count - 1
+                        Dim b = _buttonControls(i)
+                        If hidden Then
+                            ' no text box: the buttons share the editor's width
+                            Dim w = If(i = _buttonControls.Count - 1, _buttonPanel.ClientSize.Width - x, _buttonPanel.ClientSize.Width \ _buttonControls.Count)
+                            b.SetBounds(x, 0, Math.Max(1, w), _buttonPanel.ClientSize.Height)
+                            x += w
+                        Else
+                            b.Height = _buttonPanel.ClientSize.Height
+                        End If
                     Next
                 End Sub
             RebuildButtons()

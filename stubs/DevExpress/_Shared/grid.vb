@@ -5,38 +5,12 @@
 
 Namespace DevExpress.Utils
 
-    ''' <summary>Mouse arguments that the grid's views pass to Click/DoubleClick/MouseDown handlers.</summary>
-    Partial Public Class DXMouseEventArgs
-        Inherits MouseEventArgs
-
-        Public Sub New(buttons As MouseButtons, clicks As Integer, x As Integer, y As Integer, delta As Integer)
-            MyBase.New(buttons, clicks, x, y, delta)
-        End Sub
-
-        Public Property Handled As Boolean
-    End Class
-
     Partial Public Class ToolTipController
         Inherits System.ComponentModel.Component
     End Class
 End Namespace
 
 Namespace DevExpress.XtraEditors
-
-    Partial Public Class BaseEdit
-        Private _gridOldEditValue As Object
-
-        ''' <summary>The value the editor had when editing began.</summary>
-        Public ReadOnly Property OldEditValue As Object
-            Get
-                Return _gridOldEditValue
-            End Get
-        End Property
-
-        Friend Sub SetGridOldEditValue(value As Object)
-            _gridOldEditValue = value
-        End Sub
-    End Class
 
     Partial Public Class SplitGroupPanel
         Inherits Panel
@@ -81,52 +55,11 @@ Namespace DevExpress.XtraEditors.Controls
     Partial Public Class EditorButton
     End Class
 
-    Partial Public Class ButtonPressedEventArgs
-        Inherits EventArgs
-
-        Private ReadOnly _button As EditorButton
-
-        Public Sub New(button As EditorButton)
-            _button = button
-        End Sub
-
-        Public ReadOnly Property Button As EditorButton
-            Get
-                Return _button
-            End Get
-        End Property
-    End Class
-
-    Public Delegate Sub ButtonPressedEventHandler(sender As Object, e As ButtonPressedEventArgs)
-
-    Public Delegate Sub BaseContainerValidateEditorEventHandler(sender As Object, e As BaseContainerValidateEditorEventArgs)
-
-    ''' <summary>The value an editor is about to post; a handler may reject it (Valid = False) or change it.</summary>
-    Partial Public Class BaseContainerValidateEditorEventArgs
-        Inherits System.ComponentModel.CancelEventArgs
-
-        Public Sub New(value As Object)
-            Me.Value = value
-        End Sub
-
-        Public Property Value As Object
-        Public Property ErrorText As String = ""
-
-        Public Property Valid As Boolean
-            Get
-                Return Not Cancel
-            End Get
-            Set(v As Boolean)
-                Cancel = Not v
-            End Set
-        End Property
-    End Class
 End Namespace
 
 Namespace DevExpress.XtraEditors.Repository
 
     Partial Public Class RepositoryItem
-        Public Event Click As EventHandler
 
         Friend Sub RaiseGridClick(sender As Object, e As EventArgs)
             RaiseEvent Click(sender, e)
@@ -152,7 +85,6 @@ Namespace DevExpress.XtraEditors.Repository
     Partial Public Class RepositoryItemButtonEdit
         Inherits RepositoryItemTextEdit
 
-        Public Event ButtonClick As DevExpress.XtraEditors.Controls.ButtonPressedEventHandler
 
         Friend Sub RaiseGridButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
             RaiseEvent ButtonClick(sender, e)
@@ -175,44 +107,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemButtonEdit
     End Class
 
-    ''' <summary>The repository items a control (a grid) keeps for its cells.</summary>
-    Partial Public Class RepositoryItemCollection
-        Inherits System.Collections.ObjectModel.Collection(Of RepositoryItem)
-
-        Public Sub AddRange(items As RepositoryItem())
-            For Each it In items
-                Add(it)
-            Next
-        End Sub
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors.ViewInfo
-
-    Partial Public Class BaseEditViewInfo
-        Public Sub New(item As DevExpress.XtraEditors.Repository.RepositoryItem)
-            Me.Item = item
-        End Sub
-
-        Public ReadOnly Property Item As DevExpress.XtraEditors.Repository.RepositoryItem
-        Public Property Bounds As Rectangle
-        Public Property EditValue As Object
-        Public Property DisplayText As String = ""
-
-        Public Overridable Sub CalcViewInfo()
-        End Sub
-    End Class
-
-    Partial Public Class TextEditViewInfo
-        Inherits BaseEditViewInfo
-
-        Public Sub New(item As DevExpress.XtraEditors.Repository.RepositoryItem)
-            MyBase.New(item)
-        End Sub
-
-        ''' <summary>An image drawn at the left of the text.</summary>
-        Public Property ContextImage As Image
-    End Class
 End Namespace
 
 Namespace DevExpress.XtraPrinting

@@ -330,7 +330,7 @@ Namespace DevExpress.XtraPrinting
             End Try
             If ds Is Nothing Then Return
             Dim list = ListBindingHelper.GetList(ds, member)
-            Dim props = ListBindingHelper.GetListItemProperties(ds, member, Nothing)
+            Dim props = ListBindingHelper.GetListItemProperties(list)
             For Each p As PropertyDescriptor In props
                 Headers.Add(p.DisplayName)
                 Widths.Add(75)

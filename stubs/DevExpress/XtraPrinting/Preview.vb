@@ -100,7 +100,9 @@ Namespace DevExpress.XtraPrinting.Preview
                 w = Math.Max(w, s.Width)
                 h += s.Height + Gap
             Next
-            Dim cw = Math.Max(w + Gap * 2, _scroller.ClientSize.Width)
+            Dim avail = _scroller.ClientSize.Width
+            If h > _scroller.ClientSize.Height AndAlso Not _scroller.VerticalScroll.Visible Then avail -= SystemInformation.VerticalScrollBarWidth
+            Dim cw = If(w + Gap * 2 <= avail, avail, w + Gap * 2)
             _canvas.Bounds = New Rectangle(_scroller.AutoScrollPosition.X, _scroller.AutoScrollPosition.Y, cw, Math.Max(h, 1))
             _canvas.Invalidate()
         End Sub

@@ -40,15 +40,6 @@ Namespace DevExpress.XtraPrinting
             Next
         End Sub
 
-        ''' <summary>Draws the page on a Graphics measured in hundredths of an inch (a printer's).</summary>
-        Friend Sub DrawOnDisplayUnits(g As Graphics)
-            Dim st = g.Save()
-            g.PageUnit = GraphicsUnit.Display
-            g.ScaleTransform(100.0F / Dpi, 100.0F / Dpi)
-            Draw(g)
-            g.Restore(st)
-        End Sub
-
         ''' <summary>The page as a picture with the given pixels per inch.</summary>
         Friend Function ToBitmap(pixelsPerInch As Single) As Bitmap
             Dim w As Integer = Math.Max(1, CInt(Math.Ceiling(SizeF.Width / Dpi * pixelsPerInch)))
@@ -139,14 +130,23 @@ Namespace DevExpress.XtraPrinting
             Pages.Clear()
         End Sub
 
-        ''' <summary>Sends the pages to a printer: the one named, else the one in PrinterSettings (the default printer
-        ''' unless a name was set).</summary>
+        ''' <summary>True when a printer of that name is installed.</summary>
+        Friend Shared Function PrinterExists(name As String) As Boolean
+            If String.IsNullOrEmpty(name) Then Return False
+            For Each p As String In PrinterSettings.InstalledPrinters
+                If String.Equals(p, name, StringComparison.OrdinalIgnoreCase) Then Return True
+            Next
+            Return False
+        End Function
+
+        ''' <summary>Sends the pages to a printer: the one named if it is installed, else the one in PrinterSettings
+        ''' (the default printer unless another was chosen).</summary>
         Friend Sub PrintPages(printerName As String)
             EnsureDocument()
             If Pages.Count = 0 Then Return
             Using doc As New PrintDocument()
                 doc.PrinterSettings = CType(PrinterSettings.Clone(), PrinterSettings)
-                If Not String.IsNullOrEmpty(printerName) Then doc.PrinterSettings.PrinterName = printerName
+                If PrinterExists(printerName) Then doc.PrinterSettings.PrinterName = printerName
                 Dim first = Pages(0)
                 ' The paper is the page as laid out: width by height, drawn upright. (Mono does not turn the
                 ' drawing for landscape paper, so a wide page is printed on wide paper instead.)
@@ -167,7 +167,14 @@ Namespace DevExpress.XtraPrinting
                         Dim st = g.Save()
                         g.PageUnit = GraphicsUnit.Display
                         g.TranslateTransform(-e.PageSettings.HardMarginX, -e.PageSettings.HardMarginY)
-                        Pages(index).DrawOnDisplayUnits(g)
+                        ' The page goes to the printer as a picture at the printer's resolution (at most 300 dpi):
+                        ' Mono's printer graphics misplace text drawn through a scaled world transform.
+                        Dim p = Pages(index)
+                        Dim res As Single = Math.Max(150.0F, Math.Min(300.0F, g.DpiX))
+                        Using bmp = p.ToBitmap(res)
+                            g.InterpolationMode = InterpolationMode.HighQualityBicubic
+                            g.DrawImage(bmp, New RectangleF(0, 0, p.PageSize.Width, p.PageSize.Height))
+                        End Using
                         g.Restore(st)
                         index += 1
                         e.HasMorePages = index < Pages.Count

@@ -614,7 +614,7 @@ Namespace DevExpress.XtraReports.UI
 
         ''' <summary>Prints the control at (x, y) of its band: binds it, raises BeforePrint, lays it out, raises
         ''' AfterPrint. Nothing when it is hidden.</summary>
-        Friend Function Print(ctx As RenderContext, x As Single, y As Single) As RenderResult
+        Friend Function PrintAt(ctx As RenderContext, x As Single, y As Single) As RenderResult
             ApplyBindings(ctx)
             If Not Visible Then Return Nothing
             If Not FireBeforePrint() OrElse Not Visible Then Return Nothing
@@ -670,7 +670,7 @@ Namespace DevExpress.XtraReports.UI
                     If c.TopF >= gk.Key - 0.5F Then shift = Math.Max(shift, gk.Value)
                 Next
                 designMaxBottom = Math.Max(designMaxBottom, c.BottomF)
-                Dim r = c.Print(ctx, x + c.LeftF, y + c.TopF + shift)
+                Dim r = c.PrintAt(ctx, x + c.LeftF, y + c.TopF + shift)
                 If r Is Nothing Then Continue For
                 result.Paints.AddRange(r.Paints)
                 result.Breaks.AddRange(r.Breaks)

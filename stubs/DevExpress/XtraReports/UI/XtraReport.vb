@@ -376,7 +376,13 @@ Namespace DevExpress.XtraReports.UI
             End Get
             Set(value As String)
                 _printerName = If(value, "")
-                If _printerName <> "" Then _ps.PrinterSettings.PrinterName = _printerName
+                ' A printer that is not installed is not set (Mono fails on it); printing then goes to the default.
+                If PrintingSystemBase.PrinterExists(_printerName) Then
+                    _ps.PrinterSettings.PrinterName = _printerName
+                Else
+                    Dim defaultName = New PrinterSettings().PrinterName
+                    If PrintingSystemBase.PrinterExists(defaultName) Then _ps.PrinterSettings.PrinterName = defaultName
+                End If
             End Set
         End Property
 
@@ -443,19 +449,8 @@ Namespace DevExpress.XtraReports.UI
         ''' <summary>Prints to the named printer, else to PrinterName, else to the default printer.</summary>
         Public Sub Print(Optional printerName As String = "")
             CreateDocument()
-            Dim name = printerName
-            If String.IsNullOrEmpty(name) Then name = _ps.PrinterSettings.PrinterName
-            If Not String.IsNullOrEmpty(name) AndAlso Not PrinterExists(name) Then name = ""
-            If String.IsNullOrEmpty(name) Then name = New PrinterSettings().PrinterName
-            _ps.PrintPages(name)
+            _ps.PrintPages(printerName)
         End Sub
-
-        Private Shared Function PrinterExists(name As String) As Boolean
-            For Each p As String In PrinterSettings.InstalledPrinters
-                If String.Equals(p, name, StringComparison.OrdinalIgnoreCase) Then Return True
-            Next
-            Return False
-        End Function
 
         Public Function PrintDialog() As Boolean?
             Using tool As New ReportPrintTool(Me)

@@ -430,6 +430,11 @@ Namespace DevExpress.XtraReports.UI
 
         ''' <summary>Lays the report out on pages (kept in PrintingSystem.Pages).</summary>
         Public Sub CreateDocument()
+            ' The report's own BeforePrint comes first; cancelling it leaves the document empty.
+            If Not FireBeforePrint() Then
+                _ps.SetPages(New List(Of Page))
+                Return
+            End If
             Dim size = PageSizeInUnits()
             Dim ctx As New RenderContext(UnitsPerInch, size.Width - Margins.Left - Margins.Right)
             Dim builder As New PageBuilder(Me, ctx)
@@ -440,6 +445,7 @@ Namespace DevExpress.XtraReports.UI
                 p.BackColor = If(OwnBackColor.IsEmpty, Color.White, OwnBackColor)
             Next
             _ps.SetPages(pages)
+            FireAfterPrint()
         End Sub
 
         Public Sub CreateDocument(buildPagesInBackground As Boolean)

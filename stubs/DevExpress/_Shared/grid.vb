@@ -109,22 +109,6 @@ Namespace DevExpress.XtraEditors.Repository
 
 End Namespace
 
-Namespace DevExpress.XtraPrinting
-
-    Partial Public Class XlsxExportOptions
-        Public Property SheetName As String = "Sheet"
-        Public Property RawDataMode As Boolean
-    End Class
-
-    Partial Public Class XlsxExportOptionsEx
-        Inherits XlsxExportOptions
-
-        Public Property AllowFixedColumnHeaderPanel As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
-        Public Property AllowLookupValues As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
-        Public Property AllowSortingAndFiltering As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
-    End Class
-End Namespace
-
 Namespace DevExpress.XtraLayout
 
     ''' <summary>A group of layout items (the base of a LayoutView's card template).</summary>

@@ -358,9 +358,9 @@ Namespace DevExpress.XtraBars
                                              End Sub
             AddHandler ed.Disposed, Sub() _editors.Remove(ed)
             Dim row As New FlowLayoutPanel With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink,
-                .WrapContents = False, .Margin = Padding.Empty, .Padding = Padding.Empty, .BackColor = Color.Transparent}
+                .WrapContents = False, .Margin = Padding.Empty, .Padding = Padding.Empty, .BackColor = SystemColors.Window}
             If Caption <> "" Then
-                row.Controls.Add(New Label With {.Text = Caption, .AutoSize = True, .Margin = New Padding(2, 5, 2, 0)})
+                row.Controls.Add(New Label With {.Text = Caption, .AutoSize = True, .Margin = New Padding(2, 5, 2, 0), .BackColor = SystemColors.Window})
             End If
             ed.Margin = New Padding(2)
             If ed.Height < 20 Then ed.Height = 21

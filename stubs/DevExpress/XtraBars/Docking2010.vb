@@ -55,6 +55,7 @@ Namespace DevExpress.XtraBars.Docking2010.Views.Tabbed
         Private ReadOnly _strip As New DevExpress.XtraTab.TabHeaderStrip With {.ShowCloseButtons = True, .Dock = DockStyle.Top, .Visible = False}
         Private ReadOnly _hooked As New HashSet(Of Form)
         Private _parent As Form
+        Private _clientHooked As Boolean
 
         Public Sub New()
             AddHandler _strip.HeaderClick, AddressOf OnHeaderClick
@@ -78,6 +79,22 @@ Namespace DevExpress.XtraBars.Docking2010.Views.Tabbed
             RefreshTabs()
         End Sub
 
+        ''' <summary>Makes each document fill the MDI client area, without borders, as a tabbed document.</summary>
+        Private Sub FitChildren()
+            Dim client = _parent.Controls.OfType(Of MdiClient)().FirstOrDefault()
+            If client Is Nothing Then Return
+            If Not _clientHooked Then
+                _clientHooked = True
+                AddHandler client.Resize, Sub() FitChildren()
+            End If
+            For Each f In _parent.MdiChildren
+                If f.IsDisposed Then Continue For
+                If f.WindowState <> FormWindowState.Normal Then f.WindowState = FormWindowState.Normal
+                If f.FormBorderStyle <> FormBorderStyle.None Then f.FormBorderStyle = FormBorderStyle.None
+                f.Bounds = client.ClientRectangle
+            Next
+        End Sub
+
         ''' <summary>Keeps the tab row just over the MDI client area.</summary>
         Private Sub PlaceStrip()
             Dim client = _parent.Controls.OfType(Of MdiClient)().FirstOrDefault()
@@ -99,9 +116,7 @@ Namespace DevExpress.XtraBars.Docking2010.Views.Tabbed
                 End If
             Next
             Dim active = _parent.ActiveMdiChild
-            If active IsNot Nothing AndAlso active.WindowState <> FormWindowState.Maximized Then
-                active.WindowState = FormWindowState.Maximized
-            End If
+            FitChildren()
             Dim headers = children.Select(Function(f) New DevExpress.XtraTab.TabHeaderStrip.Header With {.Text = f.Text, .Tag = f}).ToList()
             _strip.SetHeaders(headers, children.IndexOf(active))
             _strip.Visible = children.Count > 0
@@ -111,7 +126,7 @@ Namespace DevExpress.XtraBars.Docking2010.Views.Tabbed
             Dim f = TryCast(_strip.Headers(index).Tag, Form)
             If f Is Nothing OrElse f.IsDisposed Then Return
             f.Activate()
-            f.WindowState = FormWindowState.Maximized
+            f.BringToFront()
             RefreshTabs()
         End Sub
 

@@ -542,7 +542,7 @@ Namespace DevExpress.XtraBars.Ribbon
                     Dim ts As New ToolStrip With {
                         .GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.None, .AutoSize = True,
                         .CanOverflow = False, .ImageScalingSize = New Size(32, 32), .BackColor = SystemColors.Window,
-                        .RenderMode = ToolStripRenderMode.System, .Padding = New Padding(1)}
+                        .RenderMode = ToolStripRenderMode.System, .Padding = New Padding(1), .Font = Font}
                     BarViews.FillStrip(ts.Items, g.ItemLinks, True)
                     gp.Controls.Add(ts)
                     ts.Location = New Point(2, 2)

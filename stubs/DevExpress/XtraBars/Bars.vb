@@ -142,7 +142,7 @@ Namespace DevExpress.XtraBars
     ''' <summary>Holds the bars of a form, the items they link to, and shows the bars in the BarDockControls.</summary>
     Public Class BarManager
         Inherits Component
-        Implements ISupportInitialize
+        Implements ISupportInitialize, DevExpress.Utils.Menu.IDXMenuManager
 
         Private ReadOnly _bars As Bars
         Private ReadOnly _items As BarManagerItems

@@ -156,7 +156,7 @@ Namespace DevExpress.XtraBars.Docking2010
         End Sub
 
         Public ReadOnly Property ViewCollection As New Views.BaseViewCollection
-        Public Property MenuManager As Object
+        Public Property MenuManager As DevExpress.Utils.Menu.IDXMenuManager
 
         Public Property MdiParent As Form
             Get

@@ -359,7 +359,7 @@ Namespace DevExpress.XtraBars.Ribbon
     ''' <summary>The ribbon: page tabs over the selected page's groups of bar item links.</summary>
     Public Class RibbonControl
         Inherits Control
-        Implements ISupportInitialize
+        Implements ISupportInitialize, DevExpress.Utils.Menu.IDXMenuManager
 
         Private Const TabHeight As Integer = 26
         Private Const PageHeight As Integer = 96

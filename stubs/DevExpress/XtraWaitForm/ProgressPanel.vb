@@ -24,7 +24,7 @@ Namespace DevExpress.XtraWaitForm
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property AppearanceCaption As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property AppearanceDescription As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
+        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel(Me)
         Public Property BarAnimationElementThickness As Integer = 2
         Public Property ShowCaption As Boolean = True
         Public Property ShowDescription As Boolean = True

@@ -25,9 +25,18 @@ Namespace DevExpress.LookAndFeel
 
     ''' <summary>A control's skin settings (ProgressPanel.LookAndFeel); kept, skins are not drawn.</summary>
     Partial Public Class UserLookAndFeel
+        Public Sub New(ownerControl As Object)
+        End Sub
+
         Public Property SkinName As String = ""
-        Public Property UseDefaultLookAndFeel As Boolean = True
     End Class
+End Namespace
+
+Namespace DevExpress.Utils.Menu
+
+    ''' <summary>What shows an editor's context menu; BarManager and RibbonControl implement it (editors' MenuManager).</summary>
+    Partial Public Interface IDXMenuManager
+    End Interface
 End Namespace
 
 Namespace DevExpress.XtraEditors.Repository

@@ -69,8 +69,11 @@ Partial Public Module ConstStr
     Public AddNewFormInt As Integer = 0
     ''' <summary>The Amazon account the user works with; empty when none.</summary>
     Public amazonAccountId As String = ""
-    ''' <summary>The local folder for the pictures the program makes, prints and uploads.</summary>
-    Public ReadOnly ImgpathRoot As String = Application.StartupPath & "\img\"
+    ''' <summary>
+    ''' The local folder for the pictures the program makes, prints and uploads (StartupPath\img\, which Login
+    ''' makes), built with the system's separator: GDI+ saves pictures to the path as it is given.
+    ''' </summary>
+    Public ReadOnly ImgpathRoot As String = Path.Combine(Application.StartupPath, "img") & Path.DirectorySeparatorChar
     ''' <summary>The scanners found on this computer (id, modelNumber, serialNumber).</summary>
     Public scannerDt As New DataTable
     ''' <summary>The scanner id of the Zebra scale, or "" when there is none.</summary>

@@ -60,6 +60,7 @@ Public Class WebRequestImgUpload
             Dim responseStream As Stream = response.GetResponseStream()
             Dim readStream As New StreamReader(responseStream)
             result = readStream.ReadToEnd()
+            response.Close()
 
         Catch e As Exception
             If response IsNot Nothing Then

@@ -512,31 +512,46 @@ Partial Public Module ConstStr
         End Using
     End Function
 
+    ''' <summary>
+    ''' Draws the label as a 300 dpi picture and puts the picture on the page, so that text and barcode keep their
+    ''' places whatever units the printer's driver draws text in.
+    ''' </summary>
     Private Sub drawLabel(e As PrintPageEventArgs, top As List(Of String), barcode As String, bottom As List(Of String))
+        Const dpi As Integer = 300
         Dim area As RectangleF = e.MarginBounds
-        Dim lineHeight As Single = area.Height / 7
-        Dim y As Single = area.Top
-        Using f As New Font("Arial", lineHeight * 0.6F, FontStyle.Bold, GraphicsUnit.Point)
-            For Each line In top
-                e.Graphics.DrawString(line, f, Brushes.Black, New RectangleF(area.Left, y, area.Width, lineHeight), New StringFormat With {.Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap})
-                y += lineHeight
-            Next
-        End Using
-        Dim barHeight As Single = area.Height - lineHeight * (top.Count + bottom.Count)
-        If barcode <> "" AndAlso barHeight > 0 Then
-            Dim writer As New ZXing.BarcodeWriter With {.Format = ZXing.BarcodeFormat.CODE_128,
-                .Options = New ZXing.Common.EncodingOptions With {.Width = CInt(area.Width * 3), .Height = CInt(barHeight * 3), .Margin = 0, .PureBarcode = True}}
-            Using bar As Bitmap = writer.Write(barcode)
-                e.Graphics.InterpolationMode = InterpolationMode.NearestNeighbor
-                e.Graphics.DrawImage(bar, area.Left, y, area.Width, barHeight)
+        Using bmp As New Bitmap(CInt(area.Width * dpi / 100), CInt(area.Height * dpi / 100))
+            bmp.SetResolution(dpi, dpi)
+            Using g As Graphics = Graphics.FromImage(bmp)
+                g.Clear(Color.White)
+                g.TextRenderingHint = Text.TextRenderingHint.AntiAliasGridFit
+                ' Seven rows: the text lines take one each, the barcode the rest.
+                Dim lineHeight As Single = bmp.Height / 7.0F
+                Dim y As Single = 0
+                Dim fits As New StringFormat With {.Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap}
+                Using f As New Font("Arial", lineHeight * 0.7F, FontStyle.Bold, GraphicsUnit.Pixel)
+                    For Each line In top
+                        g.DrawString(line, f, Brushes.Black, New RectangleF(0, y, bmp.Width, lineHeight), fits)
+                        y += lineHeight
+                    Next
+                End Using
+                Dim barHeight As Single = bmp.Height - lineHeight * (top.Count + bottom.Count)
+                If barcode <> "" AndAlso barHeight > 0 Then
+                    Dim writer As New ZXing.BarcodeWriter With {.Format = ZXing.BarcodeFormat.CODE_128,
+                        .Options = New ZXing.Common.EncodingOptions With {.Width = bmp.Width, .Height = CInt(barHeight * 0.9F), .Margin = 0, .PureBarcode = True}}
+                    Using bar As Bitmap = writer.Write(barcode)
+                        g.DrawImageUnscaled(bar, (bmp.Width - bar.Width) \ 2, CInt(y + barHeight * 0.05F))
+                    End Using
+                    y += barHeight
+                End If
+                fits.Alignment = StringAlignment.Center
+                Using f As New Font("Arial", lineHeight * 0.65F, FontStyle.Regular, GraphicsUnit.Pixel)
+                    For Each line In bottom
+                        g.DrawString(line, f, Brushes.Black, New RectangleF(0, y, bmp.Width, lineHeight), fits)
+                        y += lineHeight
+                    Next
+                End Using
             End Using
-            y += barHeight
-        End If
-        Using f As New Font("Arial", lineHeight * 0.5F, FontStyle.Regular, GraphicsUnit.Point)
-            For Each line In bottom
-                e.Graphics.DrawString(line, f, Brushes.Black, New RectangleF(area.Left, y, area.Width, lineHeight), New StringFormat With {.Alignment = StringAlignment.Center, .FormatFlags = StringFormatFlags.NoWrap})
-                y += lineHeight
-            Next
+            e.Graphics.DrawImage(bmp, area)
         End Using
         e.HasMorePages = False
     End Sub

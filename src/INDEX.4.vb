@@ -110,7 +110,7 @@ Partial Public Class Index
         scale.Show()
     End Sub
 
-    Private Sub BarButtonItem19_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem19.ItemClick
+    Private Sub BarButtonItem19_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem19.ItemClick, BarButtonItem18.ItemClick
         Dim ProductLogss As New productLogsvb()
         ProductLogss.Owner = Me
         ProductLogss.MdiParent = Me
@@ -189,7 +189,7 @@ Partial Public Class Index
             Dim dt As DataTable = New DataTable
             Dim bb As String = Json.Item("data").ToString
             dt = JsonConvert.DeserializeObject(Of DataTable)(bb)
-            soletgoMsgGrid.DataSource = dt
+            zalritorMsgGrid.DataSource = dt
         Else
             MsgBox(Json.item("msg").ToString, MsgBoxStyle.Critical)
         End If
@@ -379,7 +379,7 @@ Partial Public Class Index
         Else
             MsgBox(result.Item("msg").ToString(), MsgBoxStyle.Critical)
         End If
-        soletgoMsgGrid.DataSource = msgDt
+        zalritorMsgGrid.DataSource = msgDt
 
     End Function
     Private Sub ShowOrderDetailToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShowOrderDetailToolStripMenuItem.Click
@@ -413,7 +413,7 @@ Partial Public Class Index
     ''' line replaces the still-empty value. A blank line in the middle stays as an empty entry:
     ''' "111", "", "222" gives "111,,222".
     ''' </summary>
-    Private Sub downordersBtn_Click(sender As Object, e As EventArgs) Handles downordersBtn.Click
+    Private Sub downordersBtn_Click(sender As Object, e As EventArgs) Handles downordersBtn.Click, downloadBymarketIdbtn.ItemClick
         Dim ordVal As String = ""
         Dim n As Integer = orderlistTxt.Lines.Count() - 1
         For i As Integer = 0 To n

@@ -27,7 +27,6 @@ Partial Class Index
     Friend WithEvents userNameTxt As DevExpress.XtraEditors.TextEdit
     Friend WithEvents SrcBtn As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents oIdTxt As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents soletgoMsgGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents GridColumn3 As DevExpress.XtraGrid.Columns.GridColumn

@@ -28,8 +28,6 @@ Partial Public Class Index
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     Dim osList As outScanList
-    Public Delegate Sub pbarcode(ByVal pscanData As String)
-    Delegate Sub comAsy(ByVal prspData As String)
 
 #Region "Close Form"
 
@@ -67,9 +65,10 @@ Partial Public Class Index
         ConstStr.scannerDt.Columns.Add("modelNumber")
         ConstStr.scannerDt.Columns.Add("serialNumber")
 
-        ' Registration runs on its own thread, so Load continues without waiting for it.
+        ' Registration runs on its own thread; Load waits for it, as the scale lookup below reads the scanners it lists.
         Dim thregesterScanner As New Thread(AddressOf regesterScanner)
         thregesterScanner.Start()
+        thregesterScanner.Join()
         Dim ZebraScaleSerialNumber As String = My.Settings.zebraScaleSn
         ' An empty serial means no scale is configured and all scale setup is skipped.
         If ZebraScaleSerialNumber = "" Then
@@ -110,6 +109,44 @@ Partial Public Class Index
             Return False
         End If
     End Function
+
+    ''' <summary>
+    ''' Opens the CoreScanner SDK (ConstStr.oc), lists the attached scanners into ConstStr.scannerDt and
+    ''' subcribedScanners, and registers for their barcode and other events (OnBarcodeEvent, IOEvent, CommandAsync).
+    ''' ConstStr.oc stays Nothing when the SDK can't be opened.
+    ''' </summary>
+    Private Sub regesterScanner()
+        Dim scannerTypes() As Short = {1}
+        Dim status As Integer = -1
+        Dim sdk As CCoreScannerClass
+        Try
+            sdk = New CCoreScannerClass
+            sdk.Open(0, scannerTypes, 1, status)
+        Catch ex As Exception
+            Exit Sub
+        End Try
+        If status <> 0 Then Exit Sub
+        ConstStr.oc = sdk
+        AddHandler ConstStr.oc.BarcodeEvent, AddressOf OnBarcodeEvent
+        AddHandler ConstStr.oc.IOEvent, AddressOf IOEvent
+        AddHandler ConstStr.oc.CommandResponseEvent, AddressOf CommandAsync
+
+        Dim scannerCount As Short
+        Dim scannerIds(254) As Integer
+        Dim outXML As String = ""
+        ConstStr.oc.GetScanners(scannerCount, scannerIds, outXML, status)
+        Dim serials As New List(Of String)
+        If status = 0 AndAlso outXML <> "" Then
+            For Each scanner In XDocument.Parse(outXML).Descendants("scanner")
+                Dim serial As String = If(scanner.Element("serialnumber")?.Value, "").Trim()
+                ConstStr.scannerDt.Rows.Add(If(scanner.Element("scannerID")?.Value, "").Trim(), If(scanner.Element("modelnumber")?.Value, "").Trim(), serial)
+                serials.Add(serial)
+            Next
+        End If
+        subcribedScanners = serials.ToArray()
+        ' 1001 REGISTER_FOR_EVENTS: barcode (1) and other (32) events.
+        ExecZebraScannerCommand(1001, "<inArgs><cmdArgs><arg-int>2</arg-int><arg-int>1,32</arg-int></cmdArgs></inArgs>")
+    End Sub
 
     ''' <summary>
     ''' Invoke runs processBarCode on the UI thread and blocks until it returns, so the scanner
@@ -409,7 +446,7 @@ Partial Public Class Index
 
     End Sub
 
-    Private Sub BarButtonItem1_ItemClick_1(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ProductListButton.ItemClick
+    Private Sub BarButtonItem1_ItemClick_1(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ProductListButton.ItemClick, BarButtonItem9.ItemClick, BarButtonItem10.ItemClick
         Dim Form As CallaLia.ProductList
         Form = New CallaLia.ProductList
         Form.Owner = Me

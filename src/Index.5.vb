@@ -466,7 +466,7 @@ Partial Public Class Index
     End Sub
 
     Private Sub msgStatus_SelectedIndexChanged(sender As Object, e As EventArgs) Handles msgStatus.SelectedIndexChanged
-        My.Settings.msgStatus = My.Settings.msgStatus
+        My.Settings.msgStatus = msgStatus.SelectedIndex
     End Sub
 
     Private Sub BarButtonItem51_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem51.ItemClick
@@ -485,7 +485,7 @@ Partial Public Class Index
         f.Show()
     End Sub
 
-    Private Sub BarButtonItem53_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem53.ItemClick
+    Private Sub BarButtonItem53_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem53.ItemClick, BarButtonItem5.ItemClick, BarButtonItem6.ItemClick, BarButtonItem7.ItemClick, BarButtonItem50.ItemClick
         Dim f As New newPo
         f.Owner = Me
         f.MdiParent = Me

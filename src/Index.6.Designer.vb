@@ -19,7 +19,7 @@ Partial Class Index
     Friend WithEvents RibbonPageGroup42 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents BarButtonItem72 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents RibbonPageGroup43 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents iomuDownloadBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents zenbetecDownloadBtn As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents iOrderSnTxt As DevExpress.XtraEditors.TextEdit
     Friend WithEvents BarButtonItem73 As DevExpress.XtraBars.BarButtonItem

@@ -286,7 +286,7 @@ Partial Public Class Index
         finance.Show()
     End Sub
 
-    Private Sub iomuDownloadBtn_Click(sender As Object, e As EventArgs) Handles iomuDownloadBtn.Click
+    Private Sub iomuDownloadBtn_Click(sender As Object, e As EventArgs) Handles zenbetecDownloadBtn.Click
         Dim orderSn As String = iOrderSnTxt.Text.Trim
         ' This local hides the form's storeId field, which this handler leaves unchanged. If no
         ' store is picked in the lookup, EditValue may be Nothing and is sent as is.

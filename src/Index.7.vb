@@ -171,6 +171,11 @@ Partial Public Class Index
 
         End If
     End Sub
+    Private Sub BarButtonItem86_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem86.ItemClick
+        ' "text Msg": the text message inbox panel.
+        smsPanel.Show()
+    End Sub
+
     Private Sub importBtn_ItemClick(sender As Object, e As ItemClickEventArgs) Handles importBtn.ItemClick
         ' Each click opens a new borderless MDI child. Existing instances are not reused.
         Dim addForm As importData = New importData

@@ -14,10 +14,8 @@ Imports DevExpress.XtraGrid.Views.Base
 Partial Public Class Index
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    Public Delegate Sub comAsy(dataStr As String)
     Public Delegate Sub getWeightDelegate()
     Public Delegate Sub loadNotifacation()
-    Public Delegate Sub pbarcode(barcode As String)
     Public Delegate Sub wtd(filterType As String)
 
 #Region "load image from server"

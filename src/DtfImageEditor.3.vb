@@ -297,7 +297,7 @@ Partial Public Class DtfImageEditor
         Dim cropArea As New Rectangle(minX, minY, maxX - minX, maxY - minY)
         Dim croppedBitmap As New Bitmap(cropArea.Width, cropArea.Height)
 
-        Using g As Graphics = Graphics.FromImage(croppedBitmap)
+        Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(croppedBitmap)
             g.DrawImage(originalBitmap, 0, 0, cropArea, GraphicsUnit.Pixel)
         End Using
 
@@ -352,7 +352,7 @@ Partial Public Class DtfImageEditor
         ' The sheet is 1000 px wide: 100 px on the left for the height ruler, 800 px for the
         ' image, and 100 px on the right.
         Dim TempFlyerImage As New Bitmap(1000, Height)
-        Dim TempFlyerGraphics As Graphics = Graphics.FromImage(TempFlyerImage)
+        Dim TempFlyerGraphics As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(TempFlyerImage)
         TempFlyerGraphics.TextRenderingHint = TextRenderingHint.AntiAlias
         TempFlyerImage.SetResolution(72, 72)
         TempFlyerGraphics.Clear(Color.White)
@@ -382,7 +382,7 @@ Partial Public Class DtfImageEditor
             Dim quantity As Integer = dr("quantity").ToString
 
             Dim TempFlyerImageInfo As New Bitmap(1000, oneDesignHeight + 120)
-            Dim TempFlyerGraphicsInfo As Graphics = Graphics.FromImage(TempFlyerImageInfo)
+            Dim TempFlyerGraphicsInfo As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(TempFlyerImageInfo)
             TempFlyerImageInfo.SetResolution(72, 72)
             TempFlyerGraphicsInfo.TextRenderingHint = TextRenderingHint.AntiAlias
 

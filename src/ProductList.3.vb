@@ -262,7 +262,7 @@ Partial Public Class ProductList
             WarehouseListLookUp.Properties.DisplayMember = "name"
         End If
 
-        For Each id In warehouse.Rows
+        For Each id As DataRow In warehouse.Rows
             Dim column1 As GridColumn = New DevExpress.XtraGrid.Columns.GridColumn()
             ' The column binds to the warehouse id, so stock appears only if the product data has
             ' a field named after that id.

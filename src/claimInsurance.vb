@@ -52,7 +52,7 @@ Public Class claimInsurance
             clistDt = Newtonsoft.Json.JsonConvert.DeserializeObject(Of DataTable)(clistStr)
             ' With exactly one match, its detail loads at once, before the list is bound.
             If clistDt.Rows.Count = 1 Then
-                getClaimDetail(clistDt(0)("id"))
+                getClaimDetail(clistDt.Rows(0)("id"))
             End If
             claimListGc.DataSource = clistDt
         Else

@@ -121,7 +121,7 @@ Partial Public Class ebayCase
                 ' When a search matches exactly one case, its details open at once, without a
                 ' double-click on the row.
                 If clistDt.Rows.Count = 1 Then 'only 1 record get the info
-                    getCaseInfo(clistDt(0)("id"))
+                    getCaseInfo(clistDt.Rows(0)("id"))
                 End If
                 cListGc.DataSource = clistDt
             Else

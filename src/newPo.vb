@@ -149,10 +149,10 @@ Public Class newPo
         ' Price starts empty on every new row, so the user must type one before saving. Row
         ' numbers in the message start at 0.
         For i As Integer = 0 To poProductsDt.Rows.Count - 1
-            If Not requiredFieldcheck("relatedSku", poProductsDt(i)("relatedSku").ToString, i) Then Exit Sub
-            If Not requiredFieldcheck("productName", poProductsDt(i)("productName").ToString, i) Then Exit Sub
-            If Not requiredFieldcheck("price", poProductsDt(i)("price").ToString, i) Then Exit Sub
-            If Not requiredFieldcheck("quantity", poProductsDt(i)("quantity").ToString, i) Then Exit Sub
+            If Not requiredFieldcheck("relatedSku", poProductsDt.Rows(i)("relatedSku").ToString, i) Then Exit Sub
+            If Not requiredFieldcheck("productName", poProductsDt.Rows(i)("productName").ToString, i) Then Exit Sub
+            If Not requiredFieldcheck("price", poProductsDt.Rows(i)("price").ToString, i) Then Exit Sub
+            If Not requiredFieldcheck("quantity", poProductsDt.Rows(i)("quantity").ToString, i) Then Exit Sub
         Next
 
         ' Newtonsoft writes a DataTable as an array with one object per row.

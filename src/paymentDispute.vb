@@ -80,7 +80,7 @@ Public Class paymentDispute
             clistDt = JsonConvert.DeserializeObject(Of DataTable)(jsonString)
             ' With exactly one match, its details open at once, before the grid is bound.
             If clistDt.Rows.Count = 1 Then
-                getDisputeDetail(clistDt(0)("id"))
+                getDisputeDetail(clistDt.Rows(0)("id"))
             End If
             disputeGc.DataSource = clistDt
         Else

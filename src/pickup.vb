@@ -245,11 +245,11 @@ Public Class pickup
                 For i = GoodsListDt.Rows.Count - 1 To 0 Step -1
                     ' Rows are matched on sku alone. A sku missing from the new data drops the row
                     ' from the grid.
-                    Dim dr As DataRow() = newData.Select("sku='" & GoodsListDt(i)("sku") & "'")
+                    Dim dr As DataRow() = newData.Select("sku='" & GoodsListDt.Rows(i)("sku") & "'")
 
 
                     If dr.Count() = 0 Then
-                        GoodsListDt(i).Delete()
+                        GoodsListDt.Rows(i).Delete()
 
 
                     End If

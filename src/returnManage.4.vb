@@ -66,7 +66,7 @@ Partial Public Class returnManage
             clistDt.Columns.Add("picture", Type.GetType("System.Byte[]"))
             ' A single match opens its detail at once, so no double-click is needed.
             If clistDt.Rows.Count = 1 Then
-                getReturnDetail(clistDt(0)("id"))
+                getReturnDetail(clistDt.Rows(0)("id"))
             End If
             Me.cListGc.DataSource = clistDt
         Else

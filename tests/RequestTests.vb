@@ -20,4 +20,15 @@ Public Class RequestTests
         Assert.False(res.status)
         Assert.Equal("action", res.errorCode)
     End Sub
+    <Fact>
+    Public Sub Getcbm_fills_the_three_lookups_from_one_post()
+        Dim category As New DevExpress.XtraEditors.SearchLookUpEdit(), supplier As New DevExpress.XtraEditors.SearchLookUpEdit(), brand As New DevExpress.XtraEditors.SearchLookUpEdit()
+        Dim boxes = Dialogs.Run(Sub() Call New callaliaRequest().Getcbm(category, supplier, brand))
+        Assert.Empty(boxes)
+        Assert.Equal("EnName", category.Properties.DisplayMember)
+        Assert.Equal("Apparel", CType(category.Properties.DataSource, DataTable).Rows(0)("EnName"))
+        Assert.Equal("BrandName", brand.Properties.DisplayMember)
+        Assert.Equal("supplierName", supplier.Properties.DisplayMember)
+        Assert.Equal(1, CType(supplier.Properties.DataSource, DataTable).Rows.Count)
+    End Sub
 End Class

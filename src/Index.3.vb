@@ -28,6 +28,8 @@ Partial Public Class Index
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     Dim osList As outScanList
+    Public Delegate Sub pbarcode(ByVal pscanData As String)
+    Delegate Sub comAsy(ByVal prspData As String)
 
 #Region "Close Form"
 

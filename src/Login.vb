@@ -89,7 +89,11 @@ Public Class Login
     Private Sub MainView_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Dim aspose = New Aspose.PSD.License()
-        aspose.SetLicense(Application.StartupPath & "\Aspose.Total.NET.lic")
+        Try
+            aspose.SetLicense(Application.StartupPath & "\Aspose.Total.NET.lic")
+        Catch ex As Exception
+            ' No licence in force: Aspose.PSD stays in its evaluation mode, and signing in goes on.
+        End Try
 
         '生成打印图片存放处
 

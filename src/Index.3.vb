@@ -43,8 +43,9 @@ Partial Public Class Index
             Catch ex As Exception
             End Try
         End If
-        ' Application.Exit also ends the hidden Login and outScan forms, not just this window.
-        Windows.Forms.Application.Exit()
+        ' Application.Exit also ends the hidden Login and outScan forms, not just this window. When this closing is
+        ' Application.Exit's own, it is not called again (Mono raises FormClosing again for each call).
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Windows.Forms.Application.Exit()
     End Sub
 #End Region
 

@@ -138,13 +138,13 @@ Partial Public Class Index
     End Sub
 
     ''' <summary>
-    ''' itemIdText must hold a value. EditValue of Nothing makes ToString throw before any request
-    ''' is sent.
+    ''' An empty itemIdText (EditValue Nothing) is sent as an empty id, and the server answers that it is
+    ''' required.
     ''' </summary>
     Private Sub BarButtonItem87_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem87.ItemClick
         'create tiktok product & list
 
-        Dim ebayItemId As String = itemIdText.EditValue.ToString()
+        Dim ebayItemId As String = Convert.ToString(itemIdText.EditValue)
         Dim lReqHas As New Dictionary(Of String, String)
         lReqHas.Add("action", "listTiktokProduct")
         lReqHas.Add("ebayItemId", ebayItemId)

@@ -340,7 +340,8 @@ Namespace StandInServer
                 goods.Add(New JObject From {
                     {"sku", sku}, {"cleanSku", sku}, {"legacyItemId", itemId},
                     {"title", If(Store.Text(t.SelectToken("Item.Title")) <> "", Store.Text(t.SelectToken("Item.Title")), If(listing Is Nothing, "", Store.Text(listing("Title"))))},
-                    {"orderQuantity", qty}, {"price", price}, {"transactionId", Store.Text(t("TransactionID"))},
+                    {"orderQuantity", qty}, {"price", price}, {"total", Math.Round(price * qty, 2)}, {"transactionId", Store.Text(t("TransactionID"))},
+                    {"lineItemId", If(Store.Text(t("TransactionID")) <> "", Store.Text(t("TransactionID")), Store.Text(mo("OrderID")) & "-" & (goods.Count + 1))},
                     {"imageUrl", If(pictures IsNot Nothing AndAlso pictures.Count > 0, Store.Text(pictures(0)), "")},
                     {"itemWebUrl", If(listing Is Nothing, "", Store.Text(listing.SelectToken("ListingDetails.ViewItemURL")))}})
             Next

@@ -423,9 +423,8 @@ Partial Public Class Index
                 ordVal = ordVal & "," & orderlistTxt.Lines(i)
             End If
         Next
-        ' An empty store picker converts to 0 and is rejected below. A non-numeric EditValue would
-        ' throw here instead.
-        Dim storeid As Integer = storelistLu.EditValue
+        ' An empty store picker (its EditValue starts as "") counts as 0 and is rejected below.
+        Dim storeid As Integer = Val(storelistLu.EditValue)
         If ordVal = "" Then
             MsgBox("MarketOrderId can not be empty!", MsgBoxStyle.OkOnly)
         ElseIf storeid = 0 Then

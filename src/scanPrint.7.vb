@@ -173,7 +173,7 @@ Partial Public Class scanPrint
         BulkPrintThread.Abort()
     End Sub
     Function getBulkThreadStatus()
-        Return BulkPrintThread.IsAlive
+        Return BulkPrintThread IsNot Nothing AndAlso BulkPrintThread.IsAlive
     End Function
     ''' <summary>
     ''' The progress text counts processed orders out of all rows in bulkOrderDt, not only printed

@@ -211,9 +211,9 @@ Partial Class scanPrint
         Me.buyerNoteTxt = New DevExpress.XtraEditors.MemoEdit()
         Me.GroupControl5 = New DevExpress.XtraEditors.GroupControl()
         Me.LabelControl6 = New DevExpress.XtraEditors.LabelControl()
-        Me.snTransBtn = New DevExpress.XtraEditors.SimpleButton()
-        Me.orderNoteAddBtn = New DevExpress.XtraEditors.SimpleButton()
         Me.sellerNoteDetailBtn = New DevExpress.XtraEditors.SimpleButton()
+        Me.orderNoteAddBtn = New DevExpress.XtraEditors.SimpleButton()
+        Me.snTransBtn = New DevExpress.XtraEditors.SimpleButton()
         Me.selllerNoteTxt = New DevExpress.XtraEditors.MemoEdit()
         Me.DockPanel1 = New DevExpress.XtraBars.Docking.DockPanel()
         Me.DockPanel1_Container = New DevExpress.XtraBars.Docking.ControlContainer()
@@ -1088,16 +1088,16 @@ Partial Class scanPrint
         '
         'ControlContainer4
         '
-        Me.ControlContainer4.Controls.Add(Me.GroupControl10)
         Me.ControlContainer4.Controls.Add(Me.GroupControl13)
+        Me.ControlContainer4.Controls.Add(Me.GroupControl10)
         Me.ControlContainer4.Location = New System.Drawing.Point(4, 23)
         Me.ControlContainer4.Size = New System.Drawing.Size(512, 233)
         Me.ControlContainer4.Name = "ControlContainer4"
         '
         'GroupControl10
         '
-        Me.GroupControl10.Controls.Add(Me.Label34)
         Me.GroupControl10.Controls.Add(Me.noteOrderIdList)
+        Me.GroupControl10.Controls.Add(Me.Label34)
         Me.GroupControl10.Dock = System.Windows.Forms.DockStyle.Left
         Me.GroupControl10.Size = New System.Drawing.Size(160, 230)
         Me.GroupControl10.Text = "Orders"
@@ -1118,9 +1118,9 @@ Partial Class scanPrint
         '
         'GroupControl13
         '
+        Me.GroupControl13.Controls.Add(Me.sellerNoteTxt)
         Me.GroupControl13.Controls.Add(Me.Label35)
         Me.GroupControl13.Controls.Add(Me.NoteSubmitBtn)
-        Me.GroupControl13.Controls.Add(Me.sellerNoteTxt)
         Me.GroupControl13.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GroupControl13.Text = "Note"
         Me.GroupControl13.Name = "GroupControl13"
@@ -1541,7 +1541,7 @@ Partial Class scanPrint
         Me.GroupControl1.Controls.Add(Me.selectSummary)
         Me.GroupControl1.Controls.Add(Me.ProgressPanel1)
         Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl1.Size = New System.Drawing.Size(440, 860)
+        Me.GroupControl1.Size = New System.Drawing.Size(420, 820)
         Me.GroupControl1.Text = "Scan"
         Me.GroupControl1.Name = "GroupControl1"
         '
@@ -1571,7 +1571,7 @@ Partial Class scanPrint
         'StoresLookUp
         '
         Me.StoresLookUp.Location = New System.Drawing.Point(212, 28)
-        Me.StoresLookUp.Size = New System.Drawing.Size(218, 20)
+        Me.StoresLookUp.Size = New System.Drawing.Size(198, 20)
         Me.StoresLookUp.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.StoresLookUp.Properties.NullText = "Stores"
         Me.StoresLookUp.Properties.View = Me.GridView5
@@ -1674,7 +1674,7 @@ Partial Class scanPrint
         'skuTxt
         '
         Me.skuTxt.Location = New System.Drawing.Point(8, 86)
-        Me.skuTxt.Size = New System.Drawing.Size(262, 26)
+        Me.skuTxt.Size = New System.Drawing.Size(242, 26)
         Me.skuTxt.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold)
         Me.skuTxt.Properties.Appearance.Options.UseFont = True
         Me.skuTxt.Properties.NullValuePrompt = "SKU / UPC / Order Id"
@@ -1683,7 +1683,7 @@ Partial Class scanPrint
         '
         'searchBtn
         '
-        Me.searchBtn.Location = New System.Drawing.Point(276, 87)
+        Me.searchBtn.Location = New System.Drawing.Point(256, 87)
         Me.searchBtn.Size = New System.Drawing.Size(74, 24)
         Me.searchBtn.Text = "Search(F8)"
         Me.searchBtn.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
@@ -1691,7 +1691,7 @@ Partial Class scanPrint
         '
         'ClearBtn
         '
-        Me.ClearBtn.Location = New System.Drawing.Point(354, 87)
+        Me.ClearBtn.Location = New System.Drawing.Point(334, 87)
         Me.ClearBtn.Size = New System.Drawing.Size(36, 24)
         Me.ClearBtn.Text = "Clr"
         Me.ClearBtn.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
@@ -1699,7 +1699,7 @@ Partial Class scanPrint
         '
         'NextBtn
         '
-        Me.NextBtn.Location = New System.Drawing.Point(394, 87)
+        Me.NextBtn.Location = New System.Drawing.Point(374, 87)
         Me.NextBtn.Size = New System.Drawing.Size(38, 24)
         Me.NextBtn.Text = "Next"
         Me.NextBtn.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
@@ -1752,7 +1752,7 @@ Partial Class scanPrint
         '
         Me.orderIdList.MainView = Me.GridView1
         Me.orderIdList.Location = New System.Drawing.Point(2, 168)
-        Me.orderIdList.Size = New System.Drawing.Size(436, 660)
+        Me.orderIdList.Size = New System.Drawing.Size(416, 622)
         Me.orderIdList.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.orderIdList.ContextMenuStrip = Me.orderListScrip
         Me.orderIdList.Name = "orderIdList"
@@ -1859,7 +1859,7 @@ Partial Class scanPrint
         '
         'selectSummary
         '
-        Me.selectSummary.Location = New System.Drawing.Point(8, 834)
+        Me.selectSummary.Location = New System.Drawing.Point(8, 796)
         Me.selectSummary.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.selectSummary.Text = ""
         Me.selectSummary.Name = "selectSummary"
@@ -2114,7 +2114,7 @@ Partial Class scanPrint
         Me.GroupControl7.Controls.Add(Me.addrTxt)
         Me.GroupControl7.Controls.Add(Me.InternationalTxt)
         Me.GroupControl7.Dock = System.Windows.Forms.DockStyle.Right
-        Me.GroupControl7.Size = New System.Drawing.Size(230, 122)
+        Me.GroupControl7.Size = New System.Drawing.Size(200, 122)
         Me.GroupControl7.Text = "Ship To"
         Me.GroupControl7.Name = "GroupControl7"
         '
@@ -2463,6 +2463,7 @@ Partial Class scanPrint
         '
         'serviceDetailTxt
         '
+        Me.serviceDetailTxt.BackColor = System.Drawing.Color.SteelBlue
         Me.serviceDetailTxt.Location = New System.Drawing.Point(8, 146)
         Me.serviceDetailTxt.Size = New System.Drawing.Size(480, 30)
         Me.serviceDetailTxt.Text = ""
@@ -2615,8 +2616,8 @@ Partial Class scanPrint
         '
         'GroupControl2
         '
-        Me.GroupControl2.Controls.Add(Me.GroupBox1)
         Me.GroupControl2.Controls.Add(Me.orderGoodsDgv)
+        Me.GroupControl2.Controls.Add(Me.GroupBox1)
         Me.GroupControl2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GroupControl2.Text = "Goods"
         Me.GroupControl2.Name = "GroupControl2"
@@ -2851,7 +2852,7 @@ Partial Class scanPrint
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 100.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 120.0!))
         Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Right
-        Me.TableLayoutPanel1.Size = New System.Drawing.Size(420, 860)
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(370, 820)
         Me.TableLayoutPanel1.ColumnCount = 1
         Me.TableLayoutPanel1.RowCount = 5
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
@@ -2955,26 +2956,29 @@ Partial Class scanPrint
         Me.GroupControl9.Controls.Add(Me.msgTransBtn)
         Me.GroupControl9.Controls.Add(Me.lastMessageTxt)
         Me.GroupControl9.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl9.Size = New System.Drawing.Size(364, 130)
         Me.GroupControl9.Text = "Last Message"
         Me.GroupControl9.Name = "GroupControl9"
         '
         'lastMessageDate
         '
-        Me.lastMessageDate.Dock = System.Windows.Forms.DockStyle.Top
+        Me.lastMessageDate.Location = New System.Drawing.Point(6, 26)
         Me.lastMessageDate.Text = ""
         Me.lastMessageDate.Name = "lastMessageDate"
         '
         'msgTransBtn
         '
-        Me.msgTransBtn.Location = New System.Drawing.Point(0, 0)
-        Me.msgTransBtn.Size = New System.Drawing.Size(60, 24)
+        Me.msgTransBtn.Location = New System.Drawing.Point(294, 21)
+        Me.msgTransBtn.Size = New System.Drawing.Size(64, 24)
         Me.msgTransBtn.Text = "Translate"
-        Me.msgTransBtn.Dock = System.Windows.Forms.DockStyle.Right
+        Me.msgTransBtn.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.msgTransBtn.Name = "msgTransBtn"
         '
         'lastMessageTxt
         '
-        Me.lastMessageTxt.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lastMessageTxt.Location = New System.Drawing.Point(4, 48)
+        Me.lastMessageTxt.Size = New System.Drawing.Size(356, 78)
+        Me.lastMessageTxt.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.lastMessageTxt.Properties.ReadOnly = True
         Me.lastMessageTxt.Name = "lastMessageTxt"
         '
@@ -2983,67 +2987,73 @@ Partial Class scanPrint
         Me.GroupControl6.Controls.Add(Me.bnTransBtn)
         Me.GroupControl6.Controls.Add(Me.buyerNoteTxt)
         Me.GroupControl6.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl6.Size = New System.Drawing.Size(364, 100)
         Me.GroupControl6.Text = "Buyer Note"
         Me.GroupControl6.Name = "GroupControl6"
         '
         'bnTransBtn
         '
-        Me.bnTransBtn.Location = New System.Drawing.Point(0, 0)
-        Me.bnTransBtn.Size = New System.Drawing.Size(60, 24)
+        Me.bnTransBtn.Location = New System.Drawing.Point(294, 21)
+        Me.bnTransBtn.Size = New System.Drawing.Size(64, 24)
         Me.bnTransBtn.Text = "Translate"
-        Me.bnTransBtn.Dock = System.Windows.Forms.DockStyle.Right
+        Me.bnTransBtn.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.bnTransBtn.Name = "bnTransBtn"
         '
         'buyerNoteTxt
         '
-        Me.buyerNoteTxt.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.buyerNoteTxt.Location = New System.Drawing.Point(4, 48)
+        Me.buyerNoteTxt.Size = New System.Drawing.Size(356, 48)
+        Me.buyerNoteTxt.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.buyerNoteTxt.Properties.ReadOnly = True
         Me.buyerNoteTxt.Name = "buyerNoteTxt"
         '
         'GroupControl5
         '
         Me.GroupControl5.Controls.Add(Me.LabelControl6)
-        Me.GroupControl5.Controls.Add(Me.snTransBtn)
-        Me.GroupControl5.Controls.Add(Me.orderNoteAddBtn)
         Me.GroupControl5.Controls.Add(Me.sellerNoteDetailBtn)
+        Me.GroupControl5.Controls.Add(Me.orderNoteAddBtn)
+        Me.GroupControl5.Controls.Add(Me.snTransBtn)
         Me.GroupControl5.Controls.Add(Me.selllerNoteTxt)
         Me.GroupControl5.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl5.Size = New System.Drawing.Size(364, 120)
         Me.GroupControl5.Text = "Seller Note"
         Me.GroupControl5.Name = "GroupControl5"
         '
         'LabelControl6
         '
-        Me.LabelControl6.Dock = System.Windows.Forms.DockStyle.Top
-        Me.LabelControl6.Text = "Latest note of the order (all notes: Detail)"
+        Me.LabelControl6.Location = New System.Drawing.Point(6, 26)
+        Me.LabelControl6.Text = "Last note:"
         Me.LabelControl6.Name = "LabelControl6"
-        '
-        'snTransBtn
-        '
-        Me.snTransBtn.Location = New System.Drawing.Point(0, 0)
-        Me.snTransBtn.Size = New System.Drawing.Size(60, 24)
-        Me.snTransBtn.Text = "Translate"
-        Me.snTransBtn.Dock = System.Windows.Forms.DockStyle.Right
-        Me.snTransBtn.Name = "snTransBtn"
-        '
-        'orderNoteAddBtn
-        '
-        Me.orderNoteAddBtn.Location = New System.Drawing.Point(0, 0)
-        Me.orderNoteAddBtn.Size = New System.Drawing.Size(50, 24)
-        Me.orderNoteAddBtn.Text = "Add"
-        Me.orderNoteAddBtn.Dock = System.Windows.Forms.DockStyle.Right
-        Me.orderNoteAddBtn.Name = "orderNoteAddBtn"
         '
         'sellerNoteDetailBtn
         '
-        Me.sellerNoteDetailBtn.Location = New System.Drawing.Point(0, 0)
-        Me.sellerNoteDetailBtn.Size = New System.Drawing.Size(50, 24)
+        Me.sellerNoteDetailBtn.Location = New System.Drawing.Point(166, 21)
+        Me.sellerNoteDetailBtn.Size = New System.Drawing.Size(60, 24)
         Me.sellerNoteDetailBtn.Text = "Detail"
-        Me.sellerNoteDetailBtn.Dock = System.Windows.Forms.DockStyle.Right
+        Me.sellerNoteDetailBtn.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.sellerNoteDetailBtn.Name = "sellerNoteDetailBtn"
+        '
+        'orderNoteAddBtn
+        '
+        Me.orderNoteAddBtn.Location = New System.Drawing.Point(230, 21)
+        Me.orderNoteAddBtn.Size = New System.Drawing.Size(60, 24)
+        Me.orderNoteAddBtn.Text = "Add"
+        Me.orderNoteAddBtn.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.orderNoteAddBtn.Name = "orderNoteAddBtn"
+        '
+        'snTransBtn
+        '
+        Me.snTransBtn.Location = New System.Drawing.Point(294, 21)
+        Me.snTransBtn.Size = New System.Drawing.Size(64, 24)
+        Me.snTransBtn.Text = "Translate"
+        Me.snTransBtn.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.snTransBtn.Name = "snTransBtn"
         '
         'selllerNoteTxt
         '
-        Me.selllerNoteTxt.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.selllerNoteTxt.Location = New System.Drawing.Point(4, 48)
+        Me.selllerNoteTxt.Size = New System.Drawing.Size(356, 68)
+        Me.selllerNoteTxt.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.selllerNoteTxt.Properties.ReadOnly = True
         Me.selllerNoteTxt.Name = "selllerNoteTxt"
         '
@@ -3051,7 +3061,7 @@ Partial Class scanPrint
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1420, 860)
+        Me.ClientSize = New System.Drawing.Size(1350, 820)
         Me.Controls.Add(Me.GroupControl2)
         Me.Controls.Add(Me.GroupControl4)
         Me.Controls.Add(Me.GroupControl8)

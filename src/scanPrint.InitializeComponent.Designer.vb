@@ -256,8 +256,8 @@ Partial Class scanPrint
         Me.printSumaryBtn = New DevExpress.XtraEditors.SimpleButton()
         Me.printReportCheck = New DevExpress.XtraEditors.CheckEdit()
         Me.printerNameLabel = New System.Windows.Forms.Label()
-        Me.orderPrintStatus = New DevExpress.XtraEditors.ProgressBarControl()
         Me.progressTxt = New DevExpress.XtraEditors.LabelControl()
+        Me.orderPrintStatus = New DevExpress.XtraEditors.ProgressBarControl()
         Me.bulkPrintGc = New DevExpress.XtraGrid.GridControl()
         Me.GridView4 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.GridColumn41 = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -738,8 +738,8 @@ Partial Class scanPrint
         Me.GroupControl12.Controls.Add(Me.printSumaryBtn)
         Me.GroupControl12.Controls.Add(Me.printReportCheck)
         Me.GroupControl12.Controls.Add(Me.printerNameLabel)
-        Me.GroupControl12.Controls.Add(Me.orderPrintStatus)
         Me.GroupControl12.Controls.Add(Me.progressTxt)
+        Me.GroupControl12.Controls.Add(Me.orderPrintStatus)
         Me.GroupControl12.Controls.Add(Me.bulkPrintGc)
         Me.GroupControl12.Controls.Add(Me.bulkPrintLoading)
         Me.GroupControl12.Dock = System.Windows.Forms.DockStyle.Fill
@@ -788,19 +788,17 @@ Partial Class scanPrint
         Me.printerNameLabel.Text = "Printer:"
         Me.printerNameLabel.Name = "printerNameLabel"
         '
-        'orderPrintStatus
-        '
-        Me.orderPrintStatus.Location = New System.Drawing.Point(700, 29)
-        Me.orderPrintStatus.Size = New System.Drawing.Size(220, 20)
-        Me.orderPrintStatus.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Me.orderPrintStatus.Name = "orderPrintStatus"
-        '
         'progressTxt
         '
-        Me.progressTxt.Location = New System.Drawing.Point(926, 32)
-        Me.progressTxt.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.progressTxt.Location = New System.Drawing.Point(600, 32)
         Me.progressTxt.Text = ""
         Me.progressTxt.Name = "progressTxt"
+        '
+        'orderPrintStatus
+        '
+        Me.orderPrintStatus.Location = New System.Drawing.Point(780, 29)
+        Me.orderPrintStatus.Size = New System.Drawing.Size(220, 20)
+        Me.orderPrintStatus.Name = "orderPrintStatus"
         '
         'bulkPrintGc
         '

@@ -1,7 +1,7 @@
 ' Stand-in server: the api.php actions of the scan-and-print screen (scanPrint) and of its label job (labelJob):
 ' finding orders by a scanned code, bulk order info, creating shipping labels (a shipment row and a 4 x 6 inch label
 ' picture the server keeps in its files and serves by URL), the preferred and the smart-picked shipping service,
-' carrier rules for a set of goods, re-verifying an order's goods and seller notes.
+' carrier rules for a set of goods, re-verifying an order's goods, seller notes, and marking a shipped order pre-printed.
 ' Orders are the "orders" rows, kept in the shape of the orderDetail reply (mainOrderId, orderStatusId,
 ' buyerAddress{...}, shipping{...}, orderGoods[...], orderNotes{...}, orderLogs[...]); labels are "shipments" rows.
 Imports System.Drawing
@@ -435,7 +435,7 @@ Namespace StandInServer
                 {"weight", weight}, {"length", length}, {"width", width}, {"height", height},
                 {"signatureRequired", If(req.Field("signatureRequired") = "1", "1", "0")},
                 {"note", req.Field("printNote")}, {"reference", mainId}, {"cost", ScanMoney(rate)},
-                {"labelType", "image"}, {"labelUrl", ""}, {"printDateTime", ScanNow()}, {"prePrintType", prePrint},
+                {"labelType", "image"}, {"labelUrl", ""}, {"printDateTime", ScanNow()}, {"prePrintType", prePrint}, {"prePrintGoods", req.Field("prePrintGoods")},
                 {"fromAddress", String.Join(", ", fromLines)}, {"toAddress", String.Join(", ", toLines)}}
             Dim id = Store.Add("shipments", row)
             row("labelUrl") = Store.SaveFile("CallaLia/image/labels", "label_" & id & ".png", DrawShippingLabel(row, fromLines, toLines))
@@ -456,7 +456,7 @@ Namespace StandInServer
             End If
 
             Dim statusId = If(prePrint = "0", "2", prePrint)
-            Dim statusName = If(prePrint = "5", "PrePrint-Normal", If(prePrint = "6", "PrePrint-outOfStock", If(prePrint = "7", "PrePrint-missingInfo", "Paid & Shipped")))
+            Dim statusName = ScanPrePrintName(prePrint)
             For Each o In group
                 o("orderStatusId") = statusId
                 o("orderStatusName") = statusName
@@ -482,6 +482,40 @@ Namespace StandInServer
                     {"international", international}, {"labelNote", req.Field("printNote")}}},
                 {"address", New JObject From {{"carrierRoute", ""}, {"fromAddress", row("fromAddress")}, {"toAddress", row("toAddress")}}},
                 {"goods", goods}, {"newCarrierRule", newRule}, {"newCarrierRuleMsg", newRuleMsg}}, "label printed! tracking number " & tracking)
+        End Function
+
+        Private Shared Function ScanPrePrintName(prePrint As String) As String
+            Return If(prePrint = "5", "PrePrint-Normal", If(prePrint = "6", "PrePrint-outOfStock", If(prePrint = "7", "PrePrint-missingInfo", "Paid & Shipped")))
+        End Function
+
+        ''' <summary>
+        ''' prePrintLabel (in scanPrint's pre-print panel): an order shipped with a label becomes pre-printed instead
+        ''' (prePrintType 5 normal, 6 out of stock with prePrintGoods [{id, availableQty, note}], 7 missing
+        ''' information): its goods are not sent yet and its label is kept for when they are.
+        ''' </summary>
+        <Action("changeToElectricLabel")>
+        Public Shared Function ChangeToElectricLabel(req As Incoming) As JObject
+            Dim group = ScanFindGroup(req.Field("orderId"))
+            If group Is Nothing Then Return Fail("order not found!", "notFound")
+            Dim prePrint = req.Field("prePrintType")
+            If prePrint <> "5" AndAlso prePrint <> "6" AndAlso prePrint <> "7" Then Return Fail("Please select the reason of preprint!", "prePrintType")
+            If prePrint = "6" AndAlso req.Field("prePrintGoods").Trim() = "" Then Return Fail("missing out of stock goods inforamtion", "prePrintGoods")
+            Dim mainId = ScanMainId(group(0))
+            Dim label = Store.Rows("shipments", "orderId", mainId).LastOrDefault(Function(s) Store.Text(s("void")) <> "1" AndAlso Store.Text(s("isReturnLabel")) <> "1")
+            If label Is Nothing Then Return Fail("order " & mainId & " has no shipping label!", "label")
+            label("prePrintType") = prePrint
+            If prePrint = "6" Then label("prePrintGoods") = req.Field("prePrintGoods")
+            Store.Save("shipments")
+            For Each o In group
+                o("orderStatusId") = prePrint
+                o("orderStatusName") = ScanPrePrintName(prePrint)
+                For Each g As JObject In ScanArr(o, "orderGoods").OfType(Of JObject)()
+                    g("sentQuantity") = "0"
+                Next
+                ScanLog(o, "changeToElectricLabel", ScanPrePrintName(prePrint) & " " & Store.Text(label("shipmentTrackingNumber")), req)
+            Next
+            Store.Save("orders")
+            Return Ok(mainId, "order " & mainId & " is " & ScanPrePrintName(prePrint))
         End Function
 
         ''' <summary>Interleaved 2 of 5 bars (narrow 0, wide 1) of the digits 0-9.</summary>

@@ -56,7 +56,7 @@ Partial Public Class scanPrint
     Dim TrackingRequiredCt As Integer = 0
     Dim stopActive As Boolean = False
     Dim PageId As Integer = 1
-    Public showScaleweight As Boolean = True
+    Public Shared showScaleweight As Boolean = True
 
 
     Dim feedbackDt As New DataTable

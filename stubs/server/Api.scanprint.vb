@@ -3,7 +3,8 @@
 ' picture the server keeps in its files and serves by URL), the preferred and the smart-picked shipping service,
 ' carrier rules for a set of goods, re-verifying an order's goods, seller notes, and marking a shipped order pre-printed.
 ' Orders are the "orders" rows, kept in the shape of the orderDetail reply (mainOrderId, orderStatusId,
-' buyerAddress{...}, shipping{...}, orderGoods[...], orderNotes{...}, orderLogs[...]); labels are "shipments" rows.
+' buyerAddress{...}, shipping{...}, orderGoods[...], orderNotes{...}, orderLogs[...]) and read as orderDetail answers
+' them (the goods with their products' facts, the package, the notes...); labels are "shipments" rows.
 Imports System.Drawing
 Imports System.Drawing.Imaging
 
@@ -46,13 +47,20 @@ Namespace StandInServer
             Return ScanGroup(ScanMainId(order))
         End Function
 
-        ''' <summary>Units of a goods line still to ship.</summary>
-        Private Shared Function ScanExpect(g As JObject) As Integer
-            Return CInt(Math.Max(0, Val(Store.Text(g("shipQuantity"))) - Val(Store.Text(g("sentQuantity")))))
+        ''' <summary>Units a goods line ships: its shipQuantity, else its quantity times its pack (as orderDetail reckons it).</summary>
+        Private Shared Function ScanShipQty(g As JObject) As Integer
+            If Store.Text(g("shipQuantity")) <> "" Then Return CInt(Val(Store.Text(g("shipQuantity"))))
+            Return CInt(Math.Max(1, Val(Store.Text(g("orderQuantity")))) * Math.Max(1, Val(Store.Text(g("pack")))))
         End Function
 
-        Private Shared Function ScanGoods(group As List(Of JObject)) As List(Of JObject)
-            Return group.SelectMany(Function(o) ScanArr(o, "orderGoods").OfType(Of JObject)()).ToList()
+        ''' <summary>Units of a goods line still to ship.</summary>
+        Private Shared Function ScanExpect(g As JObject) As Integer
+            Return CInt(Math.Max(0, ScanShipQty(g) - Val(Store.Text(g("sentQuantity")))))
+        End Function
+
+        ''' <summary>The goods lines of an order as orderDetail answers them.</summary>
+        Private Shared Function ScanGoods(detail As JObject) As List(Of JObject)
+            Return ScanArr(detail, "orderGoods").OfType(Of JObject)().ToList()
         End Function
 
         Private Shared Function ScanSku(g As JObject) As String
@@ -76,8 +84,8 @@ Namespace StandInServer
                                Select(Function(g) g.Key & "*" & g.Sum(Function(x) x.Value)))
         End Function
 
-        Private Shared Function ScanGroupGoodsKey(group As List(Of JObject)) As String
-            Return ScanGoodsKey(ScanGoods(group).Where(Function(g) ScanExpect(g) > 0).
+        Private Shared Function ScanGroupGoodsKey(detail As JObject) As String
+            Return ScanGoodsKey(ScanGoods(detail).Where(Function(g) ScanExpect(g) > 0).
                                 Select(Function(g) New KeyValuePair(Of String, Integer)(ScanSku(g), ScanExpect(g))))
         End Function
 
@@ -105,6 +113,29 @@ Namespace StandInServer
             Return Ok(order.DeepClone())
         End Function
 
+        ''' <summary>The orderDetail data of an order; Nothing, with the failed reply in err, when there is none.</summary>
+        Private Shared Function ScanDetail(orderId As String, req As Incoming, ByRef err As JObject) As JObject
+            Dim r = ScanOrderDetail(orderId, req)
+            If Not CBool(r("status")) Then
+                err = r
+                Return Nothing
+            End If
+            Return CType(r("data"), JObject)
+        End Function
+
+        ''' <summary>The upc of a goods line: its own, else its product's.</summary>
+        Private Shared Function ScanUpc(g As JObject) As String
+            If Store.Text(g("upc")) <> "" Then Return Store.Text(g("upc"))
+            Dim p = Store.Find("products", "sku", ScanSku(g))
+            Return If(p Is Nothing, "", Store.Text(p("upc")))
+        End Function
+
+        ''' <summary>The package of an order's detail: weight (ounces), length, width, height.</summary>
+        Private Shared Function ScanPackage(detail As JObject) As Double()
+            Dim ship = ScanObj(detail, "shipping")
+            Return {Val(Store.Text(ship("weight"))), Val(Store.Text(ship("length"))), Val(Store.Text(ship("width"))), Val(Store.Text(ship("height")))}
+        End Function
+
         ''' <summary>
         ''' scanPrint: the orders (by main order) holding the scanned code - a sku, a upc or an order id - in the order
         ''' status asked for, one page of them, with the first one's orderDetail, the labels printed today and the count.
@@ -116,40 +147,40 @@ Namespace StandInServer
             If keyword = "" Then Return Fail("SKU / UPC Can not be empty!", "keyword")
             Dim status = req.Field("orderStatusId")
             Dim storeId = req.Field("storeId")
-            Dim groups = Store.Table("orders").OfType(Of JObject)().
-                Where(Function(o) status = "" OrElse Store.Text(o("orderStatusId")) = status).
-                Where(Function(o) storeId = "" OrElse Store.Text(o("soldStoreId")) = storeId).
-                GroupBy(Function(o) ScanMainId(o)).ToList()
-
+            Dim details As New Dictionary(Of String, JObject)
             Dim found As New List(Of JObject)
-            For Each grp In groups
-                Dim group = grp.ToList()
-                Dim goods = ScanGoods(group).Where(Function(g) ScanExpect(g) > 0).ToList()
+            For Each mainId In Store.Table("orders").OfType(Of JObject)().Select(Function(o) ScanMainId(o)).Distinct().ToList()
+                Dim err As JObject = Nothing
+                Dim d = ScanDetail(mainId, req, err)
+                If d Is Nothing Then Continue For
+                If status <> "" AndAlso Store.Text(d("orderStatusId")) <> status Then Continue For
+                If storeId <> "" AndAlso Store.Text(d("soldStoreId")) <> storeId Then Continue For
+                Dim goods = ScanGoods(d).Where(Function(g) ScanExpect(g) > 0).ToList()
                 Dim hit As List(Of JObject)
                 Select Case codeType
                     Case "orderId"
-                        If Not group.Any(Function(o) Store.Text(o("id")) = keyword OrElse Store.Text(o("orderId")) = keyword) Then Continue For
+                        Dim ids = Store.Text(d("orderString")).Split(","c).Select(Function(x) x.Trim()).ToList()
+                        If Not ids.Contains(keyword) AndAlso mainId <> keyword Then Continue For
                         hit = goods
                     Case "upc"
-                        hit = goods.Where(Function(g) String.Equals(Store.Text(g("upc")), keyword, StringComparison.OrdinalIgnoreCase)).ToList()
+                        hit = goods.Where(Function(g) String.Equals(ScanUpc(g), keyword, StringComparison.OrdinalIgnoreCase)).ToList()
                     Case Else
                         hit = goods.Where(Function(g) String.Equals(ScanSku(g), keyword, StringComparison.OrdinalIgnoreCase) OrElse
                                                       String.Equals(Store.Text(g("sku")), keyword, StringComparison.OrdinalIgnoreCase)).ToList()
                 End Select
                 If hit.Count = 0 Then Continue For
-                Dim main = If(group.FirstOrDefault(Function(o) Store.Text(o("id")) = grp.Key), group(0))
-                Dim shop = Store.Find("stores", "id", Store.Text(main("soldStoreId")))
-                Dim itemQty = goods.Sum(Function(g) ScanExpect(g))
+                details(mainId) = d
+                Dim shop = Store.Find("stores", "id", Store.Text(d("soldStoreId")))
                 found.Add(New JObject From {
-                    {"orderId", grp.Key},
-                    {"time", Store.Text(main("creationDate"))},
+                    {"orderId", mainId},
+                    {"time", Store.Text(d("creationDate"))},
                     {"shipQuantity", hit.Sum(Function(g) ScanExpect(g))},
-                    {"itemQty", itemQty},
+                    {"itemQty", goods.Sum(Function(g) ScanExpect(g))},
                     {"skuQty", goods.Select(Function(g) ScanSku(g).ToUpperInvariant()).Distinct().Count()},
-                    {"sellerId", If(shop Is Nothing, Store.Text(main("storeName")), Store.Text(shop("userId")))},
-                    {"shipCost", Store.Text(ScanObj(main, "shipping")("cost"))},
-                    {"expedite", If(Store.Text(main("expedite")) = "", "0", Store.Text(main("expedite")))},
-                    {"countryCode", Store.Text(ScanObj(main, "buyerAddress")("countryCode"))}})
+                    {"sellerId", If(shop Is Nothing, Store.Text(d("storeName")), Store.Text(shop("userId")))},
+                    {"shipCost", Store.Text(ScanObj(d, "shipping")("cost"))},
+                    {"expedite", If(Store.Text(d("expedite")) = "", "0", Store.Text(d("expedite")))},
+                    {"countryCode", Store.Text(ScanObj(d, "buyerAddress")("countryCode"))}})
             Next
 
             Dim totalQty = req.Field("totalOrderQty").Replace(" ", "")
@@ -170,14 +201,12 @@ Namespace StandInServer
             Dim pageCount = CInt(Math.Ceiling(found.Count / size))
             Dim page = CInt(Math.Min(pageCount, Math.Max(1, Val(req.Field("page")))))
             Dim rows = found.Skip((page - 1) * size).Take(size).ToList()
-            Dim first = ScanOrderDetail(Store.Text(rows(0)("orderId")), req)
-            If Not CBool(first("status")) Then Return first
             Dim today = DateTime.Now.ToString("yyyy-MM-dd")
             Dim printedToday = Store.Table("shipments").OfType(Of JObject)().Count(
                 Function(s) Store.Text(s("printDateTime")).StartsWith(today) AndAlso Store.Text(s("isReturnLabel")) <> "1" AndAlso Store.Text(s("void")) <> "1")
             Return Ok(New JObject From {
                 {"orderList", New JArray(rows)},
-                {"firstOrderInfo", first("data")},
+                {"firstOrderInfo", details(Store.Text(rows(0)("orderId")))},
                 {"today", printedToday},
                 {"total", found.Count},
                 {"page", New JObject From {{"page", page}, {"pageCount", pageCount}, {"pageSize", size}}}})
@@ -193,13 +222,13 @@ Namespace StandInServer
             If ids.Count = 0 Then Return Fail("Please select the orders!", "orderIds")
             Dim rows As New JArray, rates As New JArray
             For Each id In ids
-                Dim group = ScanFindGroup(id)
-                If group Is Nothing Then Return Fail("order " & id & " not found!", "notFound")
-                Dim order = If(group.FirstOrDefault(Function(o) Store.Text(o("id")) = id), group(0))
+                Dim err As JObject = Nothing
+                Dim order = ScanDetail(id, req, err)
+                If order Is Nothing Then Return err
                 Dim ship = ScanObj(order, "shipping"), addr = ScanObj(order, "buyerAddress"), notes = ScanObj(order, "orderNotes")
                 Dim lastMsg = ScanObj(ScanObj(order, "platformMsg"), "lastMsg")
                 Dim sellerNotes = ScanArr(notes, "sellerNotes")
-                Dim oz = Val(Store.Text(ship("weight"))), l = Val(Store.Text(ship("length"))), w = Val(Store.Text(ship("width"))), h = Val(Store.Text(ship("height")))
+                Dim pkg = ScanPackage(order)
                 rows.Add(New JObject From {
                     {"orderId", id}, {"chanelId", Store.Text(ship("priorityChanel"))}, {"weight", Store.Text(ship("weight"))},
                     {"width", Store.Text(ship("width"))}, {"height", Store.Text(ship("height"))}, {"length", Store.Text(ship("length"))},
@@ -207,7 +236,7 @@ Namespace StandInServer
                     {"deliveryCost", Store.Text(order("deliveryCost"))},
                     {"cityStateCountry", String.Join(",", {Store.Text(addr("city")), Store.Text(addr("stateOrProvince")), Store.Text(addr("countryCode"))})},
                     {"verifiedPackage", Store.Text(order("verifiedPackage"))},
-                    {"orderIdString", String.Join(",", group.Select(Function(o) Store.Text(o("id"))))},
+                    {"orderIdString", Store.Text(order("orderString"))},
                     {"buyerNote", Store.Text(notes("buyerNote"))},
                     {"buyerLastMsg", Store.Text(lastMsg("body"))}, {"buyerLastMsgDate", Store.Text(lastMsg("msgDate"))},
                     {"sellerLastNote", If(sellerNotes.Count = 0, "", Store.Text(sellerNotes.Last()("note")))},
@@ -215,7 +244,7 @@ Namespace StandInServer
                 For Each c In Store.Table("carriers").OfType(Of JObject)()
                     If Store.Text(c("baseRate")) = "" Then Continue For
                     rates.Add(New JObject From {{"carrierId", Store.Text(c("id"))}, {"oId", id}, {"carrierName", c("carrierName")},
-                                                {"parcelTypeName", c("parcelTypeName")}, {"ourRate", ScanMoney(ScanRate(c, oz, l, w, h))}})
+                                                {"parcelTypeName", c("parcelTypeName")}, {"ourRate", ScanMoney(ScanRate(c, pkg(0), pkg(1), pkg(2), pkg(3)))}})
                 Next
             Next
             Dim reply = Ok(rows)
@@ -297,7 +326,10 @@ Namespace StandInServer
             Dim oz = Val(req.Field("weight")), l = Val(req.Field("length")), w = Val(req.Field("width")), h = Val(req.Field("height"))
             If oz <= 0 Then Return Fail("Please type in weight!", "weight")
             Dim carriers = Store.Table("carriers").OfType(Of JObject)().Where(Function(c) Store.Text(c("baseRate")) <> "").ToList()
-            Dim rule = ScanRuleOf(ScanGroupGoodsKey(group))
+            Dim err As JObject = Nothing
+            Dim detail = ScanDetail(req.Field("orderId"), req, err)
+            If detail Is Nothing Then Return err
+            Dim rule = ScanRuleOf(ScanGroupGoodsKey(detail))
             Dim pick = If(rule Is Nothing, Nothing, carriers.FirstOrDefault(Function(c) Store.Text(c("id")) = Store.Text(rule("carrierId"))))
             Dim how = "carrier rule"
             If pick Is Nothing Then
@@ -321,32 +353,24 @@ Namespace StandInServer
         End Function
 
         ''' <summary>
-        ''' scanPrint: checks the order's goods again against the products: each line known by its sku takes the
-        ''' product's name, color, size, upc, model and weight; the goods verification says which skus are unknown.
+        ''' scanPrint: checks the order's goods again against the products: the goods verification passes (0) when every
+        ''' sku of the order is a product, else it fails (1) naming the unknown skus.
         ''' </summary>
         <Action("reverifyGoods")>
         Public Shared Function ReverifyGoods(req As Incoming) As JObject
             Dim group = ScanFindGroup(req.Field("orderId"))
             If group Is Nothing Then Return Fail("order not found!", "notFound")
-            Dim unknown As New List(Of String)
+            Dim unknown = group.SelectMany(Function(o) ScanArr(o, "orderGoods").OfType(Of JObject)()).Select(Function(g) ScanSku(g)).
+                Where(Function(sku) Store.Find("products", "sku", sku) Is Nothing).Distinct().ToList()
             For Each o In group
-                For Each g As JObject In ScanArr(o, "orderGoods").OfType(Of JObject)()
-                    Dim p = Store.Find("products", "sku", ScanSku(g))
-                    If p Is Nothing Then
-                        unknown.Add(ScanSku(g))
-                        Continue For
-                    End If
-                    g("enName") = Store.Text(p("ProductEnName")) : g("colorEN") = Store.Text(p("ColorEnName")) : g("size") = Store.Text(p("size"))
-                    g("upc") = Store.Text(p("upc")) : g("model") = Store.Text(p("model")) : g("weight") = Store.Text(p("weight"))
-                Next
                 Dim v = ScanObj(o, "verification")
-                v("goodsStatus") = If(unknown.Count = 0, "1", "0")
-                v("gvReason") = If(unknown.Count = 0, "", "unknown sku: " & String.Join(",", unknown.Distinct()))
+                v("goodsStatus") = If(unknown.Count = 0, 0, 1)
+                v("gvReason") = If(unknown.Count = 0, "", "unknown sku: " & String.Join(",", unknown))
                 o("verification") = v
                 ScanLog(o, "reverifyGoods", If(unknown.Count = 0, "goods verified", Store.Text(v("gvReason"))), req)
             Next
             Store.Save("orders")
-            If unknown.Count > 0 Then Return Fail("Unknown sku: " & String.Join(",", unknown.Distinct()) & "!", "goods")
+            If unknown.Count > 0 Then Return Fail("Unknown sku: " & String.Join(",", unknown) & "!", "goods")
             Return Ok(req.Field("orderId"), "goods verified!")
         End Function
 
@@ -390,8 +414,10 @@ Namespace StandInServer
             Dim group = ScanFindGroup(req.Field("orderId"))
             If group Is Nothing Then Return Fail("order not found! 找不到订单", "notFound")
             Dim mainId = ScanMainId(group(0))
-            Dim main = If(group.FirstOrDefault(Function(o) Store.Text(o("id")) = mainId), group(0))
-            Dim notShippable = group.FirstOrDefault(Function(o) Store.Text(o("orderStatusId")) <> "1")
+            Dim err As JObject = Nothing
+            Dim main = ScanDetail(mainId, req, err)
+            If main Is Nothing Then Return err
+            Dim notShippable = group.FirstOrDefault(Function(o) Store.Text(o("orderStatusId")) <> "" AndAlso Store.Text(o("orderStatusId")) <> "1")
             If notShippable IsNot Nothing Then Return Fail("order " & Store.Text(notShippable("id")) & " status is " & Store.Text(notShippable("orderStatusName")) & ", can not print label!", "status")
             Dim held = group.FirstOrDefault(Function(o) Store.Text(o("onHold")) = "1")
             If held IsNot Nothing Then Return Fail("order " & Store.Text(held("id")) & " is on hold: " & Store.Text(held("holdReason")), "hold")
@@ -435,7 +461,7 @@ Namespace StandInServer
                 {"weight", weight}, {"length", length}, {"width", width}, {"height", height},
                 {"signatureRequired", If(req.Field("signatureRequired") = "1", "1", "0")},
                 {"note", req.Field("printNote")}, {"reference", mainId}, {"cost", ScanMoney(rate)},
-                {"labelType", "image"}, {"labelUrl", ""}, {"printDateTime", ScanNow()}, {"prePrintType", prePrint}, {"prePrintGoods", req.Field("prePrintGoods")},
+                {"labelType", "image"}, {"labelUrl", ""}, {"printDateTime", ScanNow()}, {"creationDate", ScanNow()}, {"prePrintType", prePrint}, {"prePrintGoods", req.Field("prePrintGoods")},
                 {"fromAddress", String.Join(", ", fromLines)}, {"toAddress", String.Join(", ", toLines)}}
             Dim id = Store.Add("shipments", row)
             row("labelUrl") = Store.SaveFile("CallaLia/image/labels", "label_" & id & ".png", DrawShippingLabel(row, fromLines, toLines))
@@ -443,13 +469,13 @@ Namespace StandInServer
 
             ' The goods of the label, as the label job and the bulk summary read them.
             Dim goods As New JArray
-            For Each g In ScanGoods(group).Where(Function(x) ScanExpect(x) > 0)
+            For Each g In ScanGoods(main).Where(Function(x) ScanExpect(x) > 0)
                 goods.Add(New JObject From {{"sku", ScanSku(g)}, {"enName", Store.Text(g("enName"))}, {"colorEN", Store.Text(g("colorEN"))},
                                             {"imgPath", Store.Text(g("imgPath"))}, {"expectQty", ScanExpect(g)}})
             Next
             Dim newRule = 0, newRuleMsg = ""
             If req.Field("newShippingRule") = "1" Then
-                Dim key = ScanGroupGoodsKey(group)
+                Dim key = ScanGroupGoodsKey(main)
                 ScanAddRule(key, New JArray(goods.Select(Function(g) New JObject From {{"sku", g("sku")}, {"quantity", g("expectQty")}})), carrier, req)
                 newRule = 1
                 newRuleMsg = "New carrier rule: " & key & " ship by " & Store.Text(carrier("parcelTypeName"))
@@ -462,7 +488,7 @@ Namespace StandInServer
                 o("orderStatusName") = statusName
                 If prePrint = "0" Then
                     For Each g As JObject In ScanArr(o, "orderGoods").OfType(Of JObject)()
-                        g("sentQuantity") = Store.Text(g("shipQuantity"))
+                        g("sentQuantity") = ScanShipQty(g)
                     Next
                 End If
                 Dim s = ScanObj(o, "shipping")

@@ -312,7 +312,6 @@ Partial Public Class order
         customOrignalImgPe.Image = addBoarderToImage(resImg, False)
         orignalCustomImg = resImg
     End Sub
-    Private Delegate Sub pickWishLoadVisible(ctr As ProgressPanel, enable As Boolean)
     Private Sub loadingVisible(ctr As ProgressPanel, visible As Boolean)
         ctr.Visible = visible
     End Sub
@@ -392,7 +391,7 @@ Partial Public Class order
     ''' Pixels with R, G and B all at 240 or more become transparent. The passed bitmap itself
     ''' is changed and returned. Nothing in gives Nothing out.
     ''' </summary>
-    Function ImgDelBlack(ByVal img As Drawing.Bitmap) As Bitmap
+    Function ImgDelBlack(ByVal img As System.Drawing.Bitmap) As Bitmap
 
         If img Is Nothing Then
             Exit Function

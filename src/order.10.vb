@@ -623,7 +623,7 @@ Partial Public Class order
 
     Public Delegate Sub Dg(img As Bitmap)
 
-    Public Structure alignmentInfo
+    Public Class alignmentInfo
         Public img As Bitmap
         Public actualPrintHeight As Integer
         Public actualPrintWidth As Integer
@@ -631,7 +631,7 @@ Partial Public Class order
         Public yGap As Double
         Public maxXqty As Integer
         Public maxYqty As Integer
-    End Structure
+    End Class
 
     Public Structure buyerPlacement
         Public point As Point

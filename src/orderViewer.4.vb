@@ -250,7 +250,7 @@ Partial Public Class orderViewer
 
         ' The search runs with only the username filled in, because the other fields were cleared
         ' above.
-        search.searchOrder()
+        search.search()
     End Sub
 
     Private Sub reviewBtn_Click(sender As Object, e As EventArgs) Handles reviewBtn.Click

@@ -902,8 +902,9 @@ Partial Public Class order
         End If
         Dim result As Object = CType(JsonConvert.DeserializeObject(res.data), JObject)
         If result.item("status") = True Then
-            My.Computer.Clipboard.SetText(result.item("data").ToString)
-            MsgBox("Payment link copied!" & vbCr & result.item("data").ToString, MsgBoxStyle.Information)
+            Dim link As String = My.Settings.ServerUrl & result.item("data").ToString
+            My.Computer.Clipboard.SetText(link)
+            MsgBox("Payment link copied!" & vbCr & link, MsgBoxStyle.Information)
         Else
             MsgBox(result.item("msg").ToString, MsgBoxStyle.Critical)
         End If

@@ -3425,8 +3425,8 @@ Partial Class order
         '
         'GridColumn14
         '
-        Me.GridColumn14.Caption = "Type"
-        Me.GridColumn14.FieldName = "type"
+        Me.GridColumn14.Caption = "Action"
+        Me.GridColumn14.FieldName = "action"
         Me.GridColumn14.Name = "GridColumn14"
         Me.GridColumn14.Visible = True
         Me.GridColumn14.VisibleIndex = 2
@@ -3434,8 +3434,8 @@ Partial Class order
         '
         'GridColumn16
         '
-        Me.GridColumn16.Caption = "Content"
-        Me.GridColumn16.FieldName = "content"
+        Me.GridColumn16.Caption = "Note"
+        Me.GridColumn16.FieldName = "note"
         Me.GridColumn16.Name = "GridColumn16"
         Me.GridColumn16.Visible = True
         Me.GridColumn16.VisibleIndex = 3

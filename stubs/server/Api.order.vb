@@ -4,7 +4,8 @@
 ' soldStoreId, mainOrderId (the order it is combined into; its own id when alone), userName, buyerAddress{},
 ' orderStatusId, creationDate, paymentDate, orderGoods[{id, lineItemId, legacyItemId, sku, title, orderQuantity,
 ' lineItemCost, total, ...}], extraCusInfo[], shipping{}, verification{} and the flags (expedite, onHold, ...).
-' Beside it: orderNotes, orderLogs, shipments, feedbacks, platformMessages, customProductStyles, skuMatchFactors,
+' The seller notes (orderNotes{sellerNotes[]}) and the log (orderLogs[]) are kept in the order row, as scanPrint's
+' actions keep them (its addOrderNote and reverifyGoods serve this screen too). Beside it: shipments, feedbacks, platformMessages, customProductStyles, skuMatchFactors,
 ' blockedBuyers. Fields an order row lacks are answered with their empty value.
 Imports System.Globalization
 
@@ -59,9 +60,11 @@ Namespace StandInServer
             Return v
         End Function
 
-        Private Shared Sub OrderLog(orderId As String, type As String, content As String, req As Incoming)
-            Store.Add("orderLogs", New JObject From {{"orderId", orderId}, {"creationTime", OrderNow()}, {"type", type},
-                                                     {"content", content}, {"operator", OrderUser(req)}})
+        ''' <summary>A line of the order's log (its orderLogs), as scanPrint's actions write it.</summary>
+        Private Shared Sub OrderLog(order As JObject, action As String, note As String, req As Incoming)
+            Arr(order, "orderLogs").Add(New JObject From {{"orderId", order("id")}, {"creationTime", OrderNow()}, {"action", action},
+                                                          {"note", note}, {"operator", OrderUser(req)}})
+            Store.Save("orders")
         End Sub
 
         Private Shared Function Product(sku As String) As JObject
@@ -245,10 +248,10 @@ Namespace StandInServer
             If v("shippingStatus") Is Nothing Then v("shippingStatus") = If(Val(Store.Text(pkg("weight"))) > 0, 0, 1)
             If Store.Text(v("svResaon")) = "" AndAlso Store.Text(v("shippingStatus")) <> "0" Then v("svResaon") = "Package weight unknown"
 
-            Dim notes = Store.Table("orderNotes").OfType(Of JObject)().Where(Function(n) ids.Contains(Store.Text(n("orderId")))).ToList()
+            Dim notes = group.SelectMany(Function(o) Arr(Obj(o, "orderNotes"), "sellerNotes").OfType(Of JObject)()).ToList()
             d("orderNotes") = New JObject From {{"sellerNoteCount", notes.Count}, {"sellerNotes", New JArray(notes)},
                                                 {"sellerLastNote", If(notes.Count = 0, "", Store.Text(notes.Last()("note")))},
-                                                {"buyerNote", Store.Text(main("buyerNote"))}}
+                                                {"buyerNote", If(Store.Text(main("buyerNote")) <> "", Store.Text(main("buyerNote")), Store.Text(Obj(main, "orderNotes")("buyerNote")))}}
             Dim ships = Store.Table("shipments").OfType(Of JObject)().Where(Function(s) ids.Contains(Store.Text(s("orderId")))).Select(
                 Function(s)
                     Dim r = CType(s.DeepClone(), JObject)
@@ -259,7 +262,7 @@ Namespace StandInServer
                     Return r
                 End Function).ToList()
             d("shipments") = If(ships.Count = 0, CType("", JToken), New JArray(ships))
-            d("orderLogs") = New JArray(Store.Table("orderLogs").OfType(Of JObject)().Where(Function(l) ids.Contains(Store.Text(l("orderId")))))
+            d("orderLogs") = New JArray(group.SelectMany(Function(o) Arr(o, "orderLogs").OfType(Of JObject)()).OrderBy(Function(l) Store.Text(l("creationTime"))))
             d("orderFiles") = FilesOfOrder(mainId)
             d("relationOrderInfo") = New JArray(Store.Table("orders").OfType(Of JObject)().
                 Where(Function(o) Not ids.Contains(Store.Text(o("id"))) AndAlso Store.Text(o("userName")) <> "" AndAlso Store.Text(o("userName")) = Store.Text(main("userName"))).
@@ -382,22 +385,12 @@ Namespace StandInServer
             Return Ok(New JArray(list), doneMsg)
         End Function
 
-        ''' <summary>addOrderNote: a seller note on each order of orderIds.</summary>
-        <Action("addOrderNote")>
-        Public Shared Function AddOrderNote(req As Incoming) As JObject
-            If req.Field("note").Trim() = "" Then Return Fail("Please type in order note", "note")
-            Return ChangeOrders(req.Field("orderIds"), Sub(o)
-                                                           Store.Add("orderNotes", New JObject From {{"orderId", Store.Text(o("id"))}, {"note", req.Field("note")},
-                                                                                                     {"operator", OrderUser(req)}, {"creationDate", OrderNow()}})
-                                                       End Sub, "note added!")
-        End Function
-
         ''' <summary>syncOrder: no selling platform can be reached here; the order is kept as it is and the sync is logged.</summary>
         <Action("syncOrder")>
         Public Shared Function SyncOrder(req As Incoming) As JObject
             Return ChangeOrders(req.Field("orderId"), Sub(o)
                                                           o("lastSyncTime") = OrderNow()
-                                                          OrderLog(Store.Text(o("id")), "sync", "order synchronized", req)
+                                                          OrderLog(o, "sync", "order synchronized", req)
                                                       End Sub, "order synchronized!")
         End Function
 
@@ -406,7 +399,7 @@ Namespace StandInServer
         Public Shared Function SyncOrderStatus(req As Incoming) As JObject
             Return ChangeOrders(req.Field("orderIds"), Sub(o)
                                                            o("lastSyncTime") = OrderNow()
-                                                           OrderLog(Store.Text(o("id")), "sync", "status synchronized: " & StatusName(Store.Text(o("orderStatusId"))), req)
+                                                           OrderLog(o, "sync", "status synchronized: " & StatusName(Store.Text(o("orderStatusId"))), req)
                                                        End Sub, "status synchronized!")
         End Function
 
@@ -417,7 +410,7 @@ Namespace StandInServer
             Dim r = ChangeOrders(req.Field("orderIds"), Sub(o)
                                                             o("expedite") = If(Store.Text(o("expedite")) = "1", "0", "1")
                                                             state = If(Store.Text(o("expedite")) = "1", "expedited", "no longer expedited")
-                                                            OrderLog(Store.Text(o("id")), "expedite", state, req)
+                                                            OrderLog(o, "expedite", state, req)
                                                         End Sub)
             If CBool(r("status")) Then r("msg") = "Order " & state & "!"
             Return r
@@ -431,18 +424,7 @@ Namespace StandInServer
                                                           Dim v = Obj(o, "verification")
                                                           v("goodsStatus") = 0
                                                           v("gvReason") = "Verified manually by " & OrderUser(req)
-                                                          OrderLog(Store.Text(o("id")), "verify", "goods verified manually", req)
-                                                      End Sub)
-        End Function
-
-        ''' <summary>reverifyGoods: checks again that each sku of the order is a known product.</summary>
-        <Action("reverifyGoods")>
-        Public Shared Function ReverifyGoods(req As Incoming) As JObject
-            Return ChangeOrders(req.Field("orderId"), Sub(o)
-                                                          Dim unknown = Arr(o, "orderGoods").Select(Function(l) Store.Text(l("sku"))).Where(Function(s) Product(s) Is Nothing).ToList()
-                                                          Dim v = Obj(o, "verification")
-                                                          v("goodsStatus") = If(unknown.Count = 0, 0, 1)
-                                                          v("gvReason") = If(unknown.Count = 0, "", "Unknown sku: " & String.Join(",", unknown))
+                                                          OrderLog(o, "verify", "goods verified manually", req)
                                                       End Sub)
         End Function
 
@@ -462,7 +444,7 @@ Namespace StandInServer
                 o("orderStatusName") = StatusName("1")
                 Store.Save("orders")
             End If
-            OrderLog(Store.Text(s("orderId")), "label", "label " & Store.Text(s("shipmentTrackingNumber")) & " voided", req)
+            If o IsNot Nothing Then OrderLog(o, "label", "label " & Store.Text(s("shipmentTrackingNumber")) & " voided", req) : Store.Save("orders")
             Return Ok(req.Field("id"), "Label " & Store.Text(s("shipmentTrackingNumber")) & " voided!")
         End Function
 
@@ -483,7 +465,7 @@ Namespace StandInServer
             If o Is Nothing Then Return Fail("order item not found!", "notFound")
             line.Remove()
             Store.Save("orders")
-            OrderLog(Store.Text(o("id")), "item", "item " & Store.Text(line("sku")) & " deleted", req)
+            OrderLog(o, "item", "item " & Store.Text(line("sku")) & " deleted", req)
             Return Ok(req.Field("productId"), "item deleted!")
         End Function
 
@@ -501,7 +483,7 @@ Namespace StandInServer
             lines.Add(New JObject From {{"id", id}, {"lineItemId", id}, {"sku", Store.Text(p("sku"))}, {"title", Store.Text(p("ProductEnName"))},
                                         {"orderQuantity", qty}, {"lineItemCost", 0}, {"total", 0}})
             Store.Save("orders")
-            OrderLog(Store.Text(o("id")), "item", "item " & Store.Text(p("sku")) & " x" & qty & " added", req)
+            OrderLog(o, "item", "item " & Store.Text(p("sku")) & " x" & qty & " added", req)
             Return Ok(id, "item added!")
         End Function
 
@@ -517,7 +499,7 @@ Namespace StandInServer
             line("sku") = Store.Text(p("sku"))
             If Val(req.Field("quantity")) > 0 Then line("orderQuantity") = Val(req.Field("quantity"))
             Store.Save("orders")
-            OrderLog(Store.Text(o("id")), "item", "item " & old & " revised to " & Store.Text(p("sku")), req)
+            OrderLog(o, "item", "item " & old & " revised to " & Store.Text(p("sku")), req)
             Return Ok(req.Field("productId"), "item revised!")
         End Function
 
@@ -536,7 +518,7 @@ Namespace StandInServer
                                                            Next
                                                            v("addressStatus") = 0
                                                            v("addressReason") = "Revised by " & OrderUser(req)
-                                                           OrderLog(Store.Text(o("id")), "address", "address revised", req)
+                                                           OrderLog(o, "address", "address revised", req)
                                                        End Sub, "address revised!")
         End Function
 
@@ -564,7 +546,7 @@ Namespace StandInServer
             If Store.Text(o("cashConfirmed")) <> "2" Then Return Fail("This order is not waiting for cash!", "cash")
             Return ChangeOrders(req.Field("orderId"), Sub(x)
                                                           x("cashConfirmed") = 1
-                                                          OrderLog(Store.Text(x("id")), "payment", "cash received", req)
+                                                          OrderLog(x, "payment", "cash received", req)
                                                       End Sub, "cash received!")
         End Function
 
@@ -602,7 +584,7 @@ Namespace StandInServer
             If o Is Nothing Then Return err
             o("trackingUploaded") = 1
             Store.Save("orders")
-            OrderLog(Store.Text(o("id")), "label", "tracking number " & req.Field("trackingNumber") & " uploaded", req)
+            OrderLog(o, "label", "tracking number " & req.Field("trackingNumber") & " uploaded", req)
             Return Ok(req.Field("trackingNumber"), "tracking number uploaded!")
         End Function
 
@@ -615,7 +597,7 @@ Namespace StandInServer
             o("orderStatusId") = "2"
             o("orderStatusName") = StatusName("2")
             Store.Save("orders")
-            OrderLog(Store.Text(o("id")), "status", "set as shipped with " & req.Field("trackingNumber"), req)
+            OrderLog(o, "status", "set as shipped with " & req.Field("trackingNumber"), req)
             Return Ok(req.Field("orderId"), "order set as shipped!")
         End Function
 
@@ -721,7 +703,7 @@ Namespace StandInServer
             If pre Then c("prePrint") = 1
             DesignState(o)
             Store.Save("orders")
-            OrderLog(Store.Text(o("id")), "design", "design " & fileName & " finished", req)
+            OrderLog(o, "design", "design " & fileName & " finished", req)
             Return Ok(New JObject From {{"fileName", fileName}, {"prePrintStatus", pre}, {"prePrintReason", If(pre, "", "no pre-print asked")}})
         End Function
 
@@ -738,7 +720,7 @@ Namespace StandInServer
             c("prePrint") = 0
             DesignState(o)
             Store.Save("orders")
-            OrderLog(Store.Text(o("id")), "design", "design " & fileName & " undone", req)
+            OrderLog(o, "design", "design " & fileName & " undone", req)
             Return Ok(New JObject From {{"fileName", fileName}, {"prePrintCancelRequest", prePrinted}, {"prePrintCancellation", prePrinted},
                                         {"msg", If(prePrinted, "The pre-print of this design is cancelled.", "")}})
         End Function

@@ -294,7 +294,7 @@ Namespace StandInServer
             Dim live = Store.Table("shipments").OfType(Of JObject)().FirstOrDefault(
                 Function(s) Store.Text(s("orderId")) = Store.Text(o("id")) AndAlso Store.Text(s("void")) <> "1" AndAlso Store.Text(s("isReturnLabel")) <> "1")
             Dim images = Arr(o, "extraCusInfo").OfType(Of JObject)().Where(Function(c) Store.Text(c("type")) = "ImageCustomization").ToList()
-            Dim design = If(images.Count = 0, "", If(images.All(Function(c) Store.Text(c("designFinished")) = "1"), "1", If(images.Any(Function(c) Store.Text(c("designFinished")) = "1"), "-1", "0")))
+            Dim design = If(images.Count = 0, "0", If(images.All(Function(c) Store.Text(c("designFinished")) = "1"), "1", If(images.Any(Function(c) Store.Text(c("designFinished")) = "1"), "-1", "0")))
             Dim statusId = If(Store.Text(o("orderStatusId")) = "", "1", Store.Text(o("orderStatusId")))
             Return New JObject From {
                 {"id", o("id")}, {"orderId", o("id")}, {"salesRecordReference", Store.Text(o("salesRecordReference"))}, {"orderSn", Store.Text(o("orderSn"))},

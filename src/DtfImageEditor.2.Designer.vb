@@ -1,6 +1,8 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class DtfImageEditor
     Inherits System.Windows.Forms.Form
 
+    Private components As System.ComponentModel.IContainer
     Friend WithEvents DtfDesigner1 As dtfDesigner
     Friend WithEvents GalleryControl1 As DevExpress.XtraBars.Ribbon.GalleryControl
     Friend WithEvents GalleryControlClient1 As DevExpress.XtraBars.Ribbon.GalleryControlClient

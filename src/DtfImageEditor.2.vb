@@ -46,7 +46,7 @@ Partial Public Class DtfImageEditor
 
             If customerInfoDt.Rows.Count = 1 Then
                 ' LoadCustomerInfo selects from customerInfoDt, so the table must be filled first.
-                LoadCustomerInfo(customerInfoDt(0).Item("id"))
+                LoadCustomerInfo(customerInfoDt.Rows(0).Item("id"))
                 Return True
 
             Else

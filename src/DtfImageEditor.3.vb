@@ -20,6 +20,11 @@ Partial Public Class DtfImageEditor
     Dim designImgList As DevExpress.XtraBars.Ribbon.GalleryItemGroup
     Dim orderlist As DataTable
     Dim errMsg As String
+    Dim customerInfoDt As DataTable
+    Dim selectedItem As DevExpress.XtraBars.Ribbon.GalleryItem
+    Const dpi As Integer = 150
+    Dim filmWidth As Double
+    Dim totalPrintHeight As Integer
 
 
     Dim customerDesignFileFolder As String
@@ -27,7 +32,7 @@ Partial Public Class DtfImageEditor
 
     Dim folderPath As String
 
-    Private Sub DtfImageEditor_Shown(sender As Object, e As EventArgs)
+    Private Sub DtfImageEditor_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         ' The left group takes 55% of the form and the designer fills the rest, with a 5 px gap.
         GroupBox1.Width = Me.Width * 0.55
         DtfDesigner1.Left = GroupBox1.Width + 5

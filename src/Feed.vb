@@ -126,30 +126,30 @@ Partial Public Class feed
     Dim variationDt As DataTable
     Dim propertyDt As DataTable
     Dim mainVariationName As String
-    Dim variationListDt As DataTable
+    Dim variationListDt As New DataTable
     Dim swatchVariantAttribute As String
     ''' <summary>
     ''' This is a separate field from variationDt above, and the two names differ by one letter.
     ''' Check which one a method reads or writes before changing either.
     ''' </summary>
-    Dim variactionDt As DataTable
+    Dim variactionDt As New DataTable
     ''' <summary>
     ''' With no As clause this field is typed Object, which compiles only under Option Strict Off.
     ''' Every member access on it is late-bound and resolved at run time, so a misspelled member
     ''' name fails only when that line executes.
     ''' </summary>
     Dim productInfo
-    Dim imgform As System.Windows.Forms.Form
-    Dim imgbox As DevExpress.XtraEditors.PictureEdit
-    Dim varentMatchDt As DataTable ''variant name match table
+    Dim imgform As New System.Windows.Forms.Form
+    Dim imgbox As New DevExpress.XtraEditors.PictureEdit
+    Dim varentMatchDt As New DataTable ''variant name match table
     ''' <summary>
     ''' This field has the same name as its element type. In a type position the name means the
     ''' type, while in an expression inside this class it means the field.
     ''' </summary>
     Dim variantNameList As List(Of variantNameList)
     Dim mainImageUrl As String
-    Dim actionType As String
+    Dim actionType As String = "Add"
     Dim NewfilePath As String
     Dim dragItemHitInfo As DevExpress.XtraBars.Ribbon.ViewInfo.RibbonHitInfo
-    Dim variantImGroup As DevExpress.XtraBars.Ribbon.GalleryItemGroup
+    Dim variantImGroup As New DevExpress.XtraBars.Ribbon.GalleryItemGroup
 End Class

@@ -229,7 +229,7 @@ Partial Public Class DtfImageEditor
         gi.Tag = filePath
         designImgList.Items.Add(gi)
     End Sub
-    Private Sub DtfImageEditor_Load(sender As Object, e As EventArgs)
+    Private Sub DtfImageEditor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' ServicePointManager settings apply to the whole process, not just this form.
         ServicePointManager.Expect100Continue = True
         ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12

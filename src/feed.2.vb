@@ -21,7 +21,7 @@ Partial Public Class feed
 
     End Sub
 
-    Private Sub feed_Load(sender As Object, e As EventArgs)
+    Private Sub feed_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         pictureGroup = New GalleryItemGroup()
         pictureGroup.Caption = "pictures"
 
@@ -239,7 +239,7 @@ Partial Public Class feed
 
     End Function
 
-    Private Sub feed_Shown(sender As Object, e As EventArgs)
+    Private Sub feed_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         Dim treeNodes As New DataTable
 
         Dim data As New Dictionary(Of String, String)
@@ -280,7 +280,7 @@ Partial Public Class feed
 
     End Sub
 
-    Private Sub categroiesLue_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub categroiesLue_EditValueChanged(sender As Object, e As EventArgs) Handles categroiesLue.EditValueChanged
         '-- Loading categroy proptities 
         Dim catId As String = categroiesLue.EditValue
 

@@ -114,7 +114,7 @@ Partial Public Class feed
         End If
     End Function
 
-    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs)
+    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
         Dim walmartDrv As DataRowView = TryCast(walmartVariantNameList.SelectedItem, DataRowView)
         Dim walmartVariantName As String = If(walmartDrv Is Nothing, "", walmartDrv.Item("name").ToString)
         If walmartVariantName = "" Then
@@ -130,10 +130,63 @@ Partial Public Class feed
         End If
     End Sub
 
-    Private Sub variationMatchSaveBtn_Click(sender As Object, e As EventArgs)
+    Private Sub variationMatchSaveBtn_Click(sender As Object, e As EventArgs) Handles variationMatchSaveBtn.Click
         ' Saving re-runs the full check, so the panel stays open until no name is left unpaired.
         If checkVariantMatches() Then
             variantNameMatchPnl.Hide()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Starts the variant grid afresh: for a variant product it holds one row per variant with these columns (the
+    ''' attribute columns are added by the caller or by addAttributesCols); a single item has no variant rows.
+    ''' </summary>
+    Private Sub variantProduct(isVariant As Boolean)
+        variationListDt = New DataTable
+        If isVariant Then
+            For Each col In {"id", "sku", "productIdType", "productId", "price", "ShippingWeight", "mainImageUrl", "productSecondaryImageURL", "pictureCount", "swatchImageUrl", "isPrimaryVariant"}
+                variationListDt.Columns.Add(col)
+            Next
+            variationListDt.Columns.Add("picture", GetType(Byte()))
+            variationListDt.Columns.Add("swatchPicture", GetType(Byte()))
+        End If
+        variationGc.DataSource = variationListDt
+    End Sub
+
+    ''' <summary>Gives the variant grid a column for each Walmart variant attribute paired in varentMatchDt.</summary>
+    Private Sub addAttributesCols()
+        For Each matchRow As DataRow In varentMatchDt.Rows
+            Dim attrName As String = matchRow("walmartName").ToString
+            If attrName <> "" AndAlso Not variationListDt.Columns.Contains(attrName) Then variationListDt.Columns.Add(attrName)
+        Next
+    End Sub
+
+    ''' <summary>Shows the variant grid's picture columns as pictures.</summary>
+    Private Sub formatAttributesCols()
+        Dim pictureEdit As New DevExpress.XtraEditors.Repository.RepositoryItemPictureEdit
+        pictureEdit.SizeMode = DevExpress.XtraEditors.Controls.PictureSizeMode.Zoom
+        For Each col As DevExpress.XtraGrid.Columns.GridColumn In GridView2.Columns
+            If col.FieldName = "picture" Or col.FieldName = "swatchPicture" Then col.ColumnEdit = pictureEdit
+        Next
+    End Sub
+
+    ''' <summary>Adds a value under a Walmart variant attribute (once) and counts it on the attribute's row.</summary>
+    Private Sub addVariantValue(name As String, value As String)
+        Dim nameFilter As String = "name='" & name.Replace("'", "''") & "'"
+        If variactionDt.Select(nameFilter & " and value='" & value.Replace("'", "''") & "'").Count > 0 Then Exit Sub
+        variactionDt.Rows.Add(name, value)
+        For Each variationRow As DataRow In variationDt.Select(nameFilter)
+            variationRow("count") += 1
+        Next
+    End Sub
+
+    ''' <summary>Lists the values of the selected Walmart variant attribute.</summary>
+    Private Sub variationList_SelectedIndexChanged(sender As Object, e As EventArgs) Handles variationList.SelectedIndexChanged
+        variList.Items.Clear()
+        Dim rowView = TryCast(variationList.SelectedItem, DataRowView)
+        If rowView Is Nothing Then Exit Sub
+        For Each valueRow As DataRow In variactionDt.Select("name='" & rowView("name").ToString.Replace("'", "''") & "'")
+            variList.Items.Add(valueRow("value"))
+        Next
     End Sub
 End Class

@@ -368,13 +368,46 @@ Partial Public Class feed
 
     End Sub
 
+    ''' <summary>A left click on the enlarged picture closes it.</summary>
+    Private Sub imgbox_Click(sender As Object, e As DevExpress.Utils.DXMouseEventArgs)
+        If e.Button = MouseButtons.Left Then imgform.Close()
+    End Sub
+
+    ''' <summary>Empties the form for the next listing, which is added as a new one.</summary>
+    Private Sub resetForm()
+        For Each box As Control In {titleTxt, brandTxt, skuTxt, codeTxt, priceTxt, ShippingWeightTxt, msrpPriceTxt, descriptionTxt, featuresTxt, listingIdTxt, variantGroupIdTxt}
+            box.Text = ""
+        Next
+        upcCreationDateTimeTxt.Text = ""
+        newPb.Visible = False
+        mainImg.Image = Nothing
+        mainImageUrl = ""
+        imgResolutionLabel.Text = ""
+        pictureGroup.Items.Clear()
+        variantImGroup.Items.Clear()
+        swatchVariantAttribute = ""
+        varentMatchDt.Rows.Clear()
+        variactionDt.Rows.Clear()
+        variantProduct(False)
+        itemTypeSwitch.IsOn = False
+        If propertyDt IsNot Nothing Then
+            For Each rowPro As DataRow In propertyDt.Rows
+                rowPro("value") = ""
+            Next
+        End If
+        actionType = "Add"
+        submitWalmartBtn.Text = "Add"
+        modeTxt.Text = "Mode:"
+        modeTxt.Visible = True
+    End Sub
+
     Private Sub getTxtBtn_Click(sender As Object, e As EventArgs) Handles getTxtBtn.Click
         ' Needs the page loaded in WebBrowser1 to define a getContent script function.
         descriptionTxt.Text = WebBrowser1.Document.InvokeScript("getContent")
 
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         ConstStr.formatSku(skuTxt)
         Dim sku As String = skuTxt.Text.Trim()
         If SkuInfo1.getSkuInfo(sku) Then

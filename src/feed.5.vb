@@ -287,7 +287,7 @@ Partial Public Class feed
         Return returnvalue
     End Function
 
-    Private Sub GridView2_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub GridView2_DoubleClick(sender As Object, e As EventArgs) Handles GridView2.DoubleClick
         Dim View As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
         Dim pt As Point = View.GridControl.PointToClient(MousePosition)
         Dim info As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo = View.CalcHitInfo(pt)

@@ -32,7 +32,7 @@ Partial Public Class DtfImageEditor
 
     Dim folderPath As String
 
-    Private Sub DtfImageEditor_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub DtfImageEditor_Shown(sender As Object, e As EventArgs)
         ' The left group takes 55% of the form and the designer fills the rest, with a 5 px gap.
         GroupBox1.Width = Me.Width * 0.55
         DtfDesigner1.Left = GroupBox1.Width + 5

@@ -375,7 +375,7 @@ Partial Public Class feed
 
     ''' <summary>Empties the form for the next listing, which is added as a new one.</summary>
     Private Sub resetForm()
-        For Each box As Control In {titleTxt, brandTxt, skuTxt, codeTxt, priceTxt, ShippingWeightTxt, msrpPriceTxt, descriptionTxt, featuresTxt, listingIdTxt, variantGroupIdTxt}
+        For Each box As Control In {titleTxt, skuTxt, codeTxt, priceTxt, ShippingWeightTxt, msrpPriceTxt, descriptionTxt, featuresTxt, listingIdTxt, variantGroupIdTxt}
             box.Text = ""
         Next
         upcCreationDateTimeTxt.Text = ""

@@ -19,6 +19,7 @@ Partial Public Class feed
     Private Function uploadImg(img As Image, fileName As String) As Boolean
         ' The local copy is written before the upload and is the file that gets sent.
         Dim path As String = ConstStr.ImgpathRoot & fileName
+        Directory.CreateDirectory(ConstStr.ImgpathRoot)
         img.Save(path)
         ' Cleared before the request so NewfilePath is empty whenever the upload fails. Callers
         ' read it only after a True result.

@@ -268,4 +268,261 @@ Partial Public Class exportOrderList
             MsgBox(responseJson.Item("data").item("addCustomReport").item("msg").ToString, vbCritical)
         End If
     End Sub
+
+    ''' <summary>
+    ''' Works out each declared item's tax subtotals for its declared quantity: subBC from its BC tax (bcTax) and
+    ''' subCC from its CC tax (ccTax) per piece. TaxAmount shows the total of the order's channel (CustomChanelTxt:
+    ''' BC, else CC).
+    ''' </summary>
+    Private Sub countTax()
+        Dim bcTotal As Double = 0
+        Dim ccTotal As Double = 0
+        For Each dr As DataRow In customGoods.Rows
+            If dr.RowState = DataRowState.Deleted Then Continue For
+            Dim qty As Double = Val(dr("reportQty").ToString)
+            If customGoods.Columns.Contains("bcTax") AndAlso Not IsDBNull(dr("bcTax")) Then
+                dr("subBC") = Math.Round(Val(dr("bcTax").ToString) * qty, 2)
+                bcTotal += dr("subBC")
+            End If
+            If customGoods.Columns.Contains("ccTax") AndAlso Not IsDBNull(dr("ccTax")) Then
+                dr("subCC") = Math.Round(Val(dr("ccTax").ToString) * qty, 2)
+                ccTotal += dr("subCC")
+            End If
+        Next
+        If CustomChanelTxt.Text.Trim = "BC" Then
+            TaxAmount.Text = "税金合计：" & bcTotal.ToString("0.00")
+        Else
+            TaxAmount.Text = "税金合计：" & ccTotal.ToString("0.00")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A changed declared quantity changes the item's tax subtotals and the total.
+    ''' </summary>
+    Private Sub GridView3_CellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles GridView3.CellValueChanged
+        If e.Column.FieldName = "reportQty" Then
+            countTax()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Declared goods without a customs record (备案) show their record cells in pink; a declared quantity other
+    ''' than the shipped one shows in orange.
+    ''' </summary>
+    Private Sub GridView3_CustomDrawCell(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles GridView3.CustomDrawCell
+        Select Case e.Column.FieldName
+            Case "itemName", "itemSku"
+                If Convert.ToString(GridView3.GetRowCellValue(e.RowHandle, "itemSku")).Trim = "" Then
+                    e.Appearance.BackColor = Color.LightPink
+                End If
+            Case "reportQty"
+                If Val(Convert.ToString(GridView3.GetRowCellValue(e.RowHandle, "reportQty"))) <> Val(Convert.ToString(GridView3.GetRowCellValue(e.RowHandle, "qty"))) Then
+                    e.Appearance.BackColor = Color.Orange
+                End If
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' In the order list the order number shows green once the order is declared to customs (isReport 1), and
+    ''' pink while no ID card is tied to it (idCardid).
+    ''' </summary>
+    Private Sub GridView1_CustomDrawCell(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles GridView1.CustomDrawCell
+        If e.Column.FieldName = "id" Then
+            If Convert.ToString(GridView1.GetRowCellValue(e.RowHandle, "isReport")).Trim = "1" Then
+                e.Appearance.BackColor = Color.LightGreen
+            ElseIf Convert.ToString(GridView1.GetRowCellValue(e.RowHandle, "idCardid")).Trim = "" Then
+                e.Appearance.BackColor = Color.LightPink
+            End If
+        End If
+    End Sub
+
+    Private Sub 查看订单ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 查看订单ToolStripMenuItem.Click
+        If Not GridView1.IsValidRowHandle(GridView1.FocusedRowHandle) Then
+            XtraMessageBox.Show(Me, "Please select a row 请选择一行", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End If
+        orderListGc_DoubleClick(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' Looks up the ID cards kept under the name in CustomIdCardNameTxt and lists them in the search panel, where
+    ''' a double-click picks one for the declaration.
+    ''' </summary>
+    Private Sub idSearchBtn_Click(sender As Object, e As EventArgs) Handles idSearchBtn.Click
+        Dim idName As String = CustomIdCardNameTxt.Text.Trim
+        If idName = "" Then
+            MsgBox("请输入身份证姓名！", vbCritical)
+            Return
+        End If
+        Dim dict As New Dictionary(Of String, String)
+        dict.Add("action", "searchIdCard")
+        dict.Add("name", idName)
+
+        Dim objRequest As New Request
+        Dim requestData As Dictionary(Of String, String) = objRequest.RequestData(dict)
+        Dim objWeb As New Web
+        Dim rtdata As String = objWeb.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", requestData)
+
+        Dim responseJson As New Object
+        responseJson = CType(JsonConvert.DeserializeObject(rtdata), JObject)
+        If responseJson.Item("data").item("searchIdCard").item("status") = True Then
+            idCardGc.DataSource = JsonConvert.DeserializeObject(Of DataTable)(responseJson.Item("data").item("searchIdCard").item("data").ToString)
+            IdCardSearch.Show()
+            IdCardSearch.BringToFront()
+        Else
+            MsgBox(responseJson.Item("data").item("searchIdCard").item("msg").ToString, vbCritical)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The ID card double-clicked among the search results becomes the one the declaration is sent with.
+    ''' </summary>
+    Private Sub GridView4_DoubleClick(sender As Object, e As EventArgs) Handles GridView4.DoubleClick
+        Dim row As Integer = GridView4.FocusedRowHandle
+        If Not GridView4.IsValidRowHandle(row) Then Return
+        customIdCardId.Text = GridView4.GetRowCellValue(row, "id").ToString.Trim
+        CustomIdCardNameTxt.Text = GridView4.GetRowCellValue(row, "name").ToString.Trim
+        CustomIdCardNumTxt.Text = GridView4.GetRowCellValue(row, "idNumber").ToString.Trim
+        CustomIdExpTxt.Text = GridView4.GetRowCellValue(row, "expirationDate").ToString.Trim
+        ConstStr.getIdCardImg(idFrontPb, GridView4.GetRowCellValue(row, "front").ToString.Trim, idBackPb, GridView4.GetRowCellValue(row, "back").ToString.Trim)
+        IdCardSearch.Hide()
+    End Sub
+
+    ''' <summary>
+    ''' Takes back the order's customs declaration, so that it can be declared again.
+    ''' </summary>
+    Private Sub deleteReportBtn_Click(sender As Object, e As EventArgs) Handles deleteReportBtn.Click
+        Dim orderId As String = CustomOrderIdTxt.Text.Trim
+        If orderId = "" Then
+            MsgBox("订单Id 不可为空！", vbCritical)
+            Return
+        End If
+        If MsgBox("确定删除订单" & orderId & "的申报信息？", MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then
+            Return
+        End If
+        Dim dict As New Dictionary(Of String, String)
+        dict.Add("action", "deleteCustomReport")
+        dict.Add("orderId", orderId)
+
+        Dim objRequest As New Request
+        Dim requestData As Dictionary(Of String, String) = objRequest.RequestData(dict)
+        Dim objWeb As New Web
+        Dim rtdata As String = objWeb.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", requestData)
+
+        Dim responseJson As New Object
+        responseJson = CType(JsonConvert.DeserializeObject(rtdata), JObject)
+        If responseJson.Item("data").item("deleteCustomReport").item("status") = True Then
+            customReportBtn.Enabled = True
+            deleteReportBtn.Enabled = False
+            customReportBtn.Text = "申报"
+            MsgBox(responseJson.Item("data").item("deleteCustomReport").item("msg").ToString, vbInformation)
+        Else
+            MsgBox(responseJson.Item("data").item("deleteCustomReport").item("msg").ToString, vbCritical)
+        End If
+    End Sub
+
+    Private Sub 删除改行ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 删除改行ToolStripMenuItem.Click
+        If Not GridView3.IsValidRowHandle(GridView3.FocusedRowHandle) Then
+            XtraMessageBox.Show(Me, "Please select a row 请选择要删除的行", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End If
+        GridView3.DeleteRow(GridView3.FocusedRowHandle)
+        countTax()
+    End Sub
+
+    Private Sub 增加商品ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 增加商品ToolStripMenuItem.Click
+        addItemSkuTxt.Text = ""
+        addItemQty.Text = "1"
+        addItem.Show()
+        addItem.BringToFront()
+        addItemSkuTxt.Focus()
+    End Sub
+
+    Private Sub addItemBtn_Click(sender As Object, e As EventArgs) Handles addItemBtn.Click
+        addCustomItem()
+    End Sub
+
+    Private Sub addItemSkuTxt_KeyDown(sender As Object, e As KeyEventArgs) Handles addItemSkuTxt.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            addCustomItem()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Adds the product of the sku in addItemSkuTxt to the declared goods with the quantity in addItemQty (a
+    ''' sku declared already gets the quantity added), as its customs record (备案) declares it. The item is not
+    ''' among the goods shipped, so its shipped quantity is 0.
+    ''' </summary>
+    Private Sub addCustomItem()
+        Dim sku As String = ConstStr.formatSku(addItemSkuTxt)
+        Dim qty As String = addItemQty.Text.Trim
+        If sku = "" Then
+            MsgBox("请输入sku！", vbCritical)
+            Return
+        End If
+        If Not IsNumeric(qty) OrElse Val(qty) <= 0 Then
+            MsgBox("请输入正确的数量！", vbCritical)
+            addItemQty.SelectAll()
+            Return
+        End If
+        Dim existing() As DataRow = If(customGoods.Columns.Contains("sku"), customGoods.Select("sku='" & sku.Replace("'", "''") & "'"), New DataRow() {})
+        If existing.Count > 0 Then
+            existing(0)("reportQty") = Val(existing(0)("reportQty").ToString) + Val(qty)
+        Else
+            Dim dict As New Dictionary(Of String, String)
+            dict.Add("action", "getCustomRecordProducts")
+            dict.Add("sku", sku)
+
+            Dim objRequest As New Request
+            Dim requestData As Dictionary(Of String, String) = objRequest.RequestData(dict)
+            Dim objWeb As New Web
+            Dim rtdata As String = objWeb.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", requestData)
+
+            Dim responseJson As New Object
+            responseJson = CType(JsonConvert.DeserializeObject(rtdata), JObject)
+            If responseJson.Item("data").item("getCustomRecordProducts").item("status") = False Then
+                MsgBox(responseJson.Item("data").item("getCustomRecordProducts").item("msg").ToString, vbCritical)
+                Return
+            End If
+            Dim record As JObject = Nothing
+            For Each r As JObject In responseJson.Item("data").item("getCustomRecordProducts").item("data")
+                If r("interSku").ToString = sku Then
+                    record = r
+                    Exit For
+                End If
+            Next
+            If record Is Nothing Then
+                MsgBox("sku:" & sku & " 没有海关备案信息！", vbCritical)
+                addItemSkuTxt.SelectAll()
+                Return
+            End If
+            For Each col As String In {"sku", "upc", "name", "color", "size", "qty", "itemName", "itemSku", "reportQty", "bcPrice", "bcTax", "subBC", "ccPrice", "ccTax", "subCC", "weight", "imgPath"}
+                If Not customGoods.Columns.Contains(col) Then customGoods.Columns.Add(col)
+            Next
+            If Not customGoods.Columns.Contains("picture") Then customGoods.Columns.Add("picture", Type.GetType("System.Byte[]"))
+            Dim dr As DataRow = customGoods.NewRow
+            dr("sku") = sku
+            dr("upc") = record("interUpc").ToString
+            dr("name") = record("cnName").ToString
+            dr("color") = record("colorCN").ToString
+            dr("size") = record("size").ToString
+            dr("qty") = 0
+            dr("itemName") = record("itemName").ToString
+            dr("itemSku") = record("itemSku").ToString
+            dr("reportQty") = Val(qty)
+            dr("bcPrice") = Val(record("bcPrice").ToString)
+            dr("bcTax") = Math.Round(Val(record("bcPrice").ToString) * 0.091, 2)
+            dr("ccPrice") = Val(record("ccPrice").ToString)
+            dr("ccTax") = Val(record("ccTax").ToString)
+            dr("weight") = record("weight").ToString
+            dr("imgPath") = record("imgPath").ToString
+            dr("picture") = ConstStr.GetImgFromFileName(record("imgPath").ToString)
+            customGoods.Rows.Add(dr)
+        End If
+        countTax()
+        CustomGoodsGc.DataSource = customGoods
+        addItemSkuTxt.Text = ""
+        addItemQty.Text = "1"
+        addItemSkuTxt.Focus()
+    End Sub
 End Class

@@ -41,7 +41,7 @@ Partial Public Class newOrders
         myDt.Columns.Add("sent")
         myDt.Columns.Add("imageUrl")
 
-        Dim orderGoods As JArray = callaLiaSolog.order_goods_detail()
+        Dim orderGoods As JArray = callaLiaSolog.order_goods_detail
         For i = 0 To callaLiaSolog.order_goods_detail.Count - 1
             Dim goodsCode As String = orderGoods(i)!goods_sn
             Dim goodsName As String = orderGoods(i)!goods_name
@@ -73,7 +73,7 @@ Partial Public Class newOrders
         mallAddressTxt.Text = "用户名:" & callaLiaSolog.customer_id & "姓名:" & callaLiaSolog.customer_consignee & ",手机" & callaLiaSolog.customer_phone & ",地址:" & myAddress
 
         For Each dr As DataRow In myDt.Rows
-            Dim imgAddress As String = "http://www.telnelia.com/" & dr("imageUrl")
+            Dim imgAddress As String = My.Settings.ShopServerUrl & dr("imageUrl")
             dr("picture") = ConstStr.ImageToByte(ConstStr.GetImgFromUrl(imgAddress))
         Next
 
@@ -98,12 +98,12 @@ Partial Public Class newOrders
 
     End Sub
 
-    Private Sub enableBtn_Click(sender As Object, e As EventArgs)
+    Private Sub enableBtn_Click(sender As Object, e As EventArgs) Handles enableBtn.Click
         mainAddressGroup.Enabled = True
 
     End Sub
 
-    Private Sub 删除ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 删除ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 删除ToolStripMenuItem.Click
         Dim focusedRowHandle As Integer = DirectCast(GridControl1.FocusedView, ColumnView).FocusedRowHandle
         If (focusedRowHandle = -1) Then
             DevExpress.XtraEditors.XtraMessageBox.Show(Me, "Please select a row 请选择要删除的行", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -219,7 +219,7 @@ Partial Public Class newOrders
         orderGoodsCms.Enabled = False
     End Sub
 
-    Private Sub oldTrack_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub oldTrack_KeyDown(sender As Object, e As KeyEventArgs) Handles oldTrack.KeyDown
         If Not e.KeyCode = Keys.Enter Then
             Return
         Else
@@ -359,7 +359,7 @@ Partial Public Class newOrders
 
     End Sub
 
-    Private Sub subOrderReset_Click(sender As Object, e As EventArgs)
+    Private Sub subOrderReset_Click(sender As Object, e As EventArgs) Handles subOrderReset.Click
         clearSubOrderAddress()
     End Sub
 
@@ -373,5 +373,217 @@ Partial Public Class newOrders
 
     Private Sub qtyTxt_EditValueChanged(sender As Object, e As EventArgs) Handles qtyTxt.EditValueChanged
 
+    End Sub
+
+    ''' <summary>
+    ''' The three tables get the columns the grids show and the handlers write: productList holds the products
+    ''' scanned for the package being put together, orderInfo the packages (sub-orders) and orderGoods their goods,
+    ''' tied to a package's id by parentId through the relation the goods level of GridControl1 names. Both
+    ''' province lookups get the province list.
+    ''' </summary>
+    Private Sub newOrders_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        productList.Columns.Add("picture", Type.GetType("System.Byte[]"))
+        productList.Columns.Add("sku")
+        productList.Columns.Add("upc")
+        productList.Columns.Add("qty", GetType(Integer))
+        productList.Columns.Add("cnName")
+        productList.Columns.Add("colorCn")
+        productList.Columns.Add("size")
+        productList.Columns.Add("model")
+        productList.Columns.Add("weight")
+        productList.Columns.Add("inventory")
+        productListDgv.DataSource = productList
+
+        orderInfo.Columns.Add("id", GetType(Integer))
+        orderInfo.Columns.Add("trackingNumber")
+        orderInfo.Columns.Add("userName")
+        orderInfo.Columns.Add("nickName")
+        orderInfo.Columns.Add("name")
+        orderInfo.Columns.Add("phone")
+        orderInfo.Columns.Add("areaCode")
+        orderInfo.Columns.Add("address")
+        orderInfo.Columns.Add("note")
+        orderInfo.Columns.Add("platformName")
+        orderInfo.Columns.Add("orderSn")
+
+        orderGoods.Columns.Add("parentId", GetType(Integer))
+        orderGoods.Columns.Add("picture", Type.GetType("System.Byte[]"))
+        orderGoods.Columns.Add("upc")
+        orderGoods.Columns.Add("sku")
+        orderGoods.Columns.Add("itemName")
+        orderGoods.Columns.Add("color")
+        orderGoods.Columns.Add("size")
+        orderGoods.Columns.Add("model")
+        orderGoods.Columns.Add("qty", GetType(Integer))
+
+        Dim packages As New DataSet()
+        packages.Tables.Add(orderInfo)
+        packages.Tables.Add(orderGoods)
+        packages.Relations.Add("包裹内商品", orderInfo.Columns("id"), orderGoods.Columns("parentId"))
+        GridControl1.DataSource = orderInfo
+
+        Dim req As New callaliaRequest()
+        req.GetProvinceList(provinceLookUp)
+        req.GetProvinceList(sProvinceLookup)
+    End Sub
+
+    ''' <summary>
+    ''' Opens the add-package panel for a new package: no products scanned yet, and the package addressed as the
+    ''' order is until the fields are changed (subOrderReset clears them).
+    ''' </summary>
+    Private Sub addProductBtn_Click(sender As Object, e As EventArgs) Handles addProductBtn.Click
+        productList.Rows.Clear()
+        TextBox1.Text = ""
+        platFormList.Text = platformCombox.Text
+        orderSnTxt.Text = mainOrderSnTxt.Text
+        userNameTxt.Text = userIdTxt.Text
+        sNickNameTxt.Text = NickNameTxt.Text
+        sNameTxt.Text = rNameTxt.Text
+        sTelTxt.Text = rTelTxt.Text
+        sProvinceLookup.EditValue = provinceLookUp.EditValue
+        sCityLookup.EditValue = cityLookUp.EditValue
+        sAddrTxt.EditValue = rAddrTxt.Text
+        sOrderNoteTxt.EditValue = rNoteTxt.Text
+        qtyTxt.Text = 1
+        addProdcutPanel.Show()
+        upcCodeTxt.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' The city lookup lists the cities of the chosen province; the city's id is the area code the order sends.
+    ''' </summary>
+    Private Sub provinceLookUp_EditValueChanged(sender As Object, e As EventArgs) Handles provinceLookUp.EditValueChanged
+        Dim province As String = Convert.ToString(provinceLookUp.EditValue)
+        If province = "" Then Return
+        Dim req As New callaliaRequest()
+        req.GetCityList(cityLookUp, province)
+    End Sub
+
+    Private Sub sProvinceLookup_EditValueChanged(sender As Object, e As EventArgs) Handles sProvinceLookup.EditValueChanged
+        Dim province As String = Convert.ToString(sProvinceLookup.EditValue)
+        If province = "" Then Return
+        Dim req As New callaliaRequest()
+        req.GetCityList(sCityLookup, province)
+    End Sub
+
+    ''' <summary>
+    ''' A scanned upc adds its product to the package with the quantity in qtyTxt, as skuTxt does for a sku.
+    ''' </summary>
+    Private Sub upcCodeTxt_KeyDown(sender As Object, e As KeyEventArgs) Handles upcCodeTxt.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            Dim upc = upcCodeTxt.Text.Trim
+            Dim qty = qtyTxt.Text.Trim
+            If Not IsNumeric(qty) Then
+                MsgBox("请输入正确的数量！", MsgBoxStyle.Critical)
+                qtyTxt.SelectAll()
+                Exit Sub
+            End If
+            If upc = "" Then
+                MsgBox("请输入UPC！", MsgBoxStyle.Critical)
+                Exit Sub
+            End If
+            If addProduct(upc, CInt(qty)) = False Then
+                upcCodeTxt.SelectAll()
+            Else
+                qtyTxt.Text = 1
+                upcCodeTxt.Clear()
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Adds the product whose sku or upc is keyValue to the package being put together (productList), or raises
+    ''' its quantity when it is listed already. False, after showing why, when no product has that code.
+    ''' </summary>
+    Private Function addProduct(ByVal keyValue As String, ByVal qty As Integer) As Boolean
+        Dim str_data As New Dictionary(Of String, String)
+        str_data.Add("action", "getProductBySkuOrUpc")
+        str_data.Add("warehouseId", "1000")
+        str_data.Add("val", keyValue)
+
+        Dim req = New Request()
+        Dim data As Dictionary(Of String, String) = req.RequestData(str_data)
+        Dim web = New Web()
+        Dim result As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", data)
+
+        Dim uc = New Object()
+        uc = CType(JsonConvert.DeserializeObject(result), JObject)
+        If uc.Item("status") = True Then
+            If uc.Item("data").item("getProductBySkuOrUpc").Item("status") = True Then
+                Dim uv = New Object()
+                uv = CType(JsonConvert.DeserializeObject(uc.Item("data").item("getProductBySkuOrUpc").Item("data").ToString), JObject)
+                Dim sku As String = uv.item("sku").ToString
+                Dim existing() As DataRow = productList.Select("sku='" & sku.Replace("'", "''") & "'")
+                If existing.Count > 0 Then
+                    existing(0)("qty") += qty
+                Else
+                    Dim dr As DataRow = productList.NewRow()
+                    dr("picture") = ConstStr.GetImgFromFileName(uv.item("imgPath").ToString)
+                    dr("sku") = sku
+                    dr("upc") = uv.item("upc").ToString
+                    dr("qty") = qty
+                    dr("cnName") = uv.item("cnName").ToString
+                    dr("colorCn") = uv.item("colorCn").ToString
+                    dr("size") = uv.item("size").ToString
+                    dr("model") = uv.item("model").ToString
+                    dr("weight") = uv.item("weight").ToString
+                    dr("inventory") = uv.item("quantity").ToString
+                    productList.Rows.Add(dr)
+                End If
+                TextBox1.Text = uv.item("cnName").ToString
+                Return True
+            Else
+                MsgBox(uc.Item("data").item("getProductBySkuOrUpc").Item("msg"), MsgBoxStyle.Critical)
+                Return False
+            End If
+        Else
+            MsgBox(uc.Item("msg"), MsgBoxStyle.Critical)
+            Return False
+        End If
+    End Function
+
+    Private Sub userIdTxt_KeyDown(sender As Object, e As KeyEventArgs) Handles userIdTxt.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            getAddr()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Fills the receiver with the address kept for the user id in userIdTxt (the one of that user's last
+    ''' export order; "self" is the warehouse's own).
+    ''' </summary>
+    Private Sub getAddr()
+        Dim userId = userIdTxt.Text.Trim
+        If userId = "" Then
+            MsgBox("请输入用户id！", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
+        Dim str_data As New Dictionary(Of String, String)
+        str_data.Add("action", "getExportAddress")
+        str_data.Add("userId", userId)
+
+        Dim req = New Request()
+        Dim data As Dictionary(Of String, String) = req.RequestData(str_data)
+        Dim web = New Web()
+        Dim result As String = web.sendPost(My.Settings.ServerUrl & "CallaLia/api.php", data)
+
+        Dim uc = New Object()
+        uc = CType(JsonConvert.DeserializeObject(result), JObject)
+        If uc.Item("status") = True Then
+            If uc.Item("data").item("getExportAddress").Item("status") = True Then
+                Dim addr = New Object()
+                addr = CType(JsonConvert.DeserializeObject(uc.Item("data").item("getExportAddress").Item("data").ToString), JObject)
+                rNameTxt.Text = addr.item("name").ToString
+                NickNameTxt.Text = addr.item("nickName").ToString
+                rTelTxt.Text = addr.item("phone").ToString
+                provinceLookUp.EditValue = addr.item("province").ToString
+                cityLookUp.EditValue = addr.item("areaCode").ToString
+                rAddrTxt.Text = addr.item("address").ToString
+            Else
+                MsgBox(uc.Item("data").item("getExportAddress").Item("msg"), MsgBoxStyle.Critical)
+            End If
+        Else
+            MsgBox(uc.Item("msg"), MsgBoxStyle.Critical)
+        End If
     End Sub
 End Class

@@ -17,6 +17,17 @@ Public Class pickup
     Public Function getPickupOrderDt() As Data.DataTable
         Return GoodsListDt
     End Function
+
+    ''' <summary>
+    ''' True while this list is the form the user works in: the active child of its MDI window (Index), or the
+    ''' active form when it stands alone.
+    ''' </summary>
+    Private ReadOnly Property IsActive As Boolean
+        Get
+            If MdiParent IsNot Nothing Then Return MdiParent.ActiveMdiChild Is Me
+            Return Form.ActiveForm Is Me
+        End Get
+    End Property
     ''' <summary>
     ''' Loads a whole new list and replaces GoodsListDt. Filters are sent as 1/0, and statusId goes
     ''' to the server as orderStatusId: 0 for awaiting pick-up, 5 for pre-printed normal, 6 for
@@ -33,7 +44,6 @@ Public Class pickup
         Else
             dueToday = 0
         End If
-        Dim sortBylocation As Integer
         If (sortBylocationCb.Checked = True) Then
             sortBylocation = 1
         Else
@@ -310,7 +320,8 @@ Public Class pickup
 
     Private Sub ToggleSwitch1_Toggled(sender As Object, e As EventArgs) Handles ToggleSwitch1.Toggled
         If ToggleSwitch1.IsOn Then
-
+            My.Settings.autofreshPickupList = True
+            autoFreshTimer.Enabled = True
         Else
 
             My.Settings.autofreshPickupList = False

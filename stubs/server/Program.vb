@@ -10,6 +10,8 @@ Namespace StandInServer
     ''' <summary>What one request brings: its path, its fields (query and body) and its uploaded files.</summary>
     Public Class Incoming
         Public Path As String
+        ''' <summary>The server's own address as the caller reached it, e.g. "http://127.0.0.1:8077/".</summary>
+        Public BaseUrl As String = ""
         Public Fields As New Dictionary(Of String, String)
         Public Files As New Dictionary(Of String, Byte())
         Public FileNames As New Dictionary(Of String, String)
@@ -99,7 +101,7 @@ Namespace StandInServer
 
         ''' <summary>Reads the query string and the body: form fields, or multipart fields and files.</summary>
         Private Function ReadIncoming(r As HttpListenerRequest) As Incoming
-            Dim inc As New Incoming With {.Path = r.Url.AbsolutePath, .ContentType = If(r.ContentType, "")}
+            Dim inc As New Incoming With {.Path = r.Url.AbsolutePath, .ContentType = If(r.ContentType, ""), .BaseUrl = r.Url.GetLeftPart(UriPartial.Authority) & "/"}
             Dim q = Web.HttpUtility.ParseQueryString(r.Url.Query)
             For Each k As String In q.AllKeys
                 If k IsNot Nothing Then inc.Fields(k) = q(k)

@@ -374,7 +374,7 @@ Partial Class exportOrderList
         '
         Me.subOrderGc.Dock = System.Windows.Forms.DockStyle.Fill
         GridLevelNode2.LevelTemplate = Me.GridView5
-        GridLevelNode2.RelationName = "Level1"
+        GridLevelNode2.RelationName = "包裹内商品"
         Me.subOrderGc.LevelTree.Nodes.AddRange(New DevExpress.XtraGrid.GridLevelNode() {GridLevelNode2})
         Me.subOrderGc.Location = New System.Drawing.Point(2, 20)
         Me.subOrderGc.MainView = Me.GridView2

@@ -38,7 +38,7 @@ Partial Public Class newOrders
                 '直接显示当前批次
                 batchIdTxt.Text = deseri.Item("data").item("getExportBatchId").item("data").item(0).item("batchId").ToString
                 maxNameTxt.Text = deseri.Item("data").item("getExportBatchId").item("data").item(0).item("maxName").ToString
-            ElseIf deseri.Item("data").item("getExportBatchId").item("data").item.count = 0 Then
+            ElseIf deseri.Item("data").item("getExportBatchId").item("data").count = 0 Then
                 ' Reached only when the lookup reports failure with an empty data list; any other
                 ' failure shape leaves the form unchanged.
                 If MsgBox(deseri.Item("data").item("getExportBatchId").item("msg") & " 是否创建一个批次？", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then

@@ -320,8 +320,7 @@ Public Class pickup
 
     Private Sub ToggleSwitch1_Toggled(sender As Object, e As EventArgs) Handles ToggleSwitch1.Toggled
         If ToggleSwitch1.IsOn Then
-            My.Settings.autofreshPickupList = True
-            autoFreshTimer.Enabled = True
+
         Else
 
             My.Settings.autofreshPickupList = False

@@ -475,7 +475,7 @@ Namespace StandInServer
         ''' status 1; 5 pre-printed; 6 pre-printed out of stock) that are not on hold: the quantity still to ship (qty and
         ''' quantity), how many orders want it, its stock (inventory) and location, the notes of its lines (messages,
         ''' isNotice 1), the earliest order date, and the next purchase order bringing it. dueToday 1: only orders due to
-        ''' ship by today; personalized 1: only orders with a personalized item; carrierName: only orders of that carrier;
+        ''' ship by today; personalized 1: only orders with a personalized item; carrierName (All: any): only orders of that carrier;
         ''' sortByLocation 1: by location, else by sku. msg is how many of the orders are on hold.
         ''' </summary>
         <Action("createPickupOrder")>
@@ -489,7 +489,7 @@ Namespace StandInServer
                     Function(g) Store.Text(g("isCustom")) = "1" OrElse Store.Text(g("personalization")) <> "")).ToList()
             End If
             Dim carrier = req.Field("carrierName").Trim()
-            If carrier <> "" Then orders = orders.Where(Function(o) PickCarrier(o).IndexOf(carrier, StringComparison.OrdinalIgnoreCase) >= 0).ToList()
+            If carrier <> "" AndAlso Not carrier.Equals("All", StringComparison.OrdinalIgnoreCase) Then orders = orders.Where(Function(o) PickCarrier(o).IndexOf(carrier, StringComparison.OrdinalIgnoreCase) >= 0).ToList()
             Dim onHold = orders.Where(Function(o) Store.Text(o("onHold")) = "1").ToList()
             orders = orders.Where(Function(o) Store.Text(o("onHold")) <> "1").ToList()
 

@@ -362,4 +362,11 @@ Partial Public Class orderViewer
 
         End If
     End Sub
+
+    ''' <summary>The order's panels can be used only while a valid order is shown.</summary>
+    Private Sub setPanelStatus(status As Boolean)
+        For Each c As Control In GroupBox1.Controls
+            c.Enabled = status
+        Next
+    End Sub
 End Class

@@ -17,26 +17,27 @@ Partial Public NotInheritable Class Settings
         End Get
     End Property
 
-    <Global.System.Configuration.UserScopedSettingAttribute(),
+    ' Mono's settings provider saves a setting that was never set as empty: set each to its value before saving.
+    Private Sub Settings_SettingsSaving(sender As Object, e As Global.System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
+        For Each p As Global.System.Configuration.SettingsProperty In Me.Properties
+            If p.Attributes.ContainsKey(GetType(Global.System.Configuration.UserScopedSettingAttribute)) Then Me(p.Name) = Me(p.Name)
+        Next
+    End Sub
+
+    <Global.System.Configuration.ApplicationScopedSettingAttribute(),
      Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8077/")>
-    Public Property ServerUrl() As String
+    Public ReadOnly Property ServerUrl() As String
         Get
             Return CType(Me("ServerUrl"), String)
         End Get
-        Set
-            Me("ServerUrl") = Value
-        End Set
     End Property
 
-    <Global.System.Configuration.UserScopedSettingAttribute(),
+    <Global.System.Configuration.ApplicationScopedSettingAttribute(),
      Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8077/")>
-    Public Property ShopServerUrl() As String
+    Public ReadOnly Property ShopServerUrl() As String
         Get
             Return CType(Me("ShopServerUrl"), String)
         End Get
-        Set
-            Me("ShopServerUrl") = Value
-        End Set
     End Property
 
     <Global.System.Configuration.UserScopedSettingAttribute(),

@@ -378,6 +378,12 @@ Namespace DevExpress.XtraEditors
                           If(Not _explicitBack.IsEmpty, _explicitBack, SystemColors.Window)))
             Dim fore = If(Not ap.ForeColor.IsEmpty, ap.ForeColor, If(Not p.Appearance.ForeColor.IsEmpty, p.Appearance.ForeColor,
                           If(Not _explicitFore.IsEmpty, _explicitFore, SystemColors.WindowText)))
+            ' A text box can't be see-through: a transparent editor shows the colour of what it stands on.
+            Dim holder As Control = Parent
+            While back.A < 255
+                back = If(holder Is Nothing, SystemColors.Control, holder.BackColor)
+                holder = If(holder Is Nothing, Nothing, holder.Parent)
+            End While
             _box.BackColor = back
             _box.ForeColor = fore
             MyBase.BackColor = back

@@ -250,7 +250,7 @@ Partial Public Class orderViewer
 
         ' The search runs with only the username filled in, because the other fields were cleared
         ' above.
-        search.searchOrder()
+        search.search()
     End Sub
 
     Private Sub reviewBtn_Click(sender As Object, e As EventArgs) Handles reviewBtn.Click
@@ -361,5 +361,12 @@ Partial Public Class orderViewer
             MsgBox(j("msg"), MsgBoxStyle.Critical)
 
         End If
+    End Sub
+
+    ''' <summary>The order's panels can be used only while a valid order is shown.</summary>
+    Private Sub setPanelStatus(status As Boolean)
+        For Each c As Control In GroupBox1.Controls
+            c.Enabled = status
+        Next
     End Sub
 End Class

@@ -1942,7 +1942,7 @@ Partial Class scanPrint
         'RgenericStatusName
         '
         Me.RgenericStatusName.Location = New System.Drawing.Point(312, 27)
-        Me.RgenericStatusName.Size = New System.Drawing.Size(150, 20)
+        Me.RgenericStatusName.Size = New System.Drawing.Size(148, 20)
         Me.RgenericStatusName.Properties.ReadOnly = True
         Me.RgenericStatusName.Name = "RgenericStatusName"
         '
@@ -1955,42 +1955,42 @@ Partial Class scanPrint
         'storeTxt
         '
         Me.storeTxt.Location = New System.Drawing.Point(350, 53)
-        Me.storeTxt.Size = New System.Drawing.Size(200, 20)
+        Me.storeTxt.Size = New System.Drawing.Size(180, 20)
         Me.storeTxt.Properties.ReadOnly = True
         Me.storeTxt.Name = "storeTxt"
         '
         'odBtn
         '
         Me.odBtn.Location = New System.Drawing.Point(312, 87)
-        Me.odBtn.Size = New System.Drawing.Size(60, 24)
+        Me.odBtn.Size = New System.Drawing.Size(56, 24)
         Me.odBtn.Text = "Order"
         Me.odBtn.Name = "odBtn"
         '
         'orderDetailBtn
         '
-        Me.orderDetailBtn.Location = New System.Drawing.Point(376, 87)
-        Me.orderDetailBtn.Size = New System.Drawing.Size(60, 24)
+        Me.orderDetailBtn.Location = New System.Drawing.Point(372, 87)
+        Me.orderDetailBtn.Size = New System.Drawing.Size(56, 24)
         Me.orderDetailBtn.Text = "Detail"
         Me.orderDetailBtn.Name = "orderDetailBtn"
         '
         'HoldOrderBtn
         '
-        Me.HoldOrderBtn.Location = New System.Drawing.Point(440, 87)
-        Me.HoldOrderBtn.Size = New System.Drawing.Size(52, 24)
+        Me.HoldOrderBtn.Location = New System.Drawing.Point(432, 87)
+        Me.HoldOrderBtn.Size = New System.Drawing.Size(46, 24)
         Me.HoldOrderBtn.Text = "Hold"
         Me.HoldOrderBtn.Name = "HoldOrderBtn"
         '
         'scBtn
         '
-        Me.scBtn.Location = New System.Drawing.Point(496, 87)
-        Me.scBtn.Size = New System.Drawing.Size(56, 24)
+        Me.scBtn.Location = New System.Drawing.Point(482, 87)
+        Me.scBtn.Size = New System.Drawing.Size(48, 24)
         Me.scBtn.Text = "Quote"
         Me.scBtn.Name = "scBtn"
         '
         'feedbackBtn
         '
-        Me.feedbackBtn.Location = New System.Drawing.Point(470, 25)
-        Me.feedbackBtn.Size = New System.Drawing.Size(82, 24)
+        Me.feedbackBtn.Location = New System.Drawing.Point(466, 25)
+        Me.feedbackBtn.Size = New System.Drawing.Size(64, 24)
         Me.feedbackBtn.Text = "No Reviews"
         Me.feedbackBtn.Visible = False
         Me.feedbackBtn.Name = "feedbackBtn"
@@ -2455,7 +2455,7 @@ Partial Class scanPrint
         'removeServiceBtn
         '
         Me.removeServiceBtn.Location = New System.Drawing.Point(448, 116)
-        Me.removeServiceBtn.Size = New System.Drawing.Size(96, 24)
+        Me.removeServiceBtn.Size = New System.Drawing.Size(82, 24)
         Me.removeServiceBtn.Text = "Remove Rule"
         Me.removeServiceBtn.Name = "removeServiceBtn"
         '
@@ -2574,13 +2574,13 @@ Partial Class scanPrint
         'Label4
         '
         Me.Label4.AutoSize = True
-        Me.Label4.Location = New System.Drawing.Point(420, 219)
+        Me.Label4.Location = New System.Drawing.Point(404, 219)
         Me.Label4.Text = "Cost:"
         Me.Label4.Name = "Label4"
         '
         'costTxt
         '
-        Me.costTxt.Location = New System.Drawing.Point(456, 216)
+        Me.costTxt.Location = New System.Drawing.Point(440, 216)
         Me.costTxt.Size = New System.Drawing.Size(90, 20)
         Me.costTxt.Properties.ReadOnly = True
         Me.costTxt.Name = "costTxt"

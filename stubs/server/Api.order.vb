@@ -106,7 +106,9 @@ Namespace StandInServer
             Dim rates As New JArray
             For Each c In Store.Table("carriers").OfType(Of JObject)()
                 If Store.Text(c("baseRate")) = "" Then Continue For
-                rates.Add(New JObject From {{"carrierId", c("id")}, {"ourRate", Math.Round(Val(Store.Text(c("baseRate"))) + Val(Store.Text(c("perLbRate"))) * (billable - 1), 2)}})
+                rates.Add(New JObject From {{"carrierId", c("id")}, {"ParcelTypeName", c("parcelTypeName")}, {"provider", c("provider")},
+                                            {"detail", Store.Text(c("carrierName")) & " " & Store.Text(c("serviceCode")) & ", " & billable & " lb billable"},
+                                            {"ourRate", Math.Round(Val(Store.Text(c("baseRate"))) + Val(Store.Text(c("perLbRate"))) * (billable - 1), 2)}})
             Next
             Return rates
         End Function
@@ -143,7 +145,7 @@ Namespace StandInServer
                     g("indata") = p IsNot Nothing
                     g("enName") = If(p Is Nothing, Store.Text(g("title")), Store.Text(p("ProductEnName")))
                     g("colorEN") = If(p Is Nothing, "", Store.Text(If(p("ColorEnName"), p("colorEn"))))
-                    For Each f In {"size", "model", "weight", "imgPath", "skuNote"}
+                    For Each f In {"size", "model", "weight", "imgPath", "skuNote", "upc", "locationId"}
                         g(f) = If(p Is Nothing, "", Store.Text(p(f)))
                     Next
                     Dim stock = If(p Is Nothing, 0, Val(Store.Text(If(p("inventory"), p("quantity")))))
@@ -192,6 +194,7 @@ Namespace StandInServer
             For Each f In {"addressType", "countryCode", "addressLine1", "addressLine2", "city", "stateOrProvince", "postalCode", "fullName", "phoneNumber", "email"}
                 If addr(f) Is Nothing Then addr(f) = If(f = "addressType", "1", "")
             Next
+            d("addressType") = addr("addressType") : d("countryCode") = addr("countryCode")
             For Each f In {"salesRecordReference", "orderSn", "userName", "creationDate", "paymentDate", "shippingServiceCode", "holdReason", "holdNote", "holdBy", "holdTime", "holdReasonId"}
                 If d(f) Is Nothing Then d(f) = ""
             Next
@@ -281,6 +284,7 @@ Namespace StandInServer
                               CInt((DateTime.Now - at).TotalHours) & " hours ago", "")
                 pm("lastMsg") = New JObject From {{"msgId", If(last("MessageID"), last("id"))}, {"body", Store.Text(last("body"))}, {"msgDate", Store.Text(last("msgDate"))}, {"timeDiff", diff}}
             End If
+            If pm("lastMsg") Is Nothing Then pm("lastMsg") = New JObject From {{"msgId", ""}, {"body", ""}, {"msgDate", ""}, {"timeDiff", ""}}
             d("platformMsg") = pm
             Return Ok(d)
         End Function

@@ -652,6 +652,7 @@ Partial Class ebayCase
         '
         Me.storeNameCb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.storeNameCb.FormattingEnabled = True
+        Me.storeNameCb.Items.AddRange(New Object() {""})
         Me.storeNameCb.Location = New System.Drawing.Point(632, 47)
         Me.storeNameCb.Name = "storeNameCb"
         Me.storeNameCb.Size = New System.Drawing.Size(80, 21)

@@ -301,4 +301,308 @@ Partial Public Class ebayCase
             detailPanel.Hide()
         End If
     End Function
+
+    ''' <summary>
+    ''' Clears every filter: all case types and statuses, all stores (the blank first store).
+    ''' </summary>
+    Public Sub resetFilter()
+        CaseTypecombo.SelectedIndex = 0
+        inquiryStatusCb.SelectedIndex = 5
+        caseStatusCb.SelectedIndex = 3
+        appealStatus.SelectedIndex = 0
+        winnerCb.SelectedIndex = 0
+        disputeStatusCb.SelectedIndex = 0
+        rIdTxt.Text = ""
+        cIdTxt.Text = ""
+        oIdTxt.Text = ""
+        oSnTxt.Text = ""
+        userNameTxt.Text = ""
+        trackNumTxt.Text = ""
+        storeNameCb.SelectedIndex = 0
+    End Sub
+
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
+        resetFilter()
+    End Sub
+
+    ' The shortcut buttons set the filters of one work queue and search it.
+    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click 'Waiting For appeal Result
+        resetFilter()
+        CaseTypecombo.SelectedIndex = 2
+        disputeStatusCb.SelectedIndex = 2
+        search()
+    End Sub
+
+    Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click 'on Hold Case
+        resetFilter()
+        CaseTypecombo.SelectedIndex = 2
+        caseStatusCb.SelectedIndex = 0
+        search()
+    End Sub
+
+    Private Sub SimpleButton4_Click(sender As Object, e As EventArgs) Handles SimpleButton4.Click 'INR waiting for process
+        resetFilter()
+        CaseTypecombo.SelectedIndex = 1
+        inquiryStatusCb.SelectedIndex = 0
+        search()
+    End Sub
+
+    Private Sub SimpleButton5_Click(sender As Object, e As EventArgs) Handles SimpleButton5.Click 'INR waiting buyer's response
+        resetFilter()
+        CaseTypecombo.SelectedIndex = 1
+        inquiryStatusCb.SelectedIndex = 1
+        search()
+    End Sub
+
+    Private Sub disputeShortCutBtn_Click(sender As Object, e As EventArgs) Handles disputeShortCutBtn.Click 'Waiting Dispute Cases
+        resetFilter()
+        CaseTypecombo.SelectedIndex = 2
+        disputeStatusCb.SelectedIndex = 1
+        search()
+    End Sub
+
+    ''' <summary>
+    ''' Inquiries have their own status list, cases theirs; search reads only the lists shown.
+    ''' </summary>
+    Private Sub CaseTypecombo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CaseTypecombo.SelectedIndexChanged
+        My.Settings.caseTypeIndex = CaseTypecombo.SelectedIndex
+        inquiryStatusCb.Visible = CaseTypecombo.SelectedIndex = 1
+        caseStatusCb.Visible = CaseTypecombo.SelectedIndex = 2
+        showAppealFilters()
+    End Sub
+
+    Private Sub inquiryStatusCb_SelectedIndexChanged(sender As Object, e As EventArgs) Handles inquiryStatusCb.SelectedIndexChanged
+        My.Settings.caseStatusIndex = inquiryStatusCb.SelectedIndex
+    End Sub
+
+    Private Sub caseStatusCb_SelectedIndexChanged(sender As Object, e As EventArgs) Handles caseStatusCb.SelectedIndexChanged
+        showAppealFilters()
+    End Sub
+
+    ''' <summary>
+    ''' Winner and appeal exist once a case is closed: their filters show for closed cases or all
+    ''' cases, not for those on hold or waiting delivery.
+    ''' </summary>
+    Private Sub showAppealFilters()
+        Dim closed As Boolean = CaseTypecombo.SelectedIndex = 2 AndAlso caseStatusCb.SelectedIndex <> 0 AndAlso caseStatusCb.SelectedIndex <> 2
+        appealStatus.Visible = closed
+        winnerCb.Visible = closed
+        disputeStatusCb.Visible = closed
+        Label11.Visible = closed
+    End Sub
+
+    ' Each label shows and hides with its box; the one status label serves both status lists.
+    Private Sub inquiryStatusCb_VisibleChanged(sender As Object, e As EventArgs) Handles inquiryStatusCb.VisibleChanged, caseStatusCb.VisibleChanged
+        Label3.Visible = inquiryStatusCb.Visible OrElse caseStatusCb.Visible
+    End Sub
+
+    Private Sub appealStatus_VisibleChanged(sender As Object, e As EventArgs) Handles appealStatus.VisibleChanged
+        Label12.Visible = appealStatus.Visible
+    End Sub
+
+    Private Sub winnerCb_VisibleChanged(sender As Object, e As EventArgs) Handles winnerCb.VisibleChanged
+        Label10.Visible = winnerCb.Visible
+    End Sub
+
+    Private Sub caseWinnerTxt_VisibleChanged(sender As Object, e As EventArgs) Handles caseWinnerTxt.VisibleChanged
+        LabelControl21.Visible = caseWinnerTxt.Visible
+    End Sub
+
+    Private Sub commentTxt_VisibleChanged(sender As Object, e As EventArgs) Handles commentTxt.VisibleChanged
+        LabelControl14.Visible = commentTxt.Visible
+    End Sub
+
+    Private Sub carrierTxt_VisibleChanged(sender As Object, e As EventArgs) Handles carrierTxt.VisibleChanged
+        LabelControl15.Visible = carrierTxt.Visible
+    End Sub
+
+    Private Sub trackingNumberTxt_VisibleChanged(sender As Object, e As EventArgs) Handles trackingNumberTxt.VisibleChanged
+        LabelControl18.Visible = trackingNumberTxt.Visible
+    End Sub
+
+    ''' <summary>
+    ''' Going back to the filters puts the case detail away, as Escape does.
+    ''' </summary>
+    Private Sub GroupBox1_Enter(sender As Object, e As EventArgs) Handles GroupBox1.Enter
+        detailPanel.Hide()
+    End Sub
+
+    ''' <summary>
+    ''' The store filter lists the shops after its blank first item (all stores).
+    ''' </summary>
+    Private Sub ebayCase_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        Dim data As New Dictionary(Of String, String)
+        data.Add("action", "getStoreList")
+        Dim minisre As New callaliaRequest
+        Dim request As callaliaRequest.Getresponse = minisre.sendRequest(data, "getStoreList")
+        If request.status = False Then
+            MsgBox(request.msg, MsgBoxStyle.Critical)
+            Return
+        End If
+        Dim jsonOutput As New Object
+        jsonOutput = CType(JsonConvert.DeserializeObject(request.data), JObject)
+        If jsonOutput("status") = True Then
+            For Each store As JToken In jsonOutput("data")
+                storeNameCb.Items.Add(store("storeName").ToString)
+            Next
+        Else
+            MsgBox(jsonOutput("msg").ToString, vbCritical)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The flag note cell takes its flag's colour.
+    ''' </summary>
+    Private Sub GridView1_CustomDrawCell(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles GridView1.CustomDrawCell
+        If e.Column.FieldName = "flagNote" Then
+            e.Appearance.BackColor = flagNote.flagColor(GridView1.GetRowCellValue(e.RowHandle, "flagIndex"))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A chosen action shows the comment and submit; giving the buyer a tracking number also needs
+    ''' the carrier and the number, which may be those of the order's own shipment.
+    ''' </summary>
+    Private Sub optionList_SelectedIndexChanged(sender As Object, e As EventArgs) Handles optionList.SelectedIndexChanged
+        Dim tracking As Boolean = False
+        If optionList.SelectedIndex > -1 Then
+            tracking = optionList.Properties.Items(optionList.SelectedIndex).Value = "PROVIDE_SHIPMENT_INFO"
+            commentTxt.ReadOnly = False
+            commentTxt.Enabled = True
+            commentTxt.Visible = True
+            submitBtn.Visible = True
+        End If
+        orignalTrackCheck.Checked = False
+        orignalTrackCheck.Visible = tracking
+        carrierTxt.Visible = tracking
+        trackingNumberTxt.Visible = tracking
+    End Sub
+
+    Private Sub orignalTrackCheck_CheckedChanged(sender As Object, e As EventArgs) Handles orignalTrackCheck.CheckedChanged
+        If orignalTrackCheck.Checked AndAlso shipmentDt.Rows.Count > 0 Then
+            carrierTxt.Text = shipmentDt.Rows(0)("carrier").ToString
+            trackingNumberTxt.Text = shipmentDt.Rows(0)("trackingNumber").ToString
+        Else
+            carrierTxt.Text = ""
+            trackingNumberTxt.Text = ""
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Acts on the open case with the chosen action and the comment (and the tracking when shown),
+    ''' then reloads it.
+    ''' </summary>
+    Private Sub submitBtn_Click(sender As Object, e As EventArgs) Handles submitBtn.Click
+        If optionList.SelectedIndex = -1 Then
+            MsgBox("Please select a process option!", MsgBoxStyle.Critical)
+            Return
+        End If
+        submitBtn.Enabled = False
+        Dim data As New Dictionary(Of String, String)
+        data.Add("action", "processInquiry")
+        data.Add("inquiryId", currentCaseId)
+        data.Add("actionId", optionList.Properties.Items(optionList.SelectedIndex).Value)
+        data.Add("comment", commentTxt.Text.Trim)
+        If trackingNumberTxt.Visible Then
+            data.Add("carrierName", carrierTxt.Text.Trim)
+            data.Add("trackingNumber", trackingNumberTxt.Text.Trim)
+        End If
+        Dim minisre As New callaliaRequest
+        Dim request As callaliaRequest.Getresponse = minisre.sendRequest(data, "processInquiry")
+        submitBtn.Enabled = True
+        If request.status = False Then
+            MsgBox(request.msg, MsgBoxStyle.Critical)
+            Return
+        End If
+        Dim jsonOutput As New Object
+        jsonOutput = CType(JsonConvert.DeserializeObject(request.data), JObject)
+        If jsonOutput("status") = False Then
+            MsgBox(jsonOutput("msg").ToString, vbCritical)
+        Else
+            MsgBox(jsonOutput("msg").ToString, MsgBoxStyle.Information)
+            getCaseInfo(currentCaseId)
+        End If
+    End Sub
+
+    Private Sub saveFlagBtn_Click(sender As Object, e As EventArgs) Handles saveFlagBtn.Click
+        If FlagNote1.veryFlagInfo Then
+            Dim data As New Dictionary(Of String, String)
+            data.Add("action", "addInquiryFlag")
+            data.Add("id", currentCaseId)
+            data.Add("flagIndex", FlagNote1.getFlagIndex)
+            data.Add("note", FlagNote1.getFlagNote)
+            Dim minisre As New callaliaRequest
+            Dim request As callaliaRequest.Getresponse = minisre.sendRequest(data, "addInquiryFlag")
+            If request.status = False Then
+                MsgBox(request.msg, MsgBoxStyle.Critical)
+                Return
+            End If
+            Dim jsonOutput As New Object
+            jsonOutput = CType(JsonConvert.DeserializeObject(request.data), JObject)
+            If jsonOutput("status") = False Then
+                MsgBox(jsonOutput("msg").ToString, vbCritical)
+                Return
+            End If
+            MsgBox(jsonOutput("msg").ToString, MsgBoxStyle.Information)
+            getCaseInfo(currentCaseId)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Reads the case again from the server's records.
+    ''' </summary>
+    Private Sub localRefreshBtn_Click(sender As Object, e As EventArgs) Handles localRefreshBtn.Click
+        getCaseInfo(caseId.Text.Trim)
+    End Sub
+
+    ''' <summary>
+    ''' Has the server sync the case from eBay, then reads it again.
+    ''' </summary>
+    Private Sub refreshBtn_Click(sender As Object, e As EventArgs) Handles refreshBtn.Click
+        refreshBtn.Enabled = False
+        Dim id As String = caseId.Text.Trim
+        Dim data As New Dictionary(Of String, String)
+        data.Add("action", "refreshInquiry")
+        data.Add("inquiryId", id)
+        Dim minisre As New callaliaRequest
+        Dim request As callaliaRequest.Getresponse = minisre.sendRequest(data, "refreshInquiry")
+        refreshBtn.Enabled = True
+        If request.status = False Then
+            MsgBox(request.msg, MsgBoxStyle.Critical)
+            Return
+        End If
+        Dim jsonOutput As New Object
+        jsonOutput = CType(JsonConvert.DeserializeObject(request.data), JObject)
+        If jsonOutput("status") = False Then
+            MsgBox(jsonOutput("msg").ToString, vbCritical)
+        Else
+            getCaseInfo(id)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Downloads a case by the case Sn and store typed in the detail, then loads the case id the
+    ''' server answers.
+    ''' </summary>
+    Private Sub addNewCaseBtn_Click(sender As Object, e As EventArgs) Handles addNewCaseBtn.Click
+        addNewCaseBtn.Enabled = False
+        Dim data As New Dictionary(Of String, String)
+        data.Add("action", "newInquiry")
+        data.Add("inquirySn", caseSnTxt.Text.Trim)
+        data.Add("storeName", storeNameTxt.Text.Trim)
+        Dim minisre As New callaliaRequest
+        Dim request As callaliaRequest.Getresponse = minisre.sendRequest(data, "newInquiry")
+        addNewCaseBtn.Enabled = True
+        If request.status = False Then
+            MsgBox(request.msg, MsgBoxStyle.Critical)
+            Return
+        End If
+        Dim jsonOutput As New Object
+        jsonOutput = CType(JsonConvert.DeserializeObject(request.data), JObject)
+        If jsonOutput("status") = False Then
+            MsgBox(jsonOutput("msg").ToString, vbCritical)
+        Else
+            getCaseInfo(jsonOutput("data")("inquiryId").ToString)
+        End If
+    End Sub
 End Class

@@ -3,7 +3,14 @@
 ''' no flag; 1 to 6 are the colours of flagColorCb in order.
 ''' </summary>
 Public Class flagNote
-    Private ReadOnly flagColors As Color() = {Color.Transparent, Color.Red, Color.Orange, Color.Yellow, Color.Green, Color.Blue, Color.Purple}
+    Private Shared ReadOnly flagColors As Color() = {Color.Transparent, Color.Red, Color.Orange, Color.Yellow, Color.Green, Color.Blue, Color.Purple}
+
+    ''' <summary>The colour of a flag index as the lists show it; no flag (0) is transparent.</summary>
+    Public Shared Function flagColor(ByVal flagIndex As Object) As Color
+        Dim i As Integer
+        If Integer.TryParse(Convert.ToString(flagIndex), i) AndAlso i > 0 AndAlso i < flagColors.Length Then Return flagColors(i)
+        Return Color.Transparent
+    End Function
 
     Private Sub flagNote_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If flagColorCb.SelectedIndex < 0 Then flagColorCb.SelectedIndex = 0

@@ -652,6 +652,7 @@ Partial Class returnManage
         '
         Me.storeNameCb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.storeNameCb.FormattingEnabled = True
+        Me.storeNameCb.Items.AddRange(New Object() {""})
         Me.storeNameCb.Location = New System.Drawing.Point(706, 13)
         Me.storeNameCb.Name = "storeNameCb"
         Me.storeNameCb.Size = New System.Drawing.Size(180, 21)

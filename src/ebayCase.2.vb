@@ -153,7 +153,8 @@ Partial Public Class ebayCase
     End Sub
     ''' <summary>
     ''' Clears everything from the previously opened case. The submit button and comment box stay
-    ''' hidden until a case with disputStatus 2 shows them again.
+    ''' hidden until a case with disputStatus 2 or a chosen action shows them again; the tracking
+    ''' boxes until giving tracking is chosen.
     ''' </summary>
     Private Function resetControl()
         caseWinnerTxt.Visible = False
@@ -164,6 +165,12 @@ Partial Public Class ebayCase
         optionList.SelectedIndex = -1
         submitBtn.Visible = False
         commentTxt.Visible = False
+        commentTxt.Text = ""
+        orignalTrackCheck.Visible = False
+        carrierTxt.Visible = False
+        carrierTxt.Text = ""
+        trackingNumberTxt.Visible = False
+        trackingNumberTxt.Text = ""
     End Function
     ''' <summary>
     ''' Loads one case by id into the detail panel and brings the panel to the front.

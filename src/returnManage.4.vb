@@ -190,10 +190,11 @@ Partial Public Class returnManage
             ' submit.
             refundDetailDt.Columns.Add("refundAmount")
             refundDetailGc.DataSource = refundDetailDt
-            ' Options and selection are reset so submit refuses until an action of this return is
-            ' chosen.
+            ' Options, selection and the option's controls are reset so submit refuses until an
+            ' action of this return is chosen.
             optionList.Properties.Items.Clear()
             optionList.SelectedIndex = -1
+            hideProcessOptions()
             For Each dr As DataRow In actionList.Rows  ' load available action buttons
                 ' The item value is the action id that submit sends as actionId.
                 optionList.Properties.Items.Add(New DevExpress.XtraEditors.Controls.RadioGroupItem(dr("id"), dr("actionName")))

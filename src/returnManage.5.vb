@@ -162,8 +162,8 @@ Partial Class returnManage
 
     ''' <summary>
     ''' Shows what the chosen action needs, since submit sends what is shown: a comment for each; the
-    ''' return label for an approval; the refund amounts for a refund; the reason for an escalation;
-    ''' pictures for a decline or a message.
+    ''' return label for an approval; the refund amounts for a refund; the reason and the pictures
+    ''' that show it for an escalation.
     ''' </summary>
     Private Sub optionList_SelectedIndexChanged(sender As Object, e As EventArgs) Handles optionList.SelectedIndexChanged
         hideProcessOptions()
@@ -182,7 +182,6 @@ Partial Class returnManage
                 refundDetailGc.Visible = True
             Case "ESCALATE"
                 esclateReturnReasonCb.Visible = True
-            Case "DECLINE", "SEND_MESSAGE"
                 ImageUploader1.Visible = True
         End Select
     End Sub

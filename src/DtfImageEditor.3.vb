@@ -20,6 +20,11 @@ Partial Public Class DtfImageEditor
     Dim designImgList As DevExpress.XtraBars.Ribbon.GalleryItemGroup
     Dim orderlist As DataTable
     Dim errMsg As String
+    Dim customerInfoDt As DataTable
+    Dim selectedItem As DevExpress.XtraBars.Ribbon.GalleryItem
+    Const dpi As Integer = 150
+    Dim filmWidth As Double
+    Dim totalPrintHeight As Integer
 
 
     Dim customerDesignFileFolder As String

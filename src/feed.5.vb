@@ -19,6 +19,7 @@ Partial Public Class feed
     Private Function uploadImg(img As Image, fileName As String) As Boolean
         ' The local copy is written before the upload and is the file that gets sent.
         Dim path As String = ConstStr.ImgpathRoot & fileName
+        Directory.CreateDirectory(ConstStr.ImgpathRoot)
         img.Save(path)
         ' Cleared before the request so NewfilePath is empty whenever the upload fails. Callers
         ' read it only after a True result.
@@ -287,7 +288,7 @@ Partial Public Class feed
         Return returnvalue
     End Function
 
-    Private Sub GridView2_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub GridView2_DoubleClick(sender As Object, e As EventArgs) Handles GridView2.DoubleClick
         Dim View As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
         Dim pt As Point = View.GridControl.PointToClient(MousePosition)
         Dim info As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo = View.CalcHitInfo(pt)

@@ -261,7 +261,7 @@ Namespace StandInServer
                     If Store.Text(r("trackLink")) = "" Then r("trackLink") = TrackLink(Store.Text(r("carrierName")))
                     Return r
                 End Function).ToList()
-            d("shipments") = If(ships.Count = 0, CType("", JToken), New JArray(ships))
+            d("shipments") = New JArray(ships)
             d("orderLogs") = New JArray(group.SelectMany(Function(o) Arr(o, "orderLogs").OfType(Of JObject)()).OrderBy(Function(l) Store.Text(l("creationTime"))))
             d("orderFiles") = FilesOfOrder(mainId)
             d("relationOrderInfo") = New JArray(Store.Table("orders").OfType(Of JObject)().
@@ -273,7 +273,7 @@ Namespace StandInServer
             d("FeedbackCount") = fbs.Count
             d("negativeFeedback") = fbs.Where(Function(f) Store.Text(f("commentType")).Equals("Negative", StringComparison.OrdinalIgnoreCase)).Count()
             Dim msgs = Store.Table("platformMessages").OfType(Of JObject)().Where(Function(m) ids.Contains(Store.Text(m("relateOrder")))).ToList()
-            Dim pm As New JObject From {{"msgCount", msgs.Count}}
+            Dim pm As New JObject From {{"msgCount", msgs.Count}, {"lastMsg", New JObject From {{"msgId", ""}, {"body", ""}, {"msgDate", ""}, {"timeDiff", ""}}}}
             If msgs.Count > 0 Then
                 Dim last = msgs.Last()
                 Dim at As DateTime

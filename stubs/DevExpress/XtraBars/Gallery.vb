@@ -105,6 +105,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Tag As Object
         Public Property Value As Object
         Public Property HoverImage As Image
+        Public Property ImageIndex As Integer = -1
         Public Property SuperTip As DevExpress.Utils.SuperToolTip
         Public ReadOnly Property AppearanceCaption As New DevExpress.Utils.StateAppearances
 

@@ -66,9 +66,9 @@ Partial Public Class Index
                     For Each c As Control In MsgManagement.ControlContainer.Controls
                         ' TypeName gives the class name without its namespace, and Option Compare
                         ' Text makes the match case-insensitive. Every matching control is cast to
-                        ' ppp, so each one must be a DevExpress ProgressBar.
-                        If TypeName(c) = "ProgressBar" Then
-                            Dim ppp As DevExpress.XtraEditors.ProgressBar = New DevExpress.XtraEditors.ProgressBar()
+                        ' ppp, so each one must be a DevExpress ProgressBarControl.
+                        If TypeName(c) = "ProgressBarControl" Then
+                            Dim ppp As DevExpress.XtraEditors.ProgressBarControl = New DevExpress.XtraEditors.ProgressBarControl()
                             ppp = c
                             If c.Name = ob(1) Then
 

@@ -89,11 +89,7 @@ Public Class Login
     Private Sub MainView_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Dim aspose = New Aspose.PSD.License()
-        Try
-            aspose.SetLicense(Application.StartupPath & "\Aspose.Total.NET.lic")
-        Catch ex As Exception
-            ' No licence in force: Aspose.PSD stays in its evaluation mode, and signing in goes on.
-        End Try
+        aspose.SetLicense(Application.StartupPath & "\Aspose.Total.NET.lic")
 
         '生成打印图片存放处
 

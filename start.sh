@@ -22,5 +22,5 @@ export MONO_IOMAP=all
 if [ -n "${DISPLAY:-}" ]; then
   mono src/bin/Debug/net48/CallaLia.exe
 else
-  xvfb-run -a -s "-screen 0 1600x1000x24" mono src/bin/Debug/net48/CallaLia.exe
+  xvfb-run -a -s "-screen 0 2560x1440x24" mono src/bin/Debug/net48/CallaLia.exe
 fi

@@ -1,5 +1,5 @@
 ' Stand-in for Aspose.PSD's base types: License, Image (with Load), Color, Rectangle, FontSettings, and the load and save
-' option classes. No licence is ever in force here: SetLicense finds no usable licence, and the library stays in its
+' option classes. No licence is ever in force here: SetLicense applies none, and the library stays in its
 ' evaluation mode, in which every image it puts out (ToBitmap, Save) carries an evaluation mark.
 Imports System.Diagnostics
 Imports System.Drawing.Text
@@ -11,21 +11,10 @@ Namespace Aspose.PSD
     Public Class License
 
         ''' <summary>
-        ''' Looks for the licence file (the path as given, then its name beside the program and beside this library).
-        ''' A file that can't be found throws FileNotFoundException; a found file can't be verified here and throws
-        ''' InvalidOperationException. An empty name switches to evaluation mode. In every case the library stays
-        ''' in evaluation mode.
+        ''' Applies no licence, whatever file it is given: the stand-in holds no key to verify one with, so the library
+        ''' stays in evaluation mode.
         ''' </summary>
         Public Sub SetLicense(licenseName As String)
-            If String.IsNullOrEmpty(licenseName) Then Return
-            Dim shortName = Path.GetFileName(licenseName.Replace("\"c, Path.DirectorySeparatorChar))
-            Dim places As New List(Of String) From {licenseName}
-            Dim entry = Reflection.Assembly.GetEntryAssembly()
-            If entry IsNot Nothing Then places.Add(Path.Combine(Path.GetDirectoryName(entry.Location), shortName))
-            places.Add(Path.Combine(Path.GetDirectoryName(GetType(License).Assembly.Location), shortName))
-            Dim found = places.FirstOrDefault(Function(p) File.Exists(p))
-            If found Is Nothing Then Throw New FileNotFoundException("Cannot find license '" & licenseName & "'.", licenseName)
-            Throw New InvalidOperationException("The license '" & found & "' can't be verified: this stand-in holds no key for it, so the library stays in evaluation mode.")
         End Sub
 
         ''' <summary>Always False: no licence is ever applied.</summary>

@@ -18,7 +18,7 @@ mono stubs/server/bin/Debug/net48/StandInServer.exe --port 8077 --data stubs/ser
 server=$!
 trap 'kill $server 2>/dev/null' EXIT
 for i in $(seq 50); do curl -s -o /dev/null http://127.0.0.1:8077/ && break; sleep 0.2; done
-export MONO_IOMAP=all
+source "$(pwd)/mono-env.sh"
 if [ -n "${DISPLAY:-}" ]; then
   mono src/bin/Debug/net48/CallaLia.exe
 else

@@ -16,6 +16,6 @@ mono stubs/server/bin/Debug/net48/StandInServer.exe --port 8077 --data "$store" 
 server=$!
 trap 'kill $server 2>/dev/null; rm -rf "$store"' EXIT
 for i in $(seq 50); do curl -s -o /dev/null http://127.0.0.1:8077/ && break; sleep 0.2; done
-export MONO_IOMAP=all
+source mono-env.sh
 xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
   tests/bin/Debug/net48/CallaLia.Tests.dll -noshadow

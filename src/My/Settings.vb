@@ -624,7 +624,7 @@ Partial Public NotInheritable Class Settings
     End Property
 
     <Global.System.Configuration.UserScopedSettingAttribute(),
-     Global.System.Configuration.DefaultSettingValueAttribute("")>
+     Global.System.Configuration.DefaultSettingValueAttribute("COM1")>
     Public Property serialPort() As String
         Get
             Return CType(Me("serialPort"), String)

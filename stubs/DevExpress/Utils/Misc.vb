@@ -126,7 +126,7 @@ Namespace DevExpress.Utils
     End Enum
 
     ''' <summary>The stream of images that the designer writes for an ImageCollection.</summary>
-    <Serializable>
+    <Serializable, TypeConverter(GetType(ImageCollectionStreamerConverter))>
     Public Class ImageCollectionStreamer
         Implements ISerializable
 
@@ -157,6 +157,20 @@ Namespace DevExpress.Utils
                 info.AddValue("Image" & i, Images(i), GetType(Image))
             Next
         End Sub
+    End Class
+
+    ''' <summary>Reads an image stream kept as text in a resource file; an empty text is a stream of no images.</summary>
+    Public Class ImageCollectionStreamerConverter
+        Inherits TypeConverter
+
+        Public Overrides Function CanConvertFrom(context As ITypeDescriptorContext, sourceType As Type) As Boolean
+            Return sourceType Is GetType(String) OrElse MyBase.CanConvertFrom(context, sourceType)
+        End Function
+
+        Public Overrides Function ConvertFrom(context As ITypeDescriptorContext, culture As Globalization.CultureInfo, value As Object) As Object
+            If TypeOf value Is String AndAlso CStr(value).Trim() = "" Then Return New ImageCollectionStreamer()
+            Return MyBase.ConvertFrom(context, culture, value)
+        End Function
     End Class
 
     ''' <summary>A list of images that controls pick by index.</summary>

@@ -233,7 +233,7 @@ Namespace DevExpress.XtraGrid
                         Case CellKind.Button
                             dc = New DataGridViewButtonColumn()
                         Case CellKind.Link
-                            dc = New DataGridViewLinkColumn With {.TrackVisitedState = False}
+                            dc = New DataGridViewLinkColumn()
                         Case Else
                             dc = New DataGridViewTextBoxColumn()
                     End Select

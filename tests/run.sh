@@ -17,5 +17,6 @@ server=$!
 trap 'kill $server 2>/dev/null; rm -rf "$store"' EXIT
 for i in $(seq 50); do curl -s -o /dev/null http://127.0.0.1:8077/ && break; sleep 0.2; done
 source mono-env.sh
-xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
-  tests/bin/Debug/net48/CallaLia.Tests.dll -noshadow
+# The runner sits beside the program's files, as the program expects its start folder to hold them.
+cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.* tests/bin/Debug/net48/
+xvfb-run -a -s "-screen 0 2560x1440x24" mono tests/bin/Debug/net48/xunit.console.exe tests/bin/Debug/net48/CallaLia.Tests.dll -noshadow

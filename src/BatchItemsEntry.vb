@@ -17,10 +17,10 @@ Partial Public Class BatchItemsEntry
     Friend WithEvents GridColumn7 As DevExpress.XtraGrid.Columns.GridColumn
 
     ''' <summary>
-    ''' This field holds Nothing until code assigns a table to it. Reading its Rows or Columns
-    ''' before then throws a NullReferenceException.
+    ''' This field starts as an empty table, so Refresh can clear its rows before the first search
+    ''' assigns the table the server returns.
     ''' </summary>
-    Private BatchListDt As DataTable
+    Private BatchListDt As New DataTable
     ''' <summary>
     ''' This field starts as Nothing, not as an empty string, and stays that way until a value is
     ''' assigned.
@@ -34,9 +34,9 @@ Partial Public Class BatchItemsEntry
     Private page As Integer
     Private MaxPage As Integer
     ''' <summary>
-    ''' This field is a separate table from BatchListDt and also holds Nothing until assigned, so
-    ''' each one needs its own check before use.
+    ''' This field is a separate table from BatchListDt. It starts as an empty table, which
+    ''' Entry_Shown gives its columns.
     ''' </summary>
-    Private EntryItemDt As DataTable
+    Private EntryItemDt As New DataTable
 
 End Class

@@ -23,7 +23,6 @@ Partial Class pdfViewer
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.PdfViewer1 = New DevExpress.XtraPdfViewer.PdfViewer()
-        CType(Me.PdfViewer1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'PdfViewer1
@@ -42,7 +41,6 @@ Partial Class pdfViewer
         Me.Controls.Add(Me.PdfViewer1)
         Me.Name = "pdfViewer"
         Me.Text = "pdfViewer"
-        CType(Me.PdfViewer1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -283,12 +283,17 @@ Namespace StandInServer
             Return Ok(entry, "added!")
         End Function
 
-        ''' <summary>BatchItemsEntry, purchaseOrder: the entries of a batch (batchid) with their products' facts.</summary>
+        ''' <summary>
+        ''' BatchItemsEntry, purchaseOrder: the entries of a batch (batchid) with their products' facts. A batch with no
+        ''' entry yet answers a failure (its callers read the rows' columns).
+        ''' </summary>
         <Action("getbatchdetail")>
         Public Shared Function GetBatchDetail(req As Incoming) As JObject
             Dim batch = Store.Find("inventoryBatches", "id", req.Field("batchid"))
             If batch Is Nothing Then Return Fail("Batch " & req.Field("batchid") & " not found!", "notFound")
-            Return Ok(New JArray(Store.Rows("inventoryLogs", "batchId", Store.Text(batch("id"))).Select(
+            Dim logs = Store.Rows("inventoryLogs", "batchId", Store.Text(batch("id")))
+            If logs.Count = 0 Then Return Fail("No item has entered batch " & Store.Text(batch("id")) & " yet.", "empty")
+            Return Ok(New JArray(logs.Select(
                 Function(l) BatchEntry(l, Store.Find("products", "sku", Store.Text(l("sku")))))))
         End Function
 

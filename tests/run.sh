@@ -11,6 +11,7 @@ if [ -n "$missing" ]; then
 fi
 dotnet build stubs/server/Server.vbproj -nologo -v:q
 dotnet build tests/CallaLia.Tests.vbproj -nologo -v:q
+if curl -s -o /dev/null http://127.0.0.1:8077/; then echo "127.0.0.1:8077 is taken: stop the server there first" >&2; exit 1; fi
 store=$(mktemp -d)
 mono stubs/server/bin/Debug/net48/StandInServer.exe --port 8077 --data "$store" > "$store/server.log" 2>&1 &
 server=$!

@@ -2,38 +2,14 @@ Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>The program's start: Login, and the main window Index that signing in opens.</summary>
-Public Class LoginShellTests
-
-    <Fact>
-    Public Sub Signing_in_on_Login_opens_Index()
-        Dim title As String = Nothing
-        Dim boxes = Dialogs.Run(
-            Sub()
-                Dim login As New Login()
-                login.Show()
-                Dialogs.Pump(1500)
-                login.UserNameText.Text = "admin"
-                login.UserPasswordText.Text = "callalia"
-                login.LoginButton.PerformClick()
-                Dialogs.Pump(1500)
-                Dim index = Application.OpenForms.OfType(Of Index)().FirstOrDefault(Function(f) f.Visible)
-                If index IsNot Nothing Then title = index.Text
-                For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                    f.Dispose()
-                Next
-            End Sub)
-        Assert.Equal("CallaLia CRM   Name:    admin", title)
-        Assert.Empty(Dialogs.Failures)
-    End Sub
-End Class
-
 ''' <summary>A signed-in Index, as Login opens it, shared by the cases of IndexTests.</summary>
 Public Class IndexFixture
     Implements IDisposable
 
     Public Window As Index
+    Public LoadFailures As List(Of Exception)
 
+    ''' <summary>Opens Login as the program does and signs in on it, which opens Index.</summary>
     Public Sub New()
         Dialogs.Run(
             Sub()
@@ -42,8 +18,10 @@ Public Class IndexFixture
                 login.UserNameText.Text = "admin"
                 login.UserPasswordText.Text = "callalia"
                 login.LoginButton.PerformClick()
+                Dialogs.Pump(1500)
                 Window = Application.OpenForms.OfType(Of Index)().FirstOrDefault()
             End Sub)
+        LoadFailures = Dialogs.Failures.ToList()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -59,7 +37,7 @@ Public Class IndexFixture
     End Sub
 End Class
 
-''' <summary>Each ribbon item of Index opens its screen without an exception.</summary>
+''' <summary>Signing in opens Index, and each ribbon item of Index opens its screen without an exception.</summary>
 Public Class IndexTests
     Implements IClassFixture(Of IndexFixture)
 
@@ -67,6 +45,18 @@ Public Class IndexTests
 
     Public Sub New(fixture As IndexFixture)
         shell = fixture
+    End Sub
+
+    <Fact>
+    Public Sub Signing_in_on_Login_opens_Index()
+        Dim title As String = Nothing, visible As Boolean
+        Dialogs.Run(Sub()
+                        title = shell.Window?.Text
+                        visible = shell.Window IsNot Nothing AndAlso shell.Window.Visible
+                    End Sub)
+        Assert.Equal("CallaLia CRM   Name:    admin", title)
+        Assert.True(visible)
+        Assert.Empty(shell.LoadFailures)
     End Sub
 
     <Theory>

@@ -426,6 +426,8 @@ Namespace DevExpress.XtraEditors.Repository
                 _view = value
                 Dim gv = TryCast(value, DevExpress.XtraGrid.Views.Grid.GridView)
                 If gv IsNot Nothing Then AddHandler gv.RowClick, AddressOf OnViewRowClick
+                ' The drop-down's rows are picked, not edited.
+                If value IsNot Nothing Then value.OptionsBehavior.Editable = False
                 If _grid IsNot Nothing AndAlso value IsNot Nothing Then _grid.MainView = value
                 OnPropertiesChanged()
             End Set

@@ -133,13 +133,14 @@ Partial Public Class scanPrint
         ' Rows with printed = 2 are hidden only while the error-only mode is on; otherwise this
         ' filter leaves visibility alone.
         If showErroRow = True Then
-            Dim prtState As Double = CType(GridView4.GetRowCellValue(CType(e.Handled, Integer), "printed").ToString(), Double)
+            Dim prtState As Double = CType(GridView4.GetListSourceRowCellValue(e.ListSourceRow, "printed").ToString(), Double)
             If prtState = 2 Then
                 e.Visible = False
 
             Else
                 e.Visible = True
             End If
+            e.Handled = True
         End If
     End Sub
 
